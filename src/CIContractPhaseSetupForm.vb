@@ -1,0 +1,62 @@
+Imports MySql.Data
+Imports MySql.Data.MySqlClient
+Public Class CIContractPhaseSetupForm
+
+    ''' <summary>
+    ''' Saves pending grid edits, reloads the table and puts the cursor back on the cell it was on.
+    ''' </summary>
+    Private Sub Lanlafen_ci_contractphaseBindingNavigatorSaveItem_Click(sender As System.Object, e As System.EventArgs) Handles Lanlafen_ci_contractphaseBindingNavigatorSaveItem.Click
+        Dim row As Integer
+        Dim col As Integer
+        ' Capture the position first, because Fill clears the table and the grid loses its current
+        ' cell.
+        If Lanlafen_ci_contractphaseBindingSource.List.Count > 0 Then
+            row = Lanlafen_ci_contractphaseDataGridView.CurrentCell.RowIndex
+            col = Lanlafen_ci_contractphaseDataGridView.CurrentCell.ColumnIndex
+        End If
+        ' Validate and EndEdit commit the cell still being edited, or UpdateAll would miss it.
+        Me.Validate()
+        Me.Lanlafen_ci_contractphaseBindingSource.EndEdit()
+        Me.TableAdapterManager.UpdateAll(Me.CIContractPhaseDataSet)
+        ' Reloading shows the rows as the database now holds them after the save.
+        Me.Lanlafen_ci_contractphaseTableAdapter.Fill(Me.CIContractPhaseDataSet.lanlafen_ci_contractphase)
+        Me.Lanlafen_ci_contractphaseDataGridView.Refresh()
+        Application.DoEvents()
+        If Lanlafen_ci_contractphaseBindingSource.List.Count > 0 Then
+            Me.Lanlafen_ci_contractphaseDataGridView.CurrentCell = Me.Lanlafen_ci_contractphaseDataGridView.Item(col, row)
+            Me.Lanlafen_ci_contractphaseDataGridView.FirstDisplayedCell = Me.Lanlafen_ci_contractphaseDataGridView.CurrentCell
+        End If
+        MsgBox("Records saved successfully!", MsgBoxStyle.Information)
+    End Sub
+
+    Private Sub CIContractPhaseSetupForm_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+        Me.Lanlafen_ci_contractphaseTableAdapter.Fill(Me.CIContractPhaseDataSet.lanlafen_ci_contractphase)
+        Application.DoEvents()
+    End Sub
+
+    Private Sub CloseToolStripButton_Click(sender As System.Object, e As System.EventArgs) Handles CloseToolStripButton.Click
+        Me.Close()
+    End Sub
+
+    Private Sub CIContractPhaseSetupForm_Shown(sender As Object, e As EventArgs) Handles Me.Shown
+        Me.Lanlafen_ci_contractphaseDataGridView.Focus()
+        Application.DoEvents()
+        If Me.CIContractPhaseDataSet.lanlafen_ci_contractphase.Rows.Count = 0 Then
+            BindingNavigatorAddNewItem_Click(sender, e)
+        End If
+    End Sub
+
+    Private Sub Lanlafen_ci_contractphaseDataGridView_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles Lanlafen_ci_contractphaseDataGridView.CellContentClick
+
+    End Sub
+
+    Private Sub Lanlafen_ci_contractphaseDataGridView_DataError(sender As Object, e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles Lanlafen_ci_contractphaseDataGridView.DataError
+        ' Handling this event stops the grid's default error dialog, and cancelling keeps the user
+        ' in the bad cell.
+        e.Cancel = True
+    End Sub
+
+    Private Sub BindingNavigatorAddNewItem_Click(sender As System.Object, e As System.EventArgs) Handles BindingNavigatorAddNewItem.Click
+
+    End Sub
+End Class

@@ -1,0 +1,3 @@
+Partial Class ExcelClientsDataSet
+
+End Class

@@ -1,0 +1,56 @@
+Public Class IDCardTypeSetupForm
+    Private Sub Lanlafen_id_idtypeBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Lanlafen_id_idtypeBindingNavigatorSaveItem.Click
+        Dim irow, icol As Integer
+        ' Capture the position now because Fill clears and reloads the table, which loses the
+        ' selection. CurrentCell is read only when rows exist; with none, both indexes stay 0.
+        If Lanlafen_id_idtypeBindingSource.List.Count > 0 Then
+            irow = Lanlafen_id_idtypeDataGridView.CurrentCell.RowIndex
+            icol = Lanlafen_id_idtypeDataGridView.CurrentCell.ColumnIndex
+        End If
+        ' Validate and EndEdit commit the cell still being edited; without them UpdateAll would
+        ' miss that edit.
+        Me.Validate()
+        Me.Lanlafen_id_idtypeBindingSource.EndEdit()
+        Me.TableAdapterManager.UpdateAll(Me.IDCardTypeDataSet)
+        ' Reload so the grid shows the rows as stored, including the hidden ididtype column.
+        Me.Lanlafen_id_idtypeTableAdapter.Fill(Me.IDCardTypeDataSet.lanlafen_id_idtype)
+        Me.Lanlafen_id_idtypeDataGridView.Refresh()
+        Application.DoEvents()
+        If Lanlafen_id_idtypeBindingSource.List.Count > 0 Then
+            ' The selection is restored by row and column index, not by key.
+            Lanlafen_id_idtypeDataGridView.CurrentCell = Lanlafen_id_idtypeDataGridView(icol, irow)
+            Lanlafen_id_idtypeDataGridView.FirstDisplayedCell = Lanlafen_id_idtypeDataGridView.CurrentCell
+        End If
+        MsgBox("Records saved successfully!", MsgBoxStyle.Information)
+    End Sub
+
+    Private Sub IDCardTypeSetupForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Me.Lanlafen_id_idtypeTableAdapter.Fill(Me.IDCardTypeDataSet.lanlafen_id_idtype)
+        Application.DoEvents()
+    End Sub
+
+    Private Sub CloseToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloseToolStripButton.Click
+        Me.Close()
+    End Sub
+
+    Private Sub BindingNavigatorAddNewItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BindingNavigatorAddNewItem.Click
+
+    End Sub
+
+    Private Sub Lanlafen_id_idtypeDataGridView_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles Lanlafen_id_idtypeDataGridView.CellContentClick
+
+    End Sub
+
+    Private Sub Lanlafen_id_idtypeDataGridView_DataError(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles Lanlafen_id_idtypeDataGridView.DataError
+        ' Having this handler stops the grid's default error dialog.
+        e.Cancel = True
+    End Sub
+
+    Private Sub IDCardTypeSetupForm_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
+        Lanlafen_id_idtypeDataGridView.Focus()
+        Application.DoEvents()
+        If Me.IDCardTypeDataSet.lanlafen_id_idtype.Rows.Count = 0 Then
+            BindingNavigatorAddNewItem_Click(sender, e)
+        End If
+    End Sub
+End Class

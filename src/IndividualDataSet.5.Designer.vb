@@ -1,0 +1,633 @@
+Option Strict Off
+Option Explicit On
+
+Partial Public Class IndividualDataSet
+    Inherits Global.System.Data.DataSet
+    
+    Partial Public Class lanlafen_individualDataTable
+        Inherits Global.System.Data.TypedTableBase(Of lanlafen_individualRow)
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            If (Not (Me.lanlafen_individualRowDeletedEvent) Is Nothing) Then
+                RaiseEvent lanlafen_individualRowDeleted(Me, New lanlafen_individualRowChangeEvent(CType(e.Row,lanlafen_individualRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            If (Not (Me.lanlafen_individualRowDeletingEvent) Is Nothing) Then
+                RaiseEvent lanlafen_individualRowDeleting(Me, New lanlafen_individualRowChangeEvent(CType(e.Row,lanlafen_individualRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub Removecisa_individualRow(ByVal row As lanlafen_individualRow)
+            Me.Rows.Remove(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Shared Function GetTypedTableSchema(ByVal xs As Global.System.Xml.Schema.XmlSchemaSet) As Global.System.Xml.Schema.XmlSchemaComplexType
+            Dim type As Global.System.Xml.Schema.XmlSchemaComplexType = New Global.System.Xml.Schema.XmlSchemaComplexType()
+            Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence()
+            Dim ds As IndividualDataSet = New IndividualDataSet()
+            Dim any1 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+            any1.Namespace = "http://www.w3.org/2001/XMLSchema"
+            any1.MinOccurs = New Decimal(0)
+            any1.MaxOccurs = Decimal.MaxValue
+            any1.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any1)
+            Dim any2 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+            any2.Namespace = "urn:schemas-microsoft-com:xml-diffgram-v1"
+            any2.MinOccurs = New Decimal(1)
+            any2.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any2)
+            Dim attribute1 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
+            attribute1.Name = "namespace"
+            attribute1.FixedValue = ds.Namespace
+            type.Attributes.Add(attribute1)
+            Dim attribute2 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
+            attribute2.Name = "tableTypeName"
+            attribute2.FixedValue = "lanlafen_individualDataTable"
+            type.Attributes.Add(attribute2)
+            type.Particle = sequence
+            Dim dsSchema As Global.System.Xml.Schema.XmlSchema = ds.GetSchemaSerializable
+            If xs.Contains(dsSchema.TargetNamespace) Then
+                Dim s1 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+                Dim s2 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+                Try 
+                    Dim schema As Global.System.Xml.Schema.XmlSchema = Nothing
+                    dsSchema.Write(s1)
+                    Dim schemas As Global.System.Collections.IEnumerator = xs.Schemas(dsSchema.TargetNamespace).GetEnumerator
+                    Do While schemas.MoveNext
+                        schema = CType(schemas.Current,Global.System.Xml.Schema.XmlSchema)
+                        s2.SetLength(0)
+                        schema.Write(s2)
+                        If (s1.Length = s2.Length) Then
+                            s1.Position = 0
+                            s2.Position = 0
+                            
+                            Do While ((s1.Position <> s1.Length)  _
+                                        AndAlso (s1.ReadByte = s2.ReadByte))
+                                
+                                
+                            Loop
+                            If (s1.Position = s1.Length) Then
+                                Return type
+                            End If
+                        End If
+                        
+                    Loop
+                Finally
+                    If (Not (s1) Is Nothing) Then
+                        s1.Close
+                    End If
+                    If (Not (s2) Is Nothing) Then
+                        s2.Close
+                    End If
+                End Try
+            End If
+            xs.Add(dsSchema)
+            Return type
+        End Function
+    End Class
+    
+    '''<summary>
+    '''Represents strongly named DataRow class.
+    '''</summary>
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
+    Partial Public Class lanlafen_individualRow
+        Inherits Global.System.Data.DataRow
+        
+        Private tablecisa_individual As lanlafen_individualDataTable
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tablecisa_individual = CType(Me.Table,lanlafen_individualDataTable)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property idindividual() As Integer
+            Get
+                Return CType(Me(Me.tablecisa_individual.idindividualColumn),Integer)
+            End Get
+            Set
+                Me(Me.tablecisa_individual.idindividualColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property idclient() As UInteger
+            Get
+                Try 
+                    Return CType(Me(Me.tablecisa_individual.idclientColumn),UInteger)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'idclient' in table 'lanlafen_individual' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablecisa_individual.idclientColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property RecordType() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablecisa_individual.RecordTypeColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'RecordType' in table 'lanlafen_individual' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablecisa_individual.RecordTypeColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property ProviderCode() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablecisa_individual.ProviderCodeColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'ProviderCode' in table 'lanlafen_individual' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablecisa_individual.ProviderCodeColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property BranchCode() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablecisa_individual.BranchCodeColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'BranchCode' in table 'lanlafen_individual' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablecisa_individual.BranchCodeColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property SubjectReferenceDate() As Date
+            Get
+                Try 
+                    Return CType(Me(Me.tablecisa_individual.SubjectReferenceDateColumn),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'SubjectReferenceDate' in table 'lanlafen_individual' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablecisa_individual.SubjectReferenceDateColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property ProviderSubjectNo() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablecisa_individual.ProviderSubjectNoColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'ProviderSubjectNo' in table 'lanlafen_individual' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablecisa_individual.ProviderSubjectNoColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property idtitle() As UInteger
+            Get
+                Try 
+                    Return CType(Me(Me.tablecisa_individual.idtitleColumn),UInteger)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'idtitle' in table 'lanlafen_individual' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablecisa_individual.idtitleColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property FirstName() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablecisa_individual.FirstNameColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'FirstName' in table 'lanlafen_individual' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablecisa_individual.FirstNameColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property LastName() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablecisa_individual.LastNameColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'LastName' in table 'lanlafen_individual' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablecisa_individual.LastNameColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property MiddleName() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablecisa_individual.MiddleNameColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'MiddleName' in table 'lanlafen_individual' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablecisa_individual.MiddleNameColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property SuffixName() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablecisa_individual.SuffixNameColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'SuffixName' in table 'lanlafen_individual' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablecisa_individual.SuffixNameColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property NickName() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablecisa_individual.NickNameColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'NickName' in table 'lanlafen_individual' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablecisa_individual.NickNameColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property PreviousLastName() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablecisa_individual.PreviousLastNameColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'PreviousLastName' in table 'lanlafen_individual' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablecisa_individual.PreviousLastNameColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property idgender() As UInteger
+            Get
+                Try 
+                    Return CType(Me(Me.tablecisa_individual.idgenderColumn),UInteger)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'idgender' in table 'lanlafen_individual' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablecisa_individual.idgenderColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property DateOfBirth() As Date
+            Get
+                Try 
+                    Return CType(Me(Me.tablecisa_individual.DateOfBirthColumn),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'DateOfBirth' in table 'lanlafen_individual' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablecisa_individual.DateOfBirthColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property PlaceOfBirth() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablecisa_individual.PlaceOfBirthColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'PlaceOfBirth' in table 'lanlafen_individual' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablecisa_individual.PlaceOfBirthColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property idcountryBirth() As UInteger
+            Get
+                Try 
+                    Return CType(Me(Me.tablecisa_individual.idcountryBirthColumn),UInteger)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'idcountryBirth' in table 'lanlafen_individual' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablecisa_individual.idcountryBirthColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property idcountryNationality() As UInteger
+            Get
+                Try 
+                    Return CType(Me(Me.tablecisa_individual.idcountryNationalityColumn),UInteger)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'idcountryNationality' in table 'lanlafen_individual' is DBNu"& _ 
+                            "ll.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablecisa_individual.idcountryNationalityColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property idyesnoResident() As UInteger
+            Get
+                Try 
+                    Return CType(Me(Me.tablecisa_individual.idyesnoResidentColumn),UInteger)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'idyesnoResident' in table 'lanlafen_individual' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablecisa_individual.idyesnoResidentColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property idcivilstatus() As UInteger
+            Get
+                Try 
+                    Return CType(Me(Me.tablecisa_individual.idcivilstatusColumn),UInteger)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'idcivilstatus' in table 'lanlafen_individual' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablecisa_individual.idcivilstatusColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property NumDependants() As UInteger
+            Get
+                Try 
+                    Return CType(Me(Me.tablecisa_individual.NumDependantsColumn),UInteger)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'NumDependants' in table 'lanlafen_individual' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablecisa_individual.NumDependantsColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property NumCarsOwned() As UInteger
+            Get
+                Try 
+                    Return CType(Me(Me.tablecisa_individual.NumCarsOwnedColumn),UInteger)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'NumCarsOwned' in table 'lanlafen_individual' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablecisa_individual.NumCarsOwnedColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property SpouseFirstName() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablecisa_individual.SpouseFirstNameColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'SpouseFirstName' in table 'lanlafen_individual' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablecisa_individual.SpouseFirstNameColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property SpouseLastName() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablecisa_individual.SpouseLastNameColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'SpouseLastName' in table 'lanlafen_individual' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablecisa_individual.SpouseLastNameColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property SpouseMiddleName() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablecisa_individual.SpouseMiddleNameColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'SpouseMiddleName' in table 'lanlafen_individual' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablecisa_individual.SpouseMiddleNameColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property MothersMaidenFirstName() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablecisa_individual.MothersMaidenFirstNameColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'MothersMaidenFirstName' in table 'lanlafen_individual' is DBNu"& _ 
+                            "ll.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablecisa_individual.MothersMaidenFirstNameColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property MothersMaidenLastName() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablecisa_individual.MothersMaidenLastNameColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'MothersMaidenLastName' in table 'lanlafen_individual' is DBNu"& _ 
+                            "ll.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablecisa_individual.MothersMaidenLastNameColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property MothersMaidenMiddleName() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablecisa_individual.MothersMaidenMiddleNameColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'MothersMaidenMiddleName' in table 'lanlafen_individual' is DBN"& _ 
+                            "ull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablecisa_individual.MothersMaidenMiddleNameColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property FatherFirstName() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablecisa_individual.FatherFirstNameColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'FatherFirstName' in table 'lanlafen_individual' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablecisa_individual.FatherFirstNameColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property FatherLastName() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablecisa_individual.FatherLastNameColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'FatherLastName' in table 'lanlafen_individual' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablecisa_individual.FatherLastNameColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property FatherMiddleName() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablecisa_individual.FatherMiddleNameColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'FatherMiddleName' in table 'lanlafen_individual' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablecisa_individual.FatherMiddleNameColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property FatherSuffixName() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablecisa_individual.FatherSuffixNameColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'FatherSuffixName' in table 'lanlafen_individual' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablecisa_individual.FatherSuffixNameColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property idaddress1type() As UInteger
+            Get
+                Try 
+                    Return CType(Me(Me.tablecisa_individual.idaddress1typeColumn),UInteger)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'idaddress1type' in table 'lanlafen_individual' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablecisa_individual.idaddress1typeColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Address1FullAddress() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablecisa_individual.Address1FullAddressColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Address1FullAddress' in table 'lanlafen_individual' is DBNull"& _ 
+                            ".", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablecisa_individual.Address1FullAddressColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Address1StreetNo() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablecisa_individual.Address1StreetNoColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Address1StreetNo' in table 'lanlafen_individual' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablecisa_individual.Address1StreetNoColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Address1PostalCode() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablecisa_individual.Address1PostalCodeColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Address1PostalCode' in table 'lanlafen_individual' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablecisa_individual.Address1PostalCodeColumn) = value
+            End Set
+        End Property
+        
+    End Class
+    
+End Class

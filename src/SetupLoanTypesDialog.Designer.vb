@@ -1,0 +1,391 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class SetupLoanTypesDialog
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container
+        Dim DataGridViewCellStyle1 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle
+        Dim DataGridViewCellStyle2 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(SetupLoanTypesDialog))
+        Me.SplitContainer1 = New System.Windows.Forms.SplitContainer
+        Me.Label1 = New System.Windows.Forms.Label
+        Me.SplitContainer2 = New System.Windows.Forms.SplitContainer
+        Me.Lanlafen_ci_installmentcontracttypeDataGridView = New System.Windows.Forms.DataGridView
+        Me.DataGridViewTextBoxColumn3 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.DataGridViewTextBoxColumn4 = New System.Windows.Forms.DataGridViewComboBoxColumn
+        Me.LoanTypesLookupBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.LoanTypesLookupDataSet = New SelroZo.LoanTypesLookupDataSet
+        Me.Lanlafen_ci_installmentcontracttypeBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.SetupLoanTypesDataSet = New SelroZo.SetupLoanTypesDataSet
+        Me.Lanlafen_ci_installmentcontracttypeBindingNavigator = New System.Windows.Forms.BindingNavigator(Me.components)
+        Me.BindingNavigatorCountItem = New System.Windows.Forms.ToolStripLabel
+        Me.BindingNavigatorMoveFirstItem = New System.Windows.Forms.ToolStripButton
+        Me.BindingNavigatorMovePreviousItem = New System.Windows.Forms.ToolStripButton
+        Me.BindingNavigatorSeparator = New System.Windows.Forms.ToolStripSeparator
+        Me.BindingNavigatorPositionItem = New System.Windows.Forms.ToolStripTextBox
+        Me.BindingNavigatorSeparator1 = New System.Windows.Forms.ToolStripSeparator
+        Me.BindingNavigatorMoveNextItem = New System.Windows.Forms.ToolStripButton
+        Me.BindingNavigatorMoveLastItem = New System.Windows.Forms.ToolStripButton
+        Me.BindingNavigatorSeparator2 = New System.Windows.Forms.ToolStripSeparator
+        Me.Lanlafen_ci_installmentcontracttypeBindingNavigatorSaveItem = New System.Windows.Forms.ToolStripButton
+        Me.CloseToolStripButton = New System.Windows.Forms.ToolStripButton
+        Me.WelnetoLoanTypesLookupBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.WelnetoLoanTypesLookupDataSet = New SelroZo.WelnetoLoanTypesLookupDataSet
+        Me.Lanlafen_ci_installmentcontracttypeTableAdapter = New SelroZo.SetupLoanTypesDataSetTableAdapters.lanlafen_ci_installmentcontracttypeTableAdapter
+        Me.TableAdapterManager = New SelroZo.SetupLoanTypesDataSetTableAdapters.TableAdapterManager
+        Me.Gl4TableAdapter = New SelroZo.WelnetoLoanTypesLookupDataSetTableAdapters.gl4TableAdapter
+        Me.Lanlafen_loantypesTableAdapter = New SelroZo.LoanTypesLookupDataSetTableAdapters.lanlafen_loantypesTableAdapter
+        Me.SplitContainer1.Panel1.SuspendLayout()
+        Me.SplitContainer1.Panel2.SuspendLayout()
+        Me.SplitContainer1.SuspendLayout()
+        Me.SplitContainer2.Panel1.SuspendLayout()
+        Me.SplitContainer2.Panel2.SuspendLayout()
+        Me.SplitContainer2.SuspendLayout()
+        CType(Me.Lanlafen_ci_installmentcontracttypeDataGridView, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.LoanTypesLookupBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.LoanTypesLookupDataSet, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Lanlafen_ci_installmentcontracttypeBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.SetupLoanTypesDataSet, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Lanlafen_ci_installmentcontracttypeBindingNavigator, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.Lanlafen_ci_installmentcontracttypeBindingNavigator.SuspendLayout()
+        CType(Me.WelnetoLoanTypesLookupBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.WelnetoLoanTypesLookupDataSet, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'SplitContainer1
+        '
+        Me.SplitContainer1.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.SplitContainer1.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.SplitContainer1.FixedPanel = System.Windows.Forms.FixedPanel.Panel1
+        Me.SplitContainer1.IsSplitterFixed = True
+        Me.SplitContainer1.Location = New System.Drawing.Point(0, 0)
+        Me.SplitContainer1.Name = "SplitContainer1"
+        Me.SplitContainer1.Orientation = System.Windows.Forms.Orientation.Horizontal
+        '
+        'SplitContainer1.Panel1
+        '
+        Me.SplitContainer1.Panel1.BackColor = System.Drawing.Color.AliceBlue
+        Me.SplitContainer1.Panel1.Controls.Add(Me.Label1)
+        '
+        'SplitContainer1.Panel2
+        '
+        Me.SplitContainer1.Panel2.Controls.Add(Me.SplitContainer2)
+        Me.SplitContainer1.Size = New System.Drawing.Size(582, 454)
+        Me.SplitContainer1.SplitterDistance = 51
+        Me.SplitContainer1.SplitterWidth = 1
+        Me.SplitContainer1.TabIndex = 1
+        '
+        'Label1
+        '
+        Me.Label1.AutoSize = True
+        Me.Label1.Font = New System.Drawing.Font("Microsoft Sans Serif", 18.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label1.Location = New System.Drawing.Point(12, 9)
+        Me.Label1.Name = "Label1"
+        Me.Label1.Size = New System.Drawing.Size(208, 29)
+        Me.Label1.TabIndex = 0
+        Me.Label1.Text = "Setup Loan Types"
+        '
+        'SplitContainer2
+        '
+        Me.SplitContainer2.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.SplitContainer2.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.SplitContainer2.FixedPanel = System.Windows.Forms.FixedPanel.Panel2
+        Me.SplitContainer2.IsSplitterFixed = True
+        Me.SplitContainer2.Location = New System.Drawing.Point(0, 0)
+        Me.SplitContainer2.Name = "SplitContainer2"
+        Me.SplitContainer2.Orientation = System.Windows.Forms.Orientation.Horizontal
+        '
+        'SplitContainer2.Panel1
+        '
+        Me.SplitContainer2.Panel1.AutoScroll = True
+        Me.SplitContainer2.Panel1.Controls.Add(Me.Lanlafen_ci_installmentcontracttypeDataGridView)
+        '
+        'SplitContainer2.Panel2
+        '
+        Me.SplitContainer2.Panel2.Controls.Add(Me.Lanlafen_ci_installmentcontracttypeBindingNavigator)
+        Me.SplitContainer2.Size = New System.Drawing.Size(582, 402)
+        Me.SplitContainer2.SplitterDistance = 358
+        Me.SplitContainer2.SplitterWidth = 1
+        Me.SplitContainer2.TabIndex = 0
+        '
+        'Lanlafen_ci_installmentcontracttypeDataGridView
+        '
+        Me.Lanlafen_ci_installmentcontracttypeDataGridView.AllowUserToAddRows = False
+        Me.Lanlafen_ci_installmentcontracttypeDataGridView.AllowUserToDeleteRows = False
+        Me.Lanlafen_ci_installmentcontracttypeDataGridView.AllowUserToResizeRows = False
+        DataGridViewCellStyle1.BackColor = System.Drawing.Color.WhiteSmoke
+        Me.Lanlafen_ci_installmentcontracttypeDataGridView.AlternatingRowsDefaultCellStyle = DataGridViewCellStyle1
+        Me.Lanlafen_ci_installmentcontracttypeDataGridView.AutoGenerateColumns = False
+        Me.Lanlafen_ci_installmentcontracttypeDataGridView.BackgroundColor = System.Drawing.SystemColors.ControlLight
+        Me.Lanlafen_ci_installmentcontracttypeDataGridView.BorderStyle = System.Windows.Forms.BorderStyle.None
+        DataGridViewCellStyle2.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
+        DataGridViewCellStyle2.BackColor = System.Drawing.SystemColors.Control
+        DataGridViewCellStyle2.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        DataGridViewCellStyle2.ForeColor = System.Drawing.SystemColors.WindowText
+        DataGridViewCellStyle2.SelectionBackColor = System.Drawing.SystemColors.Highlight
+        DataGridViewCellStyle2.SelectionForeColor = System.Drawing.SystemColors.HighlightText
+        DataGridViewCellStyle2.WrapMode = System.Windows.Forms.DataGridViewTriState.[True]
+        Me.Lanlafen_ci_installmentcontracttypeDataGridView.ColumnHeadersDefaultCellStyle = DataGridViewCellStyle2
+        Me.Lanlafen_ci_installmentcontracttypeDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.Lanlafen_ci_installmentcontracttypeDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn3, Me.DataGridViewTextBoxColumn4})
+        Me.Lanlafen_ci_installmentcontracttypeDataGridView.DataSource = Me.Lanlafen_ci_installmentcontracttypeBindingSource
+        Me.Lanlafen_ci_installmentcontracttypeDataGridView.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.Lanlafen_ci_installmentcontracttypeDataGridView.Location = New System.Drawing.Point(0, 0)
+        Me.Lanlafen_ci_installmentcontracttypeDataGridView.MultiSelect = False
+        Me.Lanlafen_ci_installmentcontracttypeDataGridView.Name = "Lanlafen_ci_installmentcontracttypeDataGridView"
+        Me.Lanlafen_ci_installmentcontracttypeDataGridView.Size = New System.Drawing.Size(580, 356)
+        Me.Lanlafen_ci_installmentcontracttypeDataGridView.TabIndex = 0
+        '
+        'DataGridViewTextBoxColumn3
+        '
+        Me.DataGridViewTextBoxColumn3.AutoSizeMode = System.Windows.Forms.DataGridViewAutoSizeColumnMode.Fill
+        Me.DataGridViewTextBoxColumn3.DataPropertyName = "desc_instcontype"
+        Me.DataGridViewTextBoxColumn3.HeaderText = "LANLAFEN Loan Type"
+        Me.DataGridViewTextBoxColumn3.Name = "DataGridViewTextBoxColumn3"
+        Me.DataGridViewTextBoxColumn3.ReadOnly = True
+        '
+        'DataGridViewTextBoxColumn4
+        '
+        Me.DataGridViewTextBoxColumn4.DataPropertyName = "idgl4"
+        Me.DataGridViewTextBoxColumn4.DataSource = Me.LoanTypesLookupBindingSource
+        Me.DataGridViewTextBoxColumn4.DisplayMember = "glshortname"
+        Me.DataGridViewTextBoxColumn4.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.DataGridViewTextBoxColumn4.HeaderText = "Welneto Loan Type"
+        Me.DataGridViewTextBoxColumn4.Name = "DataGridViewTextBoxColumn4"
+        Me.DataGridViewTextBoxColumn4.Resizable = System.Windows.Forms.DataGridViewTriState.[True]
+        Me.DataGridViewTextBoxColumn4.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.Automatic
+        Me.DataGridViewTextBoxColumn4.ValueMember = "idgl4"
+        Me.DataGridViewTextBoxColumn4.Width = 250
+        '
+        'LoanTypesLookupBindingSource
+        '
+        Me.LoanTypesLookupBindingSource.DataMember = "lanlafen_loantypes"
+        Me.LoanTypesLookupBindingSource.DataSource = Me.LoanTypesLookupDataSet
+        '
+        'LoanTypesLookupDataSet
+        '
+        Me.LoanTypesLookupDataSet.DataSetName = "LoanTypesLookupDataSet"
+        Me.LoanTypesLookupDataSet.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
+        '
+        'Lanlafen_ci_installmentcontracttypeBindingSource
+        '
+        Me.Lanlafen_ci_installmentcontracttypeBindingSource.DataMember = "lanlafen_ci_installmentcontracttype"
+        Me.Lanlafen_ci_installmentcontracttypeBindingSource.DataSource = Me.SetupLoanTypesDataSet
+        '
+        'SetupLoanTypesDataSet
+        '
+        Me.SetupLoanTypesDataSet.DataSetName = "SetupLoanTypesDataSet"
+        Me.SetupLoanTypesDataSet.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
+        '
+        'Lanlafen_ci_installmentcontracttypeBindingNavigator
+        '
+        Me.Lanlafen_ci_installmentcontracttypeBindingNavigator.AddNewItem = Nothing
+        Me.Lanlafen_ci_installmentcontracttypeBindingNavigator.BindingSource = Me.Lanlafen_ci_installmentcontracttypeBindingSource
+        Me.Lanlafen_ci_installmentcontracttypeBindingNavigator.CountItem = Me.BindingNavigatorCountItem
+        Me.Lanlafen_ci_installmentcontracttypeBindingNavigator.DeleteItem = Nothing
+        Me.Lanlafen_ci_installmentcontracttypeBindingNavigator.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.Lanlafen_ci_installmentcontracttypeBindingNavigator.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.BindingNavigatorMoveFirstItem, Me.BindingNavigatorMovePreviousItem, Me.BindingNavigatorSeparator, Me.BindingNavigatorPositionItem, Me.BindingNavigatorCountItem, Me.BindingNavigatorSeparator1, Me.BindingNavigatorMoveNextItem, Me.BindingNavigatorMoveLastItem, Me.BindingNavigatorSeparator2, Me.Lanlafen_ci_installmentcontracttypeBindingNavigatorSaveItem, Me.CloseToolStripButton})
+        Me.Lanlafen_ci_installmentcontracttypeBindingNavigator.Location = New System.Drawing.Point(0, 0)
+        Me.Lanlafen_ci_installmentcontracttypeBindingNavigator.MoveFirstItem = Me.BindingNavigatorMoveFirstItem
+        Me.Lanlafen_ci_installmentcontracttypeBindingNavigator.MoveLastItem = Me.BindingNavigatorMoveLastItem
+        Me.Lanlafen_ci_installmentcontracttypeBindingNavigator.MoveNextItem = Me.BindingNavigatorMoveNextItem
+        Me.Lanlafen_ci_installmentcontracttypeBindingNavigator.MovePreviousItem = Me.BindingNavigatorMovePreviousItem
+        Me.Lanlafen_ci_installmentcontracttypeBindingNavigator.Name = "Lanlafen_ci_installmentcontracttypeBindingNavigator"
+        Me.Lanlafen_ci_installmentcontracttypeBindingNavigator.PositionItem = Me.BindingNavigatorPositionItem
+        Me.Lanlafen_ci_installmentcontracttypeBindingNavigator.Size = New System.Drawing.Size(580, 41)
+        Me.Lanlafen_ci_installmentcontracttypeBindingNavigator.TabIndex = 2
+        Me.Lanlafen_ci_installmentcontracttypeBindingNavigator.Text = "BindingNavigator1"
+        '
+        'BindingNavigatorCountItem
+        '
+        Me.BindingNavigatorCountItem.Name = "BindingNavigatorCountItem"
+        Me.BindingNavigatorCountItem.Size = New System.Drawing.Size(35, 38)
+        Me.BindingNavigatorCountItem.Text = "of {0}"
+        Me.BindingNavigatorCountItem.ToolTipText = "Total number of items"
+        '
+        'BindingNavigatorMoveFirstItem
+        '
+        Me.BindingNavigatorMoveFirstItem.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.BindingNavigatorMoveFirstItem.Image = CType(resources.GetObject("BindingNavigatorMoveFirstItem.Image"), System.Drawing.Image)
+        Me.BindingNavigatorMoveFirstItem.Name = "BindingNavigatorMoveFirstItem"
+        Me.BindingNavigatorMoveFirstItem.RightToLeftAutoMirrorImage = True
+        Me.BindingNavigatorMoveFirstItem.Size = New System.Drawing.Size(23, 38)
+        Me.BindingNavigatorMoveFirstItem.Text = "Move first"
+        '
+        'BindingNavigatorMovePreviousItem
+        '
+        Me.BindingNavigatorMovePreviousItem.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.BindingNavigatorMovePreviousItem.Image = CType(resources.GetObject("BindingNavigatorMovePreviousItem.Image"), System.Drawing.Image)
+        Me.BindingNavigatorMovePreviousItem.Name = "BindingNavigatorMovePreviousItem"
+        Me.BindingNavigatorMovePreviousItem.RightToLeftAutoMirrorImage = True
+        Me.BindingNavigatorMovePreviousItem.Size = New System.Drawing.Size(23, 38)
+        Me.BindingNavigatorMovePreviousItem.Text = "Move previous"
+        '
+        'BindingNavigatorSeparator
+        '
+        Me.BindingNavigatorSeparator.Name = "BindingNavigatorSeparator"
+        Me.BindingNavigatorSeparator.Size = New System.Drawing.Size(6, 41)
+        '
+        'BindingNavigatorPositionItem
+        '
+        Me.BindingNavigatorPositionItem.AccessibleName = "Position"
+        Me.BindingNavigatorPositionItem.AutoSize = False
+        Me.BindingNavigatorPositionItem.Name = "BindingNavigatorPositionItem"
+        Me.BindingNavigatorPositionItem.Size = New System.Drawing.Size(50, 23)
+        Me.BindingNavigatorPositionItem.Text = "0"
+        Me.BindingNavigatorPositionItem.ToolTipText = "Current position"
+        '
+        'BindingNavigatorSeparator1
+        '
+        Me.BindingNavigatorSeparator1.Name = "BindingNavigatorSeparator1"
+        Me.BindingNavigatorSeparator1.Size = New System.Drawing.Size(6, 41)
+        '
+        'BindingNavigatorMoveNextItem
+        '
+        Me.BindingNavigatorMoveNextItem.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.BindingNavigatorMoveNextItem.Image = CType(resources.GetObject("BindingNavigatorMoveNextItem.Image"), System.Drawing.Image)
+        Me.BindingNavigatorMoveNextItem.Name = "BindingNavigatorMoveNextItem"
+        Me.BindingNavigatorMoveNextItem.RightToLeftAutoMirrorImage = True
+        Me.BindingNavigatorMoveNextItem.Size = New System.Drawing.Size(23, 38)
+        Me.BindingNavigatorMoveNextItem.Text = "Move next"
+        '
+        'BindingNavigatorMoveLastItem
+        '
+        Me.BindingNavigatorMoveLastItem.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.BindingNavigatorMoveLastItem.Image = CType(resources.GetObject("BindingNavigatorMoveLastItem.Image"), System.Drawing.Image)
+        Me.BindingNavigatorMoveLastItem.Name = "BindingNavigatorMoveLastItem"
+        Me.BindingNavigatorMoveLastItem.RightToLeftAutoMirrorImage = True
+        Me.BindingNavigatorMoveLastItem.Size = New System.Drawing.Size(23, 38)
+        Me.BindingNavigatorMoveLastItem.Text = "Move last"
+        '
+        'BindingNavigatorSeparator2
+        '
+        Me.BindingNavigatorSeparator2.Name = "BindingNavigatorSeparator2"
+        Me.BindingNavigatorSeparator2.Size = New System.Drawing.Size(6, 41)
+        '
+        'Lanlafen_ci_installmentcontracttypeBindingNavigatorSaveItem
+        '
+        Me.Lanlafen_ci_installmentcontracttypeBindingNavigatorSaveItem.Image = CType(resources.GetObject("Lanlafen_ci_installmentcontracttypeBindingNavigatorSaveItem.Image"), System.Drawing.Image)
+        Me.Lanlafen_ci_installmentcontracttypeBindingNavigatorSaveItem.Name = "Lanlafen_ci_installmentcontracttypeBindingNavigatorSaveItem"
+        Me.Lanlafen_ci_installmentcontracttypeBindingNavigatorSaveItem.Size = New System.Drawing.Size(51, 38)
+        Me.Lanlafen_ci_installmentcontracttypeBindingNavigatorSaveItem.Text = "&Save"
+        '
+        'CloseToolStripButton
+        '
+        Me.CloseToolStripButton.Alignment = System.Windows.Forms.ToolStripItemAlignment.Right
+        Me.CloseToolStripButton.Image = My.Resources.Resources.application_go
+        Me.CloseToolStripButton.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.CloseToolStripButton.Name = "CloseToolStripButton"
+        Me.CloseToolStripButton.Size = New System.Drawing.Size(56, 38)
+        Me.CloseToolStripButton.Text = "&Close"
+        '
+        'WelnetoLoanTypesLookupBindingSource
+        '
+        Me.WelnetoLoanTypesLookupBindingSource.DataMember = "gl4"
+        Me.WelnetoLoanTypesLookupBindingSource.DataSource = Me.WelnetoLoanTypesLookupDataSet
+        '
+        'WelnetoLoanTypesLookupDataSet
+        '
+        Me.WelnetoLoanTypesLookupDataSet.DataSetName = "WelnetoLoanTypesLookupDataSet"
+        Me.WelnetoLoanTypesLookupDataSet.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
+        '
+        'Lanlafen_ci_installmentcontracttypeTableAdapter
+        '
+        Me.Lanlafen_ci_installmentcontracttypeTableAdapter.ClearBeforeFill = True
+        '
+        'TableAdapterManager
+        '
+        Me.TableAdapterManager.BackupDataSetBeforeUpdate = False
+        Me.TableAdapterManager.lanlafen_ci_installmentcontracttypeTableAdapter = Me.Lanlafen_ci_installmentcontracttypeTableAdapter
+        Me.TableAdapterManager.UpdateOrder = SelroZo.SetupLoanTypesDataSetTableAdapters.TableAdapterManager.UpdateOrderOption.InsertUpdateDelete
+        '
+        'Gl4TableAdapter
+        '
+        Me.Gl4TableAdapter.ClearBeforeFill = True
+        '
+        'Lanlafen_loantypesTableAdapter
+        '
+        Me.Lanlafen_loantypesTableAdapter.ClearBeforeFill = True
+        '
+        'SetupLoanTypesDialog
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(582, 454)
+        Me.Controls.Add(Me.SplitContainer1)
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedDialog
+        Me.MaximizeBox = False
+        Me.MinimizeBox = False
+        Me.Name = "SetupLoanTypesDialog"
+        Me.ShowInTaskbar = False
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent
+        Me.Text = "Setup Loan Types"
+        Me.SplitContainer1.Panel1.ResumeLayout(False)
+        Me.SplitContainer1.Panel1.PerformLayout()
+        Me.SplitContainer1.Panel2.ResumeLayout(False)
+        Me.SplitContainer1.ResumeLayout(False)
+        Me.SplitContainer2.Panel1.ResumeLayout(False)
+        Me.SplitContainer2.Panel2.ResumeLayout(False)
+        Me.SplitContainer2.Panel2.PerformLayout()
+        Me.SplitContainer2.ResumeLayout(False)
+        CType(Me.Lanlafen_ci_installmentcontracttypeDataGridView, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.LoanTypesLookupBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.LoanTypesLookupDataSet, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Lanlafen_ci_installmentcontracttypeBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.SetupLoanTypesDataSet, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Lanlafen_ci_installmentcontracttypeBindingNavigator, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.Lanlafen_ci_installmentcontracttypeBindingNavigator.ResumeLayout(False)
+        Me.Lanlafen_ci_installmentcontracttypeBindingNavigator.PerformLayout()
+        CType(Me.WelnetoLoanTypesLookupBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.WelnetoLoanTypesLookupDataSet, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+
+    End Sub
+    Friend WithEvents SplitContainer1 As System.Windows.Forms.SplitContainer
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents SplitContainer2 As System.Windows.Forms.SplitContainer
+    Friend WithEvents SetupLoanTypesDataSet As SelroZo.SetupLoanTypesDataSet
+    Friend WithEvents Lanlafen_ci_installmentcontracttypeBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents Lanlafen_ci_installmentcontracttypeTableAdapter As SelroZo.SetupLoanTypesDataSetTableAdapters.lanlafen_ci_installmentcontracttypeTableAdapter
+    Friend WithEvents TableAdapterManager As SelroZo.SetupLoanTypesDataSetTableAdapters.TableAdapterManager
+    Friend WithEvents Lanlafen_ci_installmentcontracttypeBindingNavigator As System.Windows.Forms.BindingNavigator
+    Friend WithEvents BindingNavigatorCountItem As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents BindingNavigatorMoveFirstItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorMovePreviousItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorSeparator As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents BindingNavigatorPositionItem As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents BindingNavigatorSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents BindingNavigatorMoveNextItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorMoveLastItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents Lanlafen_ci_installmentcontracttypeBindingNavigatorSaveItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Lanlafen_ci_installmentcontracttypeDataGridView As System.Windows.Forms.DataGridView
+    Friend WithEvents CloseToolStripButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents WelnetoLoanTypesLookupBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents WelnetoLoanTypesLookupDataSet As SelroZo.WelnetoLoanTypesLookupDataSet
+    Friend WithEvents Gl4TableAdapter As SelroZo.WelnetoLoanTypesLookupDataSetTableAdapters.gl4TableAdapter
+    Friend WithEvents LoanTypesLookupBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents LoanTypesLookupDataSet As SelroZo.LoanTypesLookupDataSet
+    Friend WithEvents Lanlafen_loantypesTableAdapter As SelroZo.LoanTypesLookupDataSetTableAdapters.lanlafen_loantypesTableAdapter
+    Friend WithEvents DataGridViewTextBoxColumn3 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn4 As System.Windows.Forms.DataGridViewComboBoxColumn
+End Class

@@ -1,0 +1,2 @@
+Partial Class SetupLoanTypesNewDataSet
+End Class
