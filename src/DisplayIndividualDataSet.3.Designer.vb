@@ -5,7 +5,7 @@ Partial Public Class DisplayIndividualDataSet
         Inherits Global.System.Data.TypedTableBase(Of lanlafen_individualRow)
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Function Addcisa_individualRow( _
+        Public Overloads Function Addcisa_individualRow( _
                     ByVal idindividual As UInteger,  _
                     ByVal idclient As UInteger,  _
                     ByVal RecordType As String,  _

@@ -103,13 +103,13 @@ Partial Public Class Main
             ' PersistSecurityInfo keeps the password inside ConnectionString. That way the string
             ' stored in settings can open a connection later without asking again.
             vConnBuilder.PersistSecurityInfo = True
-            vConnBuilder.Database = "zennerix"
+            vConnBuilder.Database = "citrussldb"
             vSQLString = vConnBuilder.ConnectionString
             ' Both settings receive the full string, password included, and are overwritten on
             ' every attempt, even one that then fails.
             My.Settings.UserDBConnectionString = vSQLString
             My.Settings.RunTimeConnectionString = My.Settings.UserDBConnectionString
-            DBConnection.ConnectionString = My.Settings.zennerixConnectionString
+            DBConnection.ConnectionString = My.Settings.citrussldbConnectionString
 
             AppStatusLabel.Text = "Connecting to Database..."
             Me.Cursor = Cursors.WaitCursor

@@ -265,7 +265,7 @@ Namespace IdenTypeDataSetTableAdapters
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Private Sub InitConnection()
             Me._connection = New Global.MySql.Data.MySqlClient.MySqlConnection()
-            Me._connection.ConnectionString = My.MySettings.Default.pellebexdbConnectionString
+            Me._connection.ConnectionString = My.MySettings.Default.citrussldbConnectionString
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _

@@ -364,7 +364,7 @@ Namespace lanlafen_footerDataSetTableAdapters
         <System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Private Sub InitConnection()
             Me._connection = New MySql.Data.MySqlClient.MySqlConnection
-            Me._connection.ConnectionString = My.MySettings.Default.pellebexdbConnectionString
+            Me._connection.ConnectionString = My.MySettings.Default.citrussldbConnectionString
         End Sub
         
         <System.Diagnostics.DebuggerNonUserCodeAttribute()>  _

@@ -1,4 +1,4 @@
-Namespace lanlafenHeaderSettingDataSetTableAdapters
+Namespace lanlafen_headerDataSetTableAdapters
     
     '''<summary>
     '''Represents the connection and commands used to retrieve and save data.
@@ -489,7 +489,7 @@ Namespace lanlafenHeaderSettingDataSetTableAdapters
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
          Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.Fill, true)>  _
-        Public Overloads Overridable Function Fill(ByVal dataTable As Global.SelroZo.lanlafenHeaderSettingDataSet.lanlafen_headerDataTable) As Integer
+        Public Overloads Overridable Function Fill(ByVal dataTable As Global.SelroZo.lanlafen_headerDataSet.lanlafen_headerDataTable) As Integer
             Me.Adapter.SelectCommand = Me.CommandCollection(0)
             If (Me.ClearBeforeFill = true) Then
                 dataTable.Clear
@@ -501,22 +501,22 @@ Namespace lanlafenHeaderSettingDataSetTableAdapters
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
          Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.[Select], true)>  _
-        Public Overloads Overridable Function GetData() As Global.SelroZo.lanlafenHeaderSettingDataSet.lanlafen_headerDataTable
+        Public Overloads Overridable Function GetData() As Global.SelroZo.lanlafen_headerDataSet.lanlafen_headerDataTable
             Me.Adapter.SelectCommand = Me.CommandCollection(0)
-            Dim dataTable As Global.SelroZo.lanlafenHeaderSettingDataSet.lanlafen_headerDataTable = New Global.SelroZo.lanlafenHeaderSettingDataSet.lanlafen_headerDataTable()
+            Dim dataTable As Global.SelroZo.lanlafen_headerDataSet.lanlafen_headerDataTable = New Global.SelroZo.lanlafen_headerDataSet.lanlafen_headerDataTable()
             Me.Adapter.Fill(dataTable)
             Return dataTable
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter")>  _
-        Public Overloads Overridable Function Update(ByVal dataTable As Global.SelroZo.lanlafenHeaderSettingDataSet.lanlafen_headerDataTable) As Integer
+        Public Overloads Overridable Function Update(ByVal dataTable As Global.SelroZo.lanlafen_headerDataSet.lanlafen_headerDataTable) As Integer
             Return Me.Adapter.Update(dataTable)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter")>  _
-        Public Overloads Overridable Function Update(ByVal dataSet As Global.SelroZo.lanlafenHeaderSettingDataSet) As Integer
+        Public Overloads Overridable Function Update(ByVal dataSet As Global.SelroZo.lanlafen_headerDataSet) As Integer
             Return Me.Adapter.Update(dataSet, "lanlafen_header")
         End Function
         
