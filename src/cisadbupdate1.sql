@@ -28,10 +28,269 @@ CREATE TABLE IF NOT EXISTS lanlafen_header (
 );
 
 -- ID - Individual lookups
+CREATE TABLE IF NOT EXISTS lanlafen_id_addresstype (
+  idaddresstype INT UNSIGNED NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  val_addresstype VARCHAR(2),
+  desc_addresstype VARCHAR(50)
+);
+
+CREATE TABLE IF NOT EXISTS lanlafen_id_annualmonthly (
+  idannualmonthly INT UNSIGNED NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  val_annualmonthly VARCHAR(1),
+  desc_annualmonthly VARCHAR(10)
+);
+
+CREATE TABLE IF NOT EXISTS lanlafen_id_civilstatus (
+  idcivilstatus INT UNSIGNED NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  val_civilstatus VARCHAR(1),
+  desc_civilstatus VARCHAR(20)
+);
+
+CREATE TABLE IF NOT EXISTS lanlafen_id_contacttype (
+  idcontacttype INT UNSIGNED NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  val_contacttype VARCHAR(1),
+  desc_contacttype VARCHAR(30)
+);
+
+CREATE TABLE IF NOT EXISTS lanlafen_id_country (
+  idcountry INT UNSIGNED NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  code_country VARCHAR(2),
+  desc_country VARCHAR(50)
+);
+
+CREATE TABLE IF NOT EXISTS lanlafen_id_currency (
+  idcurrency INT UNSIGNED NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  val_currency VARCHAR(3),
+  desc_currency VARCHAR(60)
+);
+
+CREATE TABLE IF NOT EXISTS lanlafen_id_gender (
+  idgender INT UNSIGNED NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  val_gender VARCHAR(1),
+  desc_gender VARCHAR(10)
+);
+
+CREATE TABLE IF NOT EXISTS lanlafen_id_holtype (
+  idholtype INT UNSIGNED NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  val_holtype VARCHAR(1),
+  desc_holtype VARCHAR(10)
+);
+
+CREATE TABLE IF NOT EXISTS lanlafen_id_identtype (
+  ididenttype INT UNSIGNED NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  val_idtype VARCHAR(2),
+  desc_idtype VARCHAR(30)
+);
+
+CREATE TABLE IF NOT EXISTS lanlafen_id_idtype (
+  ididtype INT UNSIGNED NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  val_idcardtype VARCHAR(2),
+  desc_idcardtype VARCHAR(50)
+);
+
+CREATE TABLE IF NOT EXISTS lanlafen_id_occupstatus (
+  idoccupstatus INT UNSIGNED NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  val_occupstatus VARCHAR(1),
+  desc_occupstatus VARCHAR(40)
+);
+
+CREATE TABLE IF NOT EXISTS lanlafen_id_psic (
+  idpsic INT UNSIGNED NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  val_psic VARCHAR(5),
+  desc_psic VARCHAR(200)
+);
+
+CREATE TABLE IF NOT EXISTS lanlafen_id_psoc (
+  idpsoc INT UNSIGNED NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  val_psoc VARCHAR(4),
+  desc_psoc VARCHAR(100)
+);
+
+CREATE TABLE IF NOT EXISTS lanlafen_id_title (
+  idtitle INT UNSIGNED NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  val_title VARCHAR(2),
+  desc_title VARCHAR(10)
+);
+
+CREATE TABLE IF NOT EXISTS lanlafen_id_yesno (
+  idyesno INT UNSIGNED NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  val_yesno VARCHAR(1),
+  desc_yesno VARCHAR(10)
+);
+
 
 -- BD - Business Data and CI - Installment Contract lookups
+CREATE TABLE IF NOT EXISTS lanlafen_bd_addresstype (
+  idbdaddresstype INT UNSIGNED NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  val_bdaddresstype VARCHAR(2),
+  desc_bdaddresstype VARCHAR(30)
+);
+
+CREATE TABLE IF NOT EXISTS lanlafen_bd_firmsize (
+  idfirmsize INT UNSIGNED NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  val_firmsize VARCHAR(1),
+  desc_firmsize VARCHAR(30)
+);
+
+CREATE TABLE IF NOT EXISTS lanlafen_bd_legalform (
+  idlegalform INT UNSIGNED NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  val_legalform VARCHAR(2),
+  desc_legalform VARCHAR(50)
+);
+
+CREATE TABLE IF NOT EXISTS lanlafen_bd_yesno (
+  idbdyesno INT UNSIGNED NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  val_bdyesno VARCHAR(1),
+  desc_bdyesno VARCHAR(10)
+);
+
+CREATE TABLE IF NOT EXISTS lanlafen_ci_contractphase (
+  idcontractphase INT UNSIGNED NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  val_contractphase VARCHAR(2),
+  desc_contractphase VARCHAR(20)
+);
+
+CREATE TABLE IF NOT EXISTS lanlafen_ci_contractstatus (
+  idcicontractstatus INT UNSIGNED NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  val_cicontractstatus VARCHAR(2),
+  desc_cicontractstatus VARCHAR(80)
+);
+
+CREATE TABLE IF NOT EXISTS lanlafen_ci_goodtype (
+  idgoodtype INT UNSIGNED NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  val_goodtype VARCHAR(2),
+  desc_goodtype VARCHAR(50)
+);
+
+CREATE TABLE IF NOT EXISTS lanlafen_ci_installmentcontracttype (
+  idinstallmentcontracttype INT UNSIGNED NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  val_instcontype VARCHAR(2),
+  desc_instcontype VARCHAR(30),
+  idgl4 INT UNSIGNED
+);
+
+CREATE TABLE IF NOT EXISTS lanlafen_ci_installmenttype (
+  idinstallmenttype INT UNSIGNED NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  val_installmenttype VARCHAR(1),
+  desc_installmenttype VARCHAR(10)
+);
+
+CREATE TABLE IF NOT EXISTS lanlafen_ci_newused (
+  idnewused INT UNSIGNED NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  val_newused VARCHAR(1),
+  desc_newused VARCHAR(10)
+);
+
+CREATE TABLE IF NOT EXISTS lanlafen_ci_overduedays (
+  idoverduedays INT UNSIGNED NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  val_overduedays VARCHAR(1),
+  desc_overduedays VARCHAR(50)
+);
+
+CREATE TABLE IF NOT EXISTS lanlafen_ci_paymentmethod (
+  idpaymentmethod INT UNSIGNED NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  val_paymentmethod VARCHAR(3),
+  desc_paymentmethod VARCHAR(50)
+);
+
+CREATE TABLE IF NOT EXISTS lanlafen_ci_paymentperiodicity (
+  idpaymentperiodicity INT UNSIGNED NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  val_paymentperiodicity VARCHAR(1),
+  desc_paymentperiodicity VARCHAR(50)
+);
+
+CREATE TABLE IF NOT EXISTS lanlafen_ci_reorgcredit (
+  idcireorgcredit INT UNSIGNED NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  val_cireorgcredit VARCHAR(1),
+  desc_cireorgcredit VARCHAR(200)
+);
+
+CREATE TABLE IF NOT EXISTS lanlafen_ci_role (
+  idcirole INT UNSIGNED NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  val_cirole VARCHAR(1),
+  desc_cirole VARCHAR(20)
+);
+
+CREATE TABLE IF NOT EXISTS lanlafen_ci_transactiontype (
+  idtxntype INT UNSIGNED NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  val_txntype VARCHAR(3),
+  desc_txntype VARCHAR(50)
+);
+
 
 -- CN, CC, NE, SL lookups; header and footer
+CREATE TABLE IF NOT EXISTS lanlafen_cc_cardpremium (
+  idcardpremium INT UNSIGNED NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  val_cardpremium VARCHAR(1),
+  desc_cardpremium VARCHAR(20)
+);
+
+CREATE TABLE IF NOT EXISTS lanlafen_cc_contractstatus (
+  idcccontractstatus INT UNSIGNED NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  val_cccontractstatus VARCHAR(2),
+  desc_cccontractstatus VARCHAR(80)
+);
+
+CREATE TABLE IF NOT EXISTS lanlafen_cc_contracttype (
+  idcccontracttype INT UNSIGNED NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  val_cccontracttype VARCHAR(2),
+  desc_cccontracttype VARCHAR(30)
+);
+
+CREATE TABLE IF NOT EXISTS lanlafen_cc_svc_contractstatus (
+  idccsvccontractstatus INT UNSIGNED NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  val_ccsvccontractstatus VARCHAR(2),
+  desc_ccsvccontractstatus VARCHAR(50)
+);
+
+CREATE TABLE IF NOT EXISTS lanlafen_cn_contractstatus (
+  idcncontractstatus INT UNSIGNED NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  val_cncontractstatus VARCHAR(2),
+  desc_cncontractstatus VARCHAR(80)
+);
+
+CREATE TABLE IF NOT EXISTS lanlafen_cn_contracttype (
+  idcncontype INT UNSIGNED NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  val_cncontype VARCHAR(2),
+  desc_cncontype VARCHAR(50)
+);
+
+CREATE TABLE IF NOT EXISTS lanlafen_cn_creditpurpose (
+  idcreditpurpose INT UNSIGNED NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  val_creditpurpose VARCHAR(2),
+  desc_creditpurpose VARCHAR(120)
+);
+
+CREATE TABLE IF NOT EXISTS lanlafen_cn_guaranteecustomertype (
+  idgteecustomertype INT UNSIGNED NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  val_gteecustomertype VARCHAR(1),
+  desc_gteecustomertype VARCHAR(10)
+);
+
+CREATE TABLE IF NOT EXISTS lanlafen_cn_guarantees (
+  idguarantees INT UNSIGNED NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  val_guarantees VARCHAR(3),
+  desc_guarantees VARCHAR(100)
+);
+
+CREATE TABLE IF NOT EXISTS lanlafen_ne_eventstatus (
+  ideventstatus INT UNSIGNED NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  val_eventstatus VARCHAR(2),
+  desc_eventstatus VARCHAR(20)
+);
+
+CREATE TABLE IF NOT EXISTS lanlafen_ne_subjectinfotype (
+  idsubjectinfotype INT UNSIGNED NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  val_subjectinfotype VARCHAR(1),
+  desc_subjectinfotype VARCHAR(100)
+);
+
+CREATE TABLE IF NOT EXISTS lanlafen_sl_companyrole (
+  idcompanyrole INT UNSIGNED NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  val_companyrole VARCHAR(1),
+  desc_companyrole VARCHAR(100)
+);
+
 
 -- Individuals
 CREATE TABLE IF NOT EXISTS lanlafen_individual (
