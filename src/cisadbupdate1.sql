@@ -581,5 +581,26 @@ CREATE TABLE IF NOT EXISTS lanlafen_inscontract (
 -- Negative events
 
 -- Imports
+CREATE TABLE IF NOT EXISTS lanlafen_xlclients (
+  idxlclient INT UNSIGNED NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  ClientCode VARCHAR(38),
+  ClientName VARCHAR(200),
+  FirstName VARCHAR(70),
+  LastName VARCHAR(70),
+  MiddleName VARCHAR(70),
+  SuffixName VARCHAR(40),
+  Gender VARCHAR(10),
+  DateOfBirth DATE,
+  CivilStatus VARCHAR(20),
+  AddressFullAddress VARCHAR(400),
+  AddressStreetNo VARCHAR(100),
+  AddressSubdivision VARCHAR(100),
+  AddressBarangay VARCHAR(60),
+  AddressCity VARCHAR(50),
+  AddressProvince VARCHAR(50),
+  AddressCountry VARCHAR(20),
+  AddressPostalCode VARCHAR(4)
+);
+
 
 -- Views: the display queries join the same lookup table again under these names
