@@ -272,8 +272,8 @@ Namespace CIInstConTypeDataSetTableAdapters
             Me._commandCollection = New Global.MySql.Data.MySqlClient.MySqlCommand(0) {}
             Me._commandCollection(0) = New Global.MySql.Data.MySqlClient.MySqlCommand()
             Me._commandCollection(0).Connection = Me.Connection
-            Me._commandCollection(0).CommandText = "SELECT `idinstallmentcontracttype`, `val_instcontype`, `desc_instcontype` FROM `c"& _
-                "isa_ci_installmentcontracttype`"
+            Me._commandCollection(0).CommandText = "SELECT `idinstallmentcontracttype`, `val_instcontype`, `desc_instcontype` FROM `l"& _
+                "anlafen_ci_installmentcontracttype`"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
         End Sub
         

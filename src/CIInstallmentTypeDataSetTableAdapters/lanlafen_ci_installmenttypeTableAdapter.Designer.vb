@@ -275,8 +275,8 @@ Namespace CIInstallmentTypeDataSetTableAdapters
             Me._commandCollection = New Global.MySql.Data.MySqlClient.MySqlCommand(0) {}
             Me._commandCollection(0) = New Global.MySql.Data.MySqlClient.MySqlCommand()
             Me._commandCollection(0).Connection = Me.Connection
-            Me._commandCollection(0).CommandText = "SELECT `idinstallmenttype`, `val_installmenttype`, `desc_installmenttype` FROM `c"& _ 
-                "isa_ci_installmenttype`"
+            Me._commandCollection(0).CommandText = "SELECT `idinstallmenttype`, `val_installmenttype`, `desc_installmenttype` FROM `l"& _ 
+                "anlafen_ci_installmenttype`"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
         End Sub
         
