@@ -263,7 +263,7 @@ CREATE TABLE IF NOT EXISTS lanlafen_cn_creditpurpose (
 
 CREATE TABLE IF NOT EXISTS lanlafen_cn_guaranteecustomertype (
   idgteecustomertype INT UNSIGNED NOT NULL AUTO_INCREMENT PRIMARY KEY,
-  val_gteecustomertype VARCHAR(1),
+  val_gteecustomertype CHAR(1),
   desc_gteecustomertype VARCHAR(10)
 );
 
@@ -281,7 +281,7 @@ CREATE TABLE IF NOT EXISTS lanlafen_ne_eventstatus (
 
 CREATE TABLE IF NOT EXISTS lanlafen_ne_subjectinfotype (
   idsubjectinfotype INT UNSIGNED NOT NULL AUTO_INCREMENT PRIMARY KEY,
-  val_subjectinfotype VARCHAR(1),
+  val_subjectinfotype CHAR(1),
   desc_subjectinfotype VARCHAR(100)
 );
 
@@ -289,6 +289,14 @@ CREATE TABLE IF NOT EXISTS lanlafen_sl_companyrole (
   idcompanyrole INT UNSIGNED NOT NULL AUTO_INCREMENT PRIMARY KEY,
   val_companyrole VARCHAR(1),
   desc_companyrole VARCHAR(100)
+);
+
+CREATE TABLE IF NOT EXISTS lanlafen_footer (
+  idfooter INT UNSIGNED NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  RecordType CHAR(2),
+  ProviderCode CHAR(8),
+  FileReferenceDate DATE,
+  Num_Records VARCHAR(8)
 );
 
 

@@ -272,8 +272,8 @@ Namespace CCContractTypeDataSetTableAdapters
             Me._commandCollection = New Global.MySql.Data.MySqlClient.MySqlCommand(0) {}
             Me._commandCollection(0) = New Global.MySql.Data.MySqlClient.MySqlCommand()
             Me._commandCollection(0).Connection = Me.Connection
-            Me._commandCollection(0).CommandText = "SELECT `idcccontracttype`, `val_cccontracttype`, `desc_cccontracttype` FROM `cis"& _ 
-                "a_cc_contracttype`"
+            Me._commandCollection(0).CommandText = "SELECT `idcccontracttype`, `val_cccontracttype`, `desc_cccontracttype` FROM `lan"& _ 
+                "lafen_cc_contracttype`"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
         End Sub
         

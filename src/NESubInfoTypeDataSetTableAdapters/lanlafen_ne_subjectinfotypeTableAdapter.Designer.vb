@@ -272,8 +272,8 @@ Namespace NESubInfoTypeDataSetTableAdapters
             Me._commandCollection = New Global.MySql.Data.MySqlClient.MySqlCommand(0) {}
             Me._commandCollection(0) = New Global.MySql.Data.MySqlClient.MySqlCommand()
             Me._commandCollection(0).Connection = Me.Connection
-            Me._commandCollection(0).CommandText = "SELECT `idsubjectinfotype`, `val_subjectinfotype`, `desc_subjectinfotype` FROM `cis"& _ 
-                "a_ne_subjectinfotype`"
+            Me._commandCollection(0).CommandText = "SELECT `idsubjectinfotype`, `val_subjectinfotype`, `desc_subjectinfotype` FROM `lan"& _ 
+                "lafen_ne_subjectinfotype`"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
         End Sub
         
