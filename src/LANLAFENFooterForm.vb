@@ -13,7 +13,7 @@ Public Class LANLAFENFooterForm
             Exit Sub
         End If
 
-        Me.Validate()
+        Me.ValidateChildren()
         ' Commits pending edits, including a provider code set by the button, to the row before
         ' UpdateAll writes it.
         Me.Lanlafen_footerBindingSource.EndEdit()

@@ -1,9 +1,9 @@
 Public Class LANLAFENHeaderForm
 
     Private Sub Lanlafen_headerBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Lanlafen_headerBindingNavigatorSaveItem.Click
-        ' Validate and EndEdit commit pending edits to the row. Without them, UpdateAll misses the
-        ' last change.
-        Me.Validate()
+        ' ValidateChildren (Mono's Validate does nothing) and EndEdit commit pending edits, typed or
+        ' set by code, to the row. Without them, UpdateAll misses the last change.
+        Me.ValidateChildren()
         Me.Lanlafen_headerBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.Lanlafen_headerDataSet)
         MsgBox("Changes saved successfully!", MsgBoxStyle.OkOnly + MsgBoxStyle.Information)

@@ -405,6 +405,7 @@ Public Class lanlafen_footerDataSet
             Me.columnNum_Records = New Global.System.Data.DataColumn("Num_Records", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnNum_Records)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnidfooter}, true))
+            Me.columnidfooter.AutoIncrement = true
             Me.columnidfooter.AllowDBNull = false
             Me.columnidfooter.Unique = true
             Me.columnRecordType.MaxLength = 2

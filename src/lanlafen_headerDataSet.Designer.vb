@@ -428,6 +428,7 @@ Public Class lanlafen_headerDataSet
             Me.columnProviderComments = New Global.System.Data.DataColumn("ProviderComments", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnProviderComments)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnidheader}, true))
+            Me.columnidheader.AutoIncrement = true
             Me.columnidheader.AllowDBNull = false
             Me.columnidheader.Unique = true
             Me.columnRecordType.MaxLength = 2

@@ -1,0 +1,143 @@
+''' <summary>
+''' Edit > Header and Edit > Footer (a record saved with the provider code from the settings) and the
+''' CN, CC, NE and SL lookup grids (a row saved and read back), each through the form's own handlers.
+''' </summary>
+Public Class CNCCNESLHeaderFooterTests
+
+    Private Const TestCode As String = "H5PC0001"
+
+    ''' <summary>Clicks a button whose handler shows MsgBox, closing each message box; returns how
+    ''' many were shown.</summary>
+    Private Function Click(ByVal item As ToolStripItem) As Integer
+        Dim shown As Integer = 0
+        Dim closer As New Timer With {.Interval = 100}
+        AddHandler closer.Tick, Sub()
+                                    For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                                        If f.GetType().Name.Contains("MessageBox") Then
+                                            shown += 1
+                                            f.Close()
+                                        End If
+                                    Next
+                                End Sub
+        closer.Start()
+        item.PerformClick()
+        closer.Stop()
+        Return shown
+    End Function
+
+    Private Function Open(Of T As {Form, New})() As T
+        TestDatabase.SignIn()
+        Dim f As New T()
+        f.Show()
+        Application.DoEvents()
+        Return f
+    End Function
+
+    ''' <summary>Sets the provider code in the settings for the test, and puts the old one back.</summary>
+    Private Sub WithProviderCode(ByVal body As Action)
+        Dim old = TestDatabase.Scalar("SELECT lanlafen_set_value FROM lanlafen_settings WHERE lanlafen_set_key = 'PROVIDERCODE'")
+        TestDatabase.Execute("UPDATE lanlafen_settings SET lanlafen_set_value = @v WHERE lanlafen_set_key = 'PROVIDERCODE'", "@v", TestCode)
+        Try
+            body()
+        Finally
+            TestDatabase.Execute("UPDATE lanlafen_settings SET lanlafen_set_value = @v WHERE lanlafen_set_key = 'PROVIDERCODE'", "@v", old)
+            TestDatabase.Execute("DELETE FROM lanlafen_header WHERE ProviderCode = @v", "@v", TestCode)
+            TestDatabase.Execute("DELETE FROM lanlafen_footer WHERE ProviderCode = @v", "@v", TestCode)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub HeaderIsSavedWithTheProviderCodeFromSettings()
+        WithProviderCode(Sub()
+                             Using f = Open(Of SelroZo.LANLAFENHeaderForm)()
+                                 f.Lanlafen_headerBindingSource.AddNew()
+                                 f.RecordTypeTextBox.Text = "HD"
+                                 f.VersionTextBox.Text = "1.0"
+                                 f.SubmissionTypeComboBox.SelectedIndex = 0
+                                 f.GetProviderCodeButton.PerformClick()
+                                 Assert.Equal(TestCode, f.ProviderCodeTextBox.Text)
+                                 Assert.Equal(1, Click(f.Lanlafen_headerBindingNavigatorSaveItem))
+                             End Using
+                             Assert.Equal("HD|1.0|0", TestDatabase.Scalar("SELECT CONCAT_WS('|', RecordType, Version, SubmissionType) FROM lanlafen_header WHERE ProviderCode = @v", "@v", TestCode))
+                         End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub FooterIsSavedWithTheProviderCodeFromSettings()
+        WithProviderCode(Sub()
+                             Using f = Open(Of SelroZo.LANLAFENFooterForm)()
+                                 f.Lanlafen_footerBindingSource.AddNew()
+                                 f.RecordTypeTextBox.Text = "FT"
+                                 f.Num_RecordsTextBox.Text = "25"
+                                 f.GetProviderCodeButton.PerformClick()
+                                 Click(f.Lanlafen_footerBindingNavigatorSaveItem)
+                             End Using
+                             Assert.Equal("FT|25", TestDatabase.Scalar("SELECT CONCAT_WS('|', RecordType, Num_Records) FROM lanlafen_footer WHERE ProviderCode = @v", "@v", TestCode))
+                         End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub FooterRecordCountMustBeANumberAndIsCutToAWholeOne()
+        WithProviderCode(Sub()
+                             Using f = Open(Of SelroZo.LANLAFENFooterForm)()
+                                 f.Lanlafen_footerBindingSource.AddNew()
+                                 f.GetProviderCodeButton.PerformClick()
+                                 f.Num_RecordsTextBox.Text = "abc"
+                                 ' "Not a valid value!", then "Please enter a Numeric Value!", and no save.
+                                 Assert.Equal(2, Click(f.Lanlafen_footerBindingNavigatorSaveItem))
+                                 Assert.Equal(0L, CLng(TestDatabase.Scalar("SELECT COUNT(*) FROM lanlafen_footer WHERE ProviderCode = @v", "@v", TestCode)))
+                                 f.Num_RecordsTextBox.Text = "7.9"
+                                 Click(f.Lanlafen_footerBindingNavigatorSaveItem)
+                             End Using
+                             Assert.Equal("7", TestDatabase.Scalar("SELECT Num_Records FROM lanlafen_footer WHERE ProviderCode = @v", "@v", TestCode))
+                         End Sub)
+    End Sub
+
+    ''' <summary>Adds a row to the grid's table, makes it the current cell as a click does, saves
+    ''' with the form's Save button and returns the row as the form's reload read it back.</summary>
+    Private Function SaveRow(ByVal f As Form, ByVal grid As DataGridView, ByVal save As ToolStripItem, ByVal value As String) As DataRow()
+        Dim bs = CType(grid.DataSource, BindingSource)
+        Dim table = CType(bs.DataSource, DataSet).Tables(bs.DataMember)
+        Dim desc = table.Columns(2).ColumnName
+        Dim cleanUp = "DELETE FROM " & table.TableName & " WHERE " & desc & " = 'h5 test row'"
+        TestDatabase.Execute(cleanUp)
+        Try
+            table.Rows.Add(Nothing, value, "h5 test row")
+            grid.CurrentCell = grid(1, grid.Rows.Count - 1)
+            Click(save)
+            Return table.Select(desc & " = 'h5 test row'")
+        Finally
+            TestDatabase.Execute(cleanUp)
+            f.Close()
+        End Try
+    End Function
+
+    <Fact>
+    Public Sub CNContractTypeRowIsSavedAndReadBack()
+        Dim f = Open(Of SelroZo.CNContractTypeSetupForm)()
+        Dim rows = SaveRow(f, f.Lanlafen_cn_contracttypeDataGridView, f.Lanlafen_cn_contracttypeBindingNavigatorSaveItem, "Z9")
+        Assert.Equal("Z9", Assert.Single(rows)("val_cncontype"))
+        Assert.True(CLng(rows(0)("idcncontype")) > 0)
+    End Sub
+
+    <Fact>
+    Public Sub CCContractTypeRowIsSavedAndReadBack()
+        Dim f = Open(Of SelroZo.CCContractTypeSetupForm)()
+        Dim rows = SaveRow(f, f.Lanlafen_cc_contracttypeDataGridView, f.Lanlafen_cc_contracttypeBindingNavigatorSaveItem, "Z9")
+        Assert.Equal("Z9", Assert.Single(rows)("val_cccontracttype"))
+    End Sub
+
+    <Fact>
+    Public Sub NESubjectInfoTypeRowIsSavedAndReadBack()
+        Dim f = Open(Of SelroZo.NESubInfoTypeSetupForm)()
+        Dim rows = SaveRow(f, f.Lanlafen_ne_subjectinfotypeDataGridView, f.Lanlafen_ne_subjectinfotypeBindingNavigatorSaveItem, "Z")
+        Assert.Equal("Z", Assert.Single(rows)("val_subjectinfotype"))
+    End Sub
+
+    <Fact>
+    Public Sub SLCompanyRoleRowIsSavedAndReadBack()
+        Dim f = Open(Of SelroZo.SLCompanyRoleSetupForm)()
+        Dim rows = SaveRow(f, f.Lanlafen_sl_companyroleDataGridView, f.Lanlafen_sl_companyroleBindingNavigatorSaveItem, "Z")
+        Assert.Equal("Z", Assert.Single(rows)("val_companyrole"))
+    End Sub
+End Class
