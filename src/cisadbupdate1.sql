@@ -579,7 +579,66 @@ CREATE TABLE IF NOT EXISTS lanlafen_inscontract (
 
 
 -- Negative events
+CREATE TABLE IF NOT EXISTS lanlafen_negaevents (
+  idnegaevents INT UNSIGNED NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  RecordType VARCHAR(2),
+  ProviderCode VARCHAR(8),
+  BranchCode VARCHAR(5),
+  NegEvRefDate DATE,
+  ProviderSubjectNo VARCHAR(38),
+  idsubjectinfotype INT UNSIGNED,
+  EventDetail VARCHAR(400),
+  EventDate DATE,
+  ideventstatus INT UNSIGNED,
+  EventStatusDate DATE
+);
 
 -- Imports
 
 -- Views: the display queries join the same lookup table again under these names
+CREATE OR REPLACE VIEW lanlafen_id_country2 AS SELECT * FROM lanlafen_id_country;
+CREATE OR REPLACE VIEW lanlafen_id_country3 AS SELECT * FROM lanlafen_id_country;
+CREATE OR REPLACE VIEW lanlafen_id_country4 AS SELECT * FROM lanlafen_id_country;
+CREATE OR REPLACE VIEW lanlafen_id_country5 AS SELECT * FROM lanlafen_id_country;
+CREATE OR REPLACE VIEW lanlafen_id_country6 AS SELECT * FROM lanlafen_id_country;
+CREATE OR REPLACE VIEW lanlafen_id_country7 AS SELECT * FROM lanlafen_id_country;
+CREATE OR REPLACE VIEW lanlafen_id_country8 AS SELECT * FROM lanlafen_id_country;
+CREATE OR REPLACE VIEW lanlafen_id_country9 AS SELECT * FROM lanlafen_id_country;
+CREATE OR REPLACE VIEW lanlafen_id_addresstype2 AS SELECT * FROM lanlafen_id_addresstype;
+CREATE OR REPLACE VIEW lanlafen_id_addresstype3 AS SELECT * FROM lanlafen_id_addresstype;
+CREATE OR REPLACE VIEW lanlafen_id_addresstype4 AS SELECT * FROM lanlafen_id_addresstype;
+CREATE OR REPLACE VIEW lanlafen_id_holtype2 AS SELECT * FROM lanlafen_id_holtype;
+CREATE OR REPLACE VIEW lanlafen_id_holtype3 AS SELECT * FROM lanlafen_id_holtype;
+CREATE OR REPLACE VIEW lanlafen_id_holtype4 AS SELECT * FROM lanlafen_id_holtype;
+CREATE OR REPLACE VIEW lanlafen_id_identtype2 AS SELECT * FROM lanlafen_id_identtype;
+CREATE OR REPLACE VIEW lanlafen_id_identtype3 AS SELECT * FROM lanlafen_id_identtype;
+CREATE OR REPLACE VIEW lanlafen_id_identtype4 AS SELECT * FROM lanlafen_id_identtype;
+CREATE OR REPLACE VIEW lanlafen_id_identtype5 AS SELECT * FROM lanlafen_id_identtype;
+CREATE OR REPLACE VIEW lanlafen_id_idtype2 AS SELECT * FROM lanlafen_id_idtype;
+CREATE OR REPLACE VIEW lanlafen_id_idtype3 AS SELECT * FROM lanlafen_id_idtype;
+CREATE OR REPLACE VIEW lanlafen_id_contacttype2 AS SELECT * FROM lanlafen_id_contacttype;
+CREATE OR REPLACE VIEW lanlafen_id_contacttype3 AS SELECT * FROM lanlafen_id_contacttype;
+CREATE OR REPLACE VIEW lanlafen_id_contacttype4 AS SELECT * FROM lanlafen_id_contacttype;
+CREATE OR REPLACE VIEW lanlafen_ci_role2 AS SELECT * FROM lanlafen_ci_role;
+CREATE OR REPLACE VIEW lanlafen_ci_role3 AS SELECT * FROM lanlafen_ci_role;
+CREATE OR REPLACE VIEW lanlafen_ci_role4 AS SELECT * FROM lanlafen_ci_role;
+CREATE OR REPLACE VIEW lanlafen_ci_role5 AS SELECT * FROM lanlafen_ci_role;
+CREATE OR REPLACE VIEW lanlafen_ci_role6 AS SELECT * FROM lanlafen_ci_role;
+CREATE OR REPLACE VIEW lanlafen_ci_role7 AS SELECT * FROM lanlafen_ci_role;
+CREATE OR REPLACE VIEW lanlafen_id_currency2 AS SELECT * FROM lanlafen_id_currency;
+CREATE OR REPLACE VIEW lanlafen_id_currency3 AS SELECT * FROM lanlafen_id_currency;
+CREATE OR REPLACE VIEW lanlafen_id_currency4 AS SELECT * FROM lanlafen_id_currency;
+CREATE OR REPLACE VIEW lanlafen_id_currency5 AS SELECT * FROM lanlafen_id_currency;
+CREATE OR REPLACE VIEW lanlafen_id_currency6 AS SELECT * FROM lanlafen_id_currency;
+CREATE OR REPLACE VIEW lanlafen_id_currency7 AS SELECT * FROM lanlafen_id_currency;
+CREATE OR REPLACE VIEW lanlafen_id_currency8 AS SELECT * FROM lanlafen_id_currency;
+CREATE OR REPLACE VIEW lanlafen_cn_guarantees2 AS SELECT * FROM lanlafen_cn_guarantees;
+CREATE OR REPLACE VIEW lanlafen_cn_guarantees3 AS SELECT * FROM lanlafen_cn_guarantees;
+CREATE OR REPLACE VIEW lanlafen_cn_guarantees4 AS SELECT * FROM lanlafen_cn_guarantees;
+CREATE OR REPLACE VIEW lanlafen_cn_guarantees5 AS SELECT * FROM lanlafen_cn_guarantees;
+CREATE OR REPLACE VIEW lanlafen_cn_guarantees6 AS SELECT * FROM lanlafen_cn_guarantees;
+CREATE OR REPLACE VIEW lanlafen_cn_guaranteecustomertype2 AS SELECT * FROM lanlafen_cn_guaranteecustomertype;
+CREATE OR REPLACE VIEW lanlafen_cn_guaranteecustomertype3 AS SELECT * FROM lanlafen_cn_guaranteecustomertype;
+CREATE OR REPLACE VIEW lanlafen_cn_guaranteecustomertype4 AS SELECT * FROM lanlafen_cn_guaranteecustomertype;
+CREATE OR REPLACE VIEW lanlafen_cn_guaranteecustomertype5 AS SELECT * FROM lanlafen_cn_guaranteecustomertype;
+CREATE OR REPLACE VIEW lanlafen_cn_guaranteecustomertype6 AS SELECT * FROM lanlafen_cn_guaranteecustomertype;
