@@ -12,7 +12,7 @@ Partial Public Class GenLANLAFENFileForm
     Private Sub Lanlafen_headerBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
     End Sub
 
-    Private Sub GenLANLAFENFileForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub GenLANLAFENFileForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Lanlafen_inscontractTableAdapter.Fill(DisplayInsContractsDataSet.lanlafen_inscontract)
         Lanlafen_negaeventsTableAdapter.Fill(DisplayNegaEventsDataSet.lanlafen_negaevents)
         Lanlafen_individualTableAdapter.Fill(DisplayIndividualDataSet.lanlafen_individual)
@@ -21,7 +21,7 @@ Partial Public Class GenLANLAFENFileForm
 
     End Sub
 
-    Private Sub GenLANLAFENFileForm_Shown(sender As Object, e As EventArgs)
+    Private Sub GenLANLAFENFileForm_Shown(sender As Object, e As EventArgs) Handles MyBase.Shown
         TabControl1.Focus()
     End Sub
 
@@ -30,6 +30,71 @@ Partial Public Class GenLANLAFENFileForm
 
     Private Sub TabPage4_Click(sender As Object, e As EventArgs)
     End Sub
+
+    Private Sub GenerateTextFileButton_Click(sender As Object, e As EventArgs) Handles GenerateTextFileButton.Click
+        If Lanlafen_headerDataSet.lanlafen_header.Count = 0 Or Lanlafen_footerDataSet.lanlafen_footer.Count = 0 Then
+            MsgBox("Please set up the Header and the Footer first!", MsgBoxStyle.Exclamation)
+            Return
+        End If
+
+        ' The checker runs in c:\cic and is given the bare file name, and its log is named after
+        ' it, so the file is written there and the label shows the name after its first 10
+        ' characters ("Text File:").
+        Dim textFile As String = WriteLANLAFENTextFile("c:\cic")
+        LANLAFENTextFileLabel.Text = "Text File: " & textFile
+        StatusLabel.Text = "Text File generated!"
+        StatusLabel.Visible = True
+        Application.DoEvents()
+    End Sub
+
+    ''' <summary>
+    ''' Writes one record a line: the header (HD), the individuals, the contracts and the negative
+    ''' events as the form's sets hold them, then the footer (FT) with the number of records
+    ''' between the two. Returns the file name.
+    ''' </summary>
+    Friend Function WriteLANLAFENTextFile(ByVal folder As String) As String
+        Dim header As lanlafen_headerDataSet.lanlafen_headerRow = Lanlafen_headerDataSet.lanlafen_header(0)
+        Dim footer As lanlafen_footerDataSet.lanlafen_footerRow = Lanlafen_footerDataSet.lanlafen_footer(0)
+        Dim lines As New List(Of String)
+
+        lines.Add(LANLAFENRecord(header))
+        For Each table As DataTable In New DataTable() {DisplayIndividualDataSet.lanlafen_individual, DisplayInsContractsDataSet.lanlafen_inscontract, DisplayNegaEventsDataSet.lanlafen_negaevents}
+            For Each row As DataRow In table.Rows
+                lines.Add(LANLAFENRecord(row))
+            Next
+        Next
+
+        footer.Num_Records = CStr(lines.Count - 1)
+        lines.Add(LANLAFENRecord(footer))
+
+        Dim refDate As Date = Today
+        If Not header.IsFileReferenceDateNull Then refDate = header.FileReferenceDate
+        Dim fileName As String = Trim(header.ProviderCode) & "_" & Format(refDate, "yyyyMMdd") & ".txt"
+        File.WriteAllLines(Path.Combine(folder, fileName), lines.ToArray())
+
+        Return fileName
+    End Function
+
+    ''' <summary>
+    ''' The record's own fields (capitalised names) and the val_ codes of its lookups, joined by
+    ''' "|"; keys, lookup ids and the accounting system's link columns (lower case) stay out.
+    ''' Dates are written ddMMyyyy.
+    ''' </summary>
+    Private Function LANLAFENRecord(ByVal row As DataRow) As String
+        Dim fields As New List(Of String)
+        For Each column As DataColumn In row.Table.Columns
+            If column.ColumnName.StartsWith("val_") Or Not System.Text.RegularExpressions.Regex.IsMatch(column.ColumnName, "^([a-z]|[A-Z]{2}[0-9]id)") Then
+                If row.IsNull(column) Then
+                    fields.Add("")
+                ElseIf TypeOf row(column) Is Date Then
+                    fields.Add(Format(row(column), "ddMMyyyy"))
+                Else
+                    fields.Add(Trim(row(column).ToString))
+                End If
+            End If
+        Next
+        Return String.Join("|", fields)
+    End Function
 
     Private Sub RunCICCheckerButton_Click(sender As Object, e As EventArgs) Handles RunCICCheckerButton.Click
         ' Skips the first 10 characters of the label text and keeps everything from the 11th
