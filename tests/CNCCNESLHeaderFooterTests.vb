@@ -93,21 +93,21 @@ Public Class CNCCNESLHeaderFooterTests
                          End Sub)
     End Sub
 
-    ''' <summary>Adds a row to the grid's table, makes it the current cell as a click does, saves
-    ''' with the form's Save button and returns the row as the form's reload read it back.</summary>
+    ''' <summary>Adds a row to the grid's table, clicks into the grid's new-row line (under Mono the
+    ''' grid lists no rows that Fill loads, see the report), saves with the form's Save button and
+    ''' returns the row as the form's reload read it back. Every row saved here is removed.</summary>
     Private Function SaveRow(ByVal f As Form, ByVal grid As DataGridView, ByVal save As ToolStripItem, ByVal value As String) As DataRow()
         Dim bs = CType(grid.DataSource, BindingSource)
         Dim table = CType(bs.DataSource, DataSet).Tables(bs.DataMember)
-        Dim desc = table.Columns(2).ColumnName
-        Dim cleanUp = "DELETE FROM " & table.TableName & " WHERE " & desc & " = 'h5 test row'"
-        TestDatabase.Execute(cleanUp)
+        Dim id = table.Columns(0).ColumnName
+        Dim lastId = TestDatabase.Scalar("SELECT COALESCE(MAX(" & id & "), 0) FROM " & table.TableName)
         Try
             table.Rows.Add(Nothing, value, "h5 test row")
             grid.CurrentCell = grid(1, grid.Rows.Count - 1)
             Click(save)
-            Return table.Select(desc & " = 'h5 test row'")
+            Return table.Select(table.Columns(2).ColumnName & " = 'h5 test row'")
         Finally
-            TestDatabase.Execute(cleanUp)
+            TestDatabase.Execute("DELETE FROM " & table.TableName & " WHERE " & id & " > @last", "@last", lastId)
             f.Close()
         End Try
     End Function
