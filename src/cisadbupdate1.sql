@@ -36,7 +36,7 @@ CREATE TABLE IF NOT EXISTS lanlafen_id_addresstype (
 
 CREATE TABLE IF NOT EXISTS lanlafen_id_annualmonthly (
   idannualmonthly INT UNSIGNED NOT NULL AUTO_INCREMENT PRIMARY KEY,
-  val_annualmonthly VARCHAR(1),
+  val_annualmonthly CHAR(1),
   desc_annualmonthly VARCHAR(10)
 );
 
