@@ -1,6 +1,6 @@
 ''' <summary>
-''' Setup > BD and Setup > CI grid forms: a row added, edited or deleted in the form's DataSet and
-''' sent by the form's TableAdapterManager (as the Save button does) reaches MariaDB.
+''' Setup > BD and Setup > CI grid forms: a row added to the form's DataSet and sent by its
+''' TableAdapterManager (as the Save button does) is in MariaDB; edits and deletes reach it too.
 ''' </summary>
 Public Class BDCISetupTests
 
@@ -40,43 +40,49 @@ Public Class BDCISetupTests
         End Using
     End Sub
 
+    ' The rules below join the forms' DataSet, adapter and manager as InitializeComponent joins them,
+    ' without the form: under Mono a bound grid whose last row goes adds a blank row of its own.
+
     ''' <summary>The generated adapters write by key: an edit and a delete saved reach the table.</summary>
     <Fact>
     Public Sub BDYesNoEditAndDeleteReachTheDatabase()
         TestDatabase.Execute("INSERT INTO lanlafen_bd_yesno (val_bdyesno, desc_bdyesno) VALUES ('Z', 'h4test yn')")
         Try
-            Using f = Open(New SelroZo.BDYesNoSetupForm())
-                Dim row = f.BDYesNoDataSet.lanlafen_bd_yesno.Select("desc_bdyesno = 'h4test yn'")(0)
-                row("desc_bdyesno") = "h4test yn2"
-                f.TableAdapterManager.UpdateAll(f.BDYesNoDataSet)
-                Assert.Equal(1L, CLng(TestDatabase.Scalar("SELECT COUNT(*) FROM lanlafen_bd_yesno WHERE desc_bdyesno = 'h4test yn2'")))
-                row.Delete()
-                f.TableAdapterManager.UpdateAll(f.BDYesNoDataSet)
-                Assert.Equal(0L, CLng(TestDatabase.Scalar("SELECT COUNT(*) FROM lanlafen_bd_yesno WHERE desc_bdyesno LIKE 'h4test%'")))
-            End Using
+            Dim ds As New SelroZo.BDYesNoDataSet()
+            Dim adapter As New SelroZo.BDYesNoDataSetTableAdapters.lanlafen_bd_yesnoTableAdapter()
+            Dim manager As New SelroZo.BDYesNoDataSetTableAdapters.TableAdapterManager() With {.lanlafen_bd_yesnoTableAdapter = adapter}
+            adapter.Fill(ds.lanlafen_bd_yesno)
+            Dim row = ds.lanlafen_bd_yesno.Select("desc_bdyesno = 'h4test yn'")(0)
+            row("desc_bdyesno") = "h4test yn2"
+            manager.UpdateAll(ds)
+            Assert.Equal(1L, CLng(TestDatabase.Scalar("SELECT COUNT(*) FROM lanlafen_bd_yesno WHERE desc_bdyesno = 'h4test yn2'")))
+            row.Delete()
+            manager.UpdateAll(ds)
+            Assert.Equal(0L, CLng(TestDatabase.Scalar("SELECT COUNT(*) FROM lanlafen_bd_yesno WHERE desc_bdyesno LIKE 'h4test%'")))
         Finally
             TestDatabase.Execute("DELETE FROM lanlafen_bd_yesno WHERE desc_bdyesno LIKE 'h4test%'")
         End Try
     End Sub
 
     ''' <summary>
-    ''' The CIInstConType form lists lanlafen_ci_installmentcontracttype (its SELECT named a cisa_
-    ''' table), and its adapter's edit and delete, which match every original value, reach the table.
+    ''' The CIInstConType adapter fills from lanlafen_ci_installmentcontracttype (its SELECT named a
+    ''' cisa_ table), and its edit and delete, which match every original value, reach the table.
     ''' </summary>
     <Fact>
-    Public Sub CIInstConTypeListsItsTableAndEditAndDeleteReachIt()
+    Public Sub CIInstConTypeFillsFromItsTableAndEditAndDeleteReachIt()
         TestDatabase.Execute("INSERT INTO lanlafen_ci_installmentcontracttype (val_instcontype, desc_instcontype) VALUES ('ZZ', 'h4test ict')")
         Try
-            Using f = Open(New SelroZo.CIInstConTypeSetupForm())
-                Dim rows = f.CIInstConTypeDataSet.lanlafen_ci_installmentcontracttype.Select("desc_instcontype = 'h4test ict'")
-                Assert.Equal(1, rows.Length)
-                rows(0)("val_instcontype") = "ZY"
-                f.TableAdapterManager.UpdateAll(f.CIInstConTypeDataSet)
-                Assert.Equal("ZY", TestDatabase.Scalar("SELECT val_instcontype FROM lanlafen_ci_installmentcontracttype WHERE desc_instcontype = 'h4test ict'"))
-                rows(0).Delete()
-                f.TableAdapterManager.UpdateAll(f.CIInstConTypeDataSet)
-                Assert.Equal(0L, CLng(TestDatabase.Scalar("SELECT COUNT(*) FROM lanlafen_ci_installmentcontracttype WHERE desc_instcontype LIKE 'h4test%'")))
-            End Using
+            Dim ds As New SelroZo.CIInstConTypeDataSet()
+            Dim adapter As New SelroZo.CIInstConTypeDataSetTableAdapters.lanlafen_ci_installmentcontracttypeTableAdapter()
+            Dim manager As New SelroZo.CIInstConTypeDataSetTableAdapters.TableAdapterManager() With {.lanlafen_ci_installmentcontracttypeTableAdapter = adapter}
+            adapter.Fill(ds.lanlafen_ci_installmentcontracttype)
+            Dim row = Assert.Single(ds.lanlafen_ci_installmentcontracttype.Select("desc_instcontype = 'h4test ict'"))
+            row("val_instcontype") = "ZY"
+            manager.UpdateAll(ds)
+            Assert.Equal("ZY", TestDatabase.Scalar("SELECT val_instcontype FROM lanlafen_ci_installmentcontracttype WHERE desc_instcontype = 'h4test ict'"))
+            row.Delete()
+            manager.UpdateAll(ds)
+            Assert.Equal(0L, CLng(TestDatabase.Scalar("SELECT COUNT(*) FROM lanlafen_ci_installmentcontracttype WHERE desc_instcontype LIKE 'h4test%'")))
         Finally
             TestDatabase.Execute("DELETE FROM lanlafen_ci_installmentcontracttype WHERE desc_instcontype LIKE 'h4test%'")
         End Try
