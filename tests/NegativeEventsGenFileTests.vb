@@ -1,0 +1,110 @@
+''' <summary>
+''' Edit > NE - Negative Events and Tools > Generate LANLAFEN Text File, through the forms as
+''' Main opens them, against the local MariaDB. Rows put in carry "ZTH8" and are removed again.
+''' </summary>
+Public Class NegativeEventsGenFileTests
+
+    Private Sub CleanUp()
+        TestDatabase.Execute("DELETE FROM lanlafen_negaevents WHERE ProviderSubjectNo LIKE 'ZTH8%'")
+        TestDatabase.Execute("DELETE FROM lanlafen_individual WHERE ProviderSubjectNo LIKE 'ZTH8%'")
+        TestDatabase.Execute("DELETE FROM lanlafen_header WHERE ProviderComments = 'ZTH8'")
+        TestDatabase.Execute("DELETE FROM lanlafen_footer WHERE ProviderCode = 'ZTH8'")
+    End Sub
+
+    ''' <summary>Opens the Generate form on a header, a footer, an individual and an event.</summary>
+    Private Function OpenGenerateForm() As SelroZo.GenLANLAFENFileForm
+        CleanUp()
+        If CInt(TestDatabase.Scalar("SELECT COUNT(*) FROM lanlafen_header")) = 0 Then
+            TestDatabase.Execute("INSERT INTO lanlafen_header (RecordType, ProviderCode, FileReferenceDate, Version, SubmissionType, ProviderComments) VALUES ('HD', 'ZTH8', '2024-01-31', '1.0', '1', 'ZTH8')")
+        End If
+        If CInt(TestDatabase.Scalar("SELECT COUNT(*) FROM lanlafen_footer")) = 0 Then
+            TestDatabase.Execute("INSERT INTO lanlafen_footer (RecordType, ProviderCode, FileReferenceDate) VALUES ('FT', 'ZTH8', '2024-01-31')")
+        End If
+        TestDatabase.Execute("INSERT INTO lanlafen_individual (RecordType, ProviderCode, ProviderSubjectNo, FirstName, DateOfBirth) VALUES ('ID', 'ZTH8', 'ZTH8-IND', 'Zed', '1980-02-03')")
+        TestDatabase.Execute("INSERT INTO lanlafen_negaevents (RecordType, ProviderCode, ProviderSubjectNo, EventDetail) VALUES ('NE', 'ZTH8', 'ZTH8-NE', 'Returned cheque')")
+        TestDatabase.SignIn()
+        Dim f As New SelroZo.GenLANLAFENFileForm()
+        f.Show()
+        Application.DoEvents()
+        Return f
+    End Function
+
+    <Fact>
+    Public Sub EventSavedThroughTheFormIsInTheTable()
+        CleanUp()
+        TestDatabase.SignIn()
+        Dim f As New SelroZo.NegativeEventsForm()
+        Try
+            f.Show()
+            Application.DoEvents()
+            ' The user is in the grid when adding, as the form's Activated puts the focus there.
+            f.Lanlafen_negaeventsDataGridView.CurrentCell = f.Lanlafen_negaeventsDataGridView.Rows(0).Cells(5)
+            f.BindingNavigatorAddNewItem.PerformClick()
+            Dim row = CType(f.Lanlafen_negaeventsBindingSource.Current, DataRowView)
+            row("ProviderSubjectNo") = "ZTH8-SAVED"
+            row("EventDetail") = "Account written off"
+            f.SetProvCodeToolStripButton.PerformClick()
+            Click(f.Lanlafen_negaeventsBindingNavigatorSaveItem)
+
+            Assert.Equal("NE", TestDatabase.Scalar("SELECT RecordType FROM lanlafen_negaevents WHERE ProviderSubjectNo = 'ZTH8-SAVED' AND EventDetail = 'Account written off'"))
+        Finally
+            f.Close()
+            CleanUp()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub GeneratedFileHasHeaderOneLinePerRecordAndFooterCount()
+        Dim f = OpenGenerateForm()
+        Try
+            f.TabControl1.SelectedTab = f.TabPage4
+            f.GenerateTextFileButton.PerformClick()
+            Dim lines = IO.File.ReadAllLines("c:\cic\" & Mid(f.LANLAFENTextFileLabel.Text, 11).Trim())
+            Dim records = f.DisplayIndividualDataSet.lanlafen_individual.Count + f.DisplayInsContractsDataSet.lanlafen_inscontract.Count + f.DisplayNegaEventsDataSet.lanlafen_negaevents.Count
+
+            Assert.Equal(records + 2, lines.Length)
+            Assert.StartsWith("HD|", lines(0))
+            Assert.Contains(lines, Function(l) l.StartsWith("ID|ZTH8|||ZTH8-IND|Zed||||||03021980|"))
+            Assert.Contains("NE|ZTH8|||ZTH8-NE|Returned cheque||||", lines)
+            Assert.Equal("FT", lines(lines.Length - 1).Split("|"c)(0))
+            Assert.Equal(CStr(records), lines(lines.Length - 1).Split("|"c).Last())
+        Finally
+            f.Close()
+            CleanUp()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub CheckersLogForTheFileIsShown()
+        Dim f = OpenGenerateForm()
+        Try
+            f.TabControl1.SelectedTab = f.TabPage4
+            f.GenerateTextFileButton.PerformClick()
+            Dim name = Mid(f.LANLAFENTextFileLabel.Text, 11).Trim()
+            IO.File.Delete("c:\cic\logs\" & name.Replace(".txt", ".log"))
+
+            Click(f.RunCICCheckerButton)
+
+            Assert.Equal(name.Replace(".txt", ".log"), f.LogFileLabel.Text)
+            Assert.Equal(5, f.TabControl1.SelectedIndex)
+            Assert.Contains("File: " & name, f.CICCheckerResultTextBox.Text)
+            Assert.Equal(IO.File.ReadAllText("c:\cic\logs\" & f.LogFileLabel.Text), f.CICCheckerResultTextBox.Text)
+        Finally
+            f.Close()
+            CleanUp()
+        End Try
+    End Sub
+
+    ''' <summary>Clicks a button and closes the message boxes it shows, as the user would.</summary>
+    Private Sub Click(ByVal button As Object)
+        Using closer As New Timer With {.Interval = 200}
+            AddHandler closer.Tick, Sub()
+                                        For Each open As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                                            If open.GetType().Name.Contains("MessageBox") Then open.Close()
+                                        Next
+                                    End Sub
+            closer.Start()
+            button.PerformClick()
+        End Using
+    End Sub
+End Class
