@@ -178,6 +178,7 @@ Partial Class NegativeEventsForm
         'Lanlafen_negaeventsDataGridView
         '
         DataGridViewCellStyle1.BackColor = System.Drawing.Color.WhiteSmoke
+        Me.Lanlafen_negaeventsDataGridView.AllowUserToAddRows = False
         Me.Lanlafen_negaeventsDataGridView.AlternatingRowsDefaultCellStyle = DataGridViewCellStyle1
         Me.Lanlafen_negaeventsDataGridView.AutoGenerateColumns = False
         Me.Lanlafen_negaeventsDataGridView.BackgroundColor = System.Drawing.SystemColors.ControlLight

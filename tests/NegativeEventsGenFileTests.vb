@@ -37,12 +37,12 @@ Public Class NegativeEventsGenFileTests
         Try
             f.Show()
             Application.DoEvents()
-            ' The user is in the grid when adding, as the form's Activated puts the focus there.
-            f.Lanlafen_negaeventsDataGridView.CurrentCell = f.Lanlafen_negaeventsDataGridView.Rows(0).Cells(5)
             f.BindingNavigatorAddNewItem.PerformClick()
             Dim row = CType(f.Lanlafen_negaeventsBindingSource.Current, DataRowView)
             row("ProviderSubjectNo") = "ZTH8-SAVED"
             row("EventDetail") = "Account written off"
+            ' The user clicks into the new row, then on Set Provider Code.
+            f.Lanlafen_negaeventsDataGridView.CurrentCell = f.Lanlafen_negaeventsDataGridView.Rows(f.Lanlafen_negaeventsBindingSource.Position).Cells(5)
             f.SetProvCodeToolStripButton.PerformClick()
             Click(f.Lanlafen_negaeventsBindingNavigatorSaveItem)
 
