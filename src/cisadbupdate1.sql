@@ -583,3 +583,16 @@ CREATE TABLE IF NOT EXISTS lanlafen_inscontract (
 -- Imports
 
 -- Views: the display queries join the same lookup table again under these names
+CREATE OR REPLACE VIEW lanlafen_id_country2 AS SELECT * FROM lanlafen_id_country;
+CREATE OR REPLACE VIEW lanlafen_id_country3 AS SELECT * FROM lanlafen_id_country;
+CREATE OR REPLACE VIEW lanlafen_id_country4 AS SELECT * FROM lanlafen_id_country;
+CREATE OR REPLACE VIEW lanlafen_id_country5 AS SELECT * FROM lanlafen_id_country;
+CREATE OR REPLACE VIEW lanlafen_id_country6 AS SELECT * FROM lanlafen_id_country;
+CREATE OR REPLACE VIEW lanlafen_id_country7 AS SELECT * FROM lanlafen_id_country;
+CREATE OR REPLACE VIEW lanlafen_id_addresstype2 AS SELECT * FROM lanlafen_id_addresstype;
+CREATE OR REPLACE VIEW lanlafen_id_holtype2 AS SELECT * FROM lanlafen_id_holtype;
+CREATE OR REPLACE VIEW lanlafen_id_identtype2 AS SELECT * FROM lanlafen_id_identtype;
+CREATE OR REPLACE VIEW lanlafen_id_identtype3 AS SELECT * FROM lanlafen_id_identtype;
+CREATE OR REPLACE VIEW lanlafen_id_idtype2 AS SELECT * FROM lanlafen_id_idtype;
+CREATE OR REPLACE VIEW lanlafen_id_idtype3 AS SELECT * FROM lanlafen_id_idtype;
+CREATE OR REPLACE VIEW lanlafen_id_contacttype2 AS SELECT * FROM lanlafen_id_contacttype;

@@ -304,23 +304,23 @@ Namespace LANLAFENIndividualDataSetTableAdapters
                 ".Address1OccupiedSince, lanlafen_individual.idaddress2type, lanlafen_individual.Address2"& _ 
                 "FullAddress, "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         lanlafen_individual.Address2StreetNo, lanlafen_individual.Addre"& _ 
                 "ss2PostalCode, lanlafen_individual.Address2Subdivision, lanlafen_individual.Address2Baran"& _ 
-                "gay, lanlafen_individual.Address2City, lanlafen_individual.Address2Province, "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         ci"& _ 
-                "sa_individual.idcountryAddress2, lanlafen_individual.idholtypeAddress2, lanlafen_individu"& _ 
+                "gay, lanlafen_individual.Address2City, lanlafen_individual.Address2Province, "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         lanlafen_"& _ 
+                "individual.idcountryAddress2, lanlafen_individual.idholtypeAddress2, lanlafen_individu"& _ 
                 "al.Address2OccupiedSince, lanlafen_individual.idIdent1Type1, lanlafen_individual.Ident1Nu"& _ 
                 "mber, lanlafen_individual.idIdentType2, "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         lanlafen_individual.Ident2Number, lanlafen_indi"& _ 
-                "vidual.idIdentType3, lanlafen_individual.Ident3Number, lanlafen_individual.idIdType1, cis"& _ 
-                "a_individual.ID1Number, lanlafen_individual.ID1IssueDate, lanlafen_individual.idcountryID"& _ 
+                "vidual.idIdentType3, lanlafen_individual.Ident3Number, lanlafen_individual.idIdType1, lanlafen_"& _ 
+                "individual.ID1Number, lanlafen_individual.ID1IssueDate, lanlafen_individual.idcountryID"& _ 
                 "1Issue, "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         lanlafen_individual.ID1ExpDate, lanlafen_individual.ID1IssuedBy, "& _ 
                 "lanlafen_individual.idIdType2, lanlafen_individual.ID2Number, lanlafen_individual.ID2IssueDat"& _ 
                 "e, lanlafen_individual.idcountryID2Issue, lanlafen_individual.ID2ExpDate, "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         lanlafen"& _ 
-                "_individual.ID2IssuedBy, lanlafen_individual.idIdType3, lanlafen_individual.ID3Number, ci"& _ 
-                "sa_individual.ID3IssueDate, lanlafen_individual.idcountryID3Issue, lanlafen_individual.ID"& _ 
+                "_individual.ID2IssuedBy, lanlafen_individual.idIdType3, lanlafen_individual.ID3Number, lanlafen_"& _ 
+                "individual.ID3IssueDate, lanlafen_individual.idcountryID3Issue, lanlafen_individual.ID"& _ 
                 "3ExpDate, lanlafen_individual.ID3IssuedBy, "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         lanlafen_individual.idcontacttype1"& _ 
                 ", lanlafen_individual.Contact1Value, lanlafen_individual.idcontacttype2, lanlafen_individual."& _ 
                 "Contact2Value, lanlafen_individual.EmpCompanyName, lanlafen_individual.EmployerTIN, lanlafen_"& _ 
                 "individual.EmpPhoneNo, "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         lanlafen_individual.idpsicEmployer, lanlafen_individual.EmpG"& _ 
-                "rossIncome, lanlafen_individual.idannualmonthlyEmp, lanlafen_individual.idcurrencyEmp, ci"& _ 
-                "sa_individual.idoccupstatusEmp, lanlafen_individual.EmpDateHiredFrom, "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         lanlafen_indivi"& _ 
+                "rossIncome, lanlafen_individual.idannualmonthlyEmp, lanlafen_individual.idcurrencyEmp, lanlafen_"& _ 
+                "individual.idoccupstatusEmp, lanlafen_individual.EmpDateHiredFrom, "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         lanlafen_indivi"& _ 
                 "dual.EmpDateHiredTo, lanlafen_individual.idpsocEmpOccupType, lanlafen_individual.SoleTrad"& _ 
                 "erName, lanlafen_individual.idaddresstypeSoleTrade1, lanlafen_individual.SoleTrader1FullA"& _ 
                 "ddress, "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         lanlafen_individual.SoleTrader1StreetNo, lanlafen_individual.SoleT"& _ 
@@ -337,10 +337,10 @@ Namespace LANLAFENIndividualDataSetTableAdapters
                 "IdentNo, lanlafen_individual.ididenttypeSoleTrader2, lanlafen_individual.SoleTrader2Ident"& _ 
                 "No, lanlafen_individual.idcontracttypeSoleTrader1, "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         lanlafen_individual.SoleTrader1Co"& _ 
                 "ntactValue, lanlafen_individual.idcontacttypeSoleTrader2, lanlafen_individual.SoleTrader2"& _ 
-                "ContactValue, lanlafen_id_title.desc_title, lanlafen_id_gender.desc_gender, "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         ci"& _ 
-                "sa_id_country.desc_country AS CountryBirth, lanlafen_id_country2.desc_country AS Coun"& _ 
-                "tryNationality, lanlafen_id_yesno.desc_yesno, lanlafen_id_civilstatus.desc_civilstatus, c"& _ 
-                "isa_id_addresstype.desc_addresstype AS Address1Type, "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         lanlafen_id_country3.desc_country AS "& _ 
+                "ContactValue, lanlafen_id_title.desc_title, lanlafen_id_gender.desc_gender, "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         lanlafen_"& _ 
+                "id_country.desc_country AS CountryBirth, lanlafen_id_country2.desc_country AS Coun"& _ 
+                "tryNationality, lanlafen_id_yesno.desc_yesno, lanlafen_id_civilstatus.desc_civilstatus, lanlafen_"& _ 
+                "id_addresstype.desc_addresstype AS Address1Type, "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         lanlafen_id_country3.desc_country AS "& _ 
                 "CountryAddress1, lanlafen_id_holtype.desc_holtype AS HOLTypeAddress1, lanlafen_id_address"& _ 
                 "type2.desc_addresstype AS AddressType2, lanlafen_id_country4.desc_country AS CountryA"& _ 
                 "ddress2, "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         lanlafen_id_holtype2.desc_holtype AS HOLTypeAddress2, lanlafen_"& _ 
@@ -352,8 +352,8 @@ Namespace LANLAFENIndividualDataSetTableAdapters
                 "untry AS CountryID3Issue, lanlafen_id_contacttype.desc_contacttype AS ContactType1, "& _ 
                 "lanlafen_id_contacttype2.desc_contacttype AS ContactType2"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"FROM            lanlafen_individual LEFT OUTER JOIN"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         lanlafen_id_country3 ON "& _ 
                 "lanlafen_individual.idcountryAddress1 = lanlafen_id_country3.idcountry LEFT OUTER JOIN"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         lanlafen_id_contacttype2 ON lanlafen"& _ 
-                "_individual.idcontacttype2 = lanlafen_id_contacttype2.idcontacttype LEFT OUTER JOIN"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         lanlafen_id_contacttype ON cis"& _ 
-                "a_individual.idcontacttype1 = lanlafen_id_contacttype.idcontacttype LEFT OUTER JOIN"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         lanlafen_id_country7 ON lanlafen"& _ 
+                "_individual.idcontacttype2 = lanlafen_id_contacttype2.idcontacttype LEFT OUTER JOIN"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         lanlafen_id_contacttype ON lanlafen_"& _ 
+                "individual.idcontacttype1 = lanlafen_id_contacttype.idcontacttype LEFT OUTER JOIN"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         lanlafen_id_country7 ON lanlafen"& _ 
                 "_individual.idcountryID3Issue = lanlafen_id_country7.idcountry LEFT OUTER JOIN"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         lanlafen_id_country6 ON lanlafen_ind"& _ 
                 "ividual.idcountryID2Issue = lanlafen_id_country6.idcountry LEFT OUTER JOIN"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         lanlafen_id_country5 ON lanlafen_ind"& _ 
                 "ividual.idcountryID1Issue = lanlafen_id_country5.idcountry LEFT OUTER JOIN"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         lanlafen_id_idtype3 ON lanlafen_indi"& _ 
