@@ -138,6 +138,7 @@ Partial Class AddressTypeSetupForm
         Me.Lanlafen_id_addresstypeDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.Lanlafen_id_addresstypeDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn1, Me.DataGridViewTextBoxColumn2, Me.DataGridViewTextBoxColumn3})
         Me.Lanlafen_id_addresstypeDataGridView.DataSource = Me.Lanlafen_id_addresstypeBindingSource
+        Me.Lanlafen_id_addresstypeDataGridView.AllowUserToAddRows = False
         Me.Lanlafen_id_addresstypeDataGridView.Dock = System.Windows.Forms.DockStyle.Fill
         Me.Lanlafen_id_addresstypeDataGridView.Location = New System.Drawing.Point(0, 0)
         Me.Lanlafen_id_addresstypeDataGridView.Name = "Lanlafen_id_addresstypeDataGridView"

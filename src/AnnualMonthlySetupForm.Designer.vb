@@ -139,6 +139,7 @@ Partial Class AnnualMonthlySetupForm
         Me.Lanlafen_id_annualmonthlyDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.Lanlafen_id_annualmonthlyDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn1, Me.DataGridViewTextBoxColumn2, Me.DataGridViewTextBoxColumn3})
         Me.Lanlafen_id_annualmonthlyDataGridView.DataSource = Me.Lanlafen_id_annualmonthlyBindingSource
+        Me.Lanlafen_id_annualmonthlyDataGridView.AllowUserToAddRows = False
         Me.Lanlafen_id_annualmonthlyDataGridView.Dock = System.Windows.Forms.DockStyle.Fill
         Me.Lanlafen_id_annualmonthlyDataGridView.Location = New System.Drawing.Point(0, 0)
         Me.Lanlafen_id_annualmonthlyDataGridView.Name = "Lanlafen_id_annualmonthlyDataGridView"

@@ -138,6 +138,7 @@ Partial Class BDAddressTypeSetupForm
         Me.Lanlafen_bd_addresstypeDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.Lanlafen_bd_addresstypeDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn1, Me.DataGridViewTextBoxColumn2, Me.DataGridViewTextBoxColumn3})
         Me.Lanlafen_bd_addresstypeDataGridView.DataSource = Me.Lanlafen_bd_addresstypeBindingSource
+        Me.Lanlafen_bd_addresstypeDataGridView.AllowUserToAddRows = False
         Me.Lanlafen_bd_addresstypeDataGridView.Dock = System.Windows.Forms.DockStyle.Fill
         Me.Lanlafen_bd_addresstypeDataGridView.Location = New System.Drawing.Point(0, 0)
         Me.Lanlafen_bd_addresstypeDataGridView.Name = "Lanlafen_bd_addresstypeDataGridView"

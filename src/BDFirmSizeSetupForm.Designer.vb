@@ -141,6 +141,7 @@ Partial Class BDFirmSizeSetupForm
         Me.Lanlafen_bd_firmsizeDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.Lanlafen_bd_firmsizeDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn1, Me.DataGridViewTextBoxColumn2, Me.DataGridViewTextBoxColumn3})
         Me.Lanlafen_bd_firmsizeDataGridView.DataSource = Me.Lanlafen_bd_firmsizeBindingSource
+        Me.Lanlafen_bd_firmsizeDataGridView.AllowUserToAddRows = False
         Me.Lanlafen_bd_firmsizeDataGridView.Dock = System.Windows.Forms.DockStyle.Fill
         Me.Lanlafen_bd_firmsizeDataGridView.Location = New System.Drawing.Point(0, 0)
         Me.Lanlafen_bd_firmsizeDataGridView.Name = "Lanlafen_bd_firmsizeDataGridView"

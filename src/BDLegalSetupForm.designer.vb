@@ -139,6 +139,7 @@ Partial Class BDLegalSetupForm
         Me.Lanlafen_bd_legalformDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.Lanlafen_bd_legalformDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn1, Me.DataGridViewTextBoxColumn2, Me.DataGridViewTextBoxColumn3})
         Me.Lanlafen_bd_legalformDataGridView.DataSource = Me.Lanlafen_bd_legalformBindingSource
+        Me.Lanlafen_bd_legalformDataGridView.AllowUserToAddRows = False
         Me.Lanlafen_bd_legalformDataGridView.Dock = System.Windows.Forms.DockStyle.Fill
         Me.Lanlafen_bd_legalformDataGridView.Location = New System.Drawing.Point(0, 0)
         Me.Lanlafen_bd_legalformDataGridView.Name = "Lanlafen_bd_legalformDataGridView"

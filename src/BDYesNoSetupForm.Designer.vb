@@ -139,6 +139,7 @@ Partial Class BDYesNoSetupForm
         Me.Lanlafen_bd_yesnoDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.Lanlafen_bd_yesnoDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn1, Me.DataGridViewTextBoxColumn2, Me.DataGridViewTextBoxColumn3})
         Me.Lanlafen_bd_yesnoDataGridView.DataSource = Me.Lanlafen_bd_yesnoBindingSource
+        Me.Lanlafen_bd_yesnoDataGridView.AllowUserToAddRows = False
         Me.Lanlafen_bd_yesnoDataGridView.Dock = System.Windows.Forms.DockStyle.Fill
         Me.Lanlafen_bd_yesnoDataGridView.Location = New System.Drawing.Point(0, 0)
         Me.Lanlafen_bd_yesnoDataGridView.Name = "Lanlafen_bd_yesnoDataGridView"

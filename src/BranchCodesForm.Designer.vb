@@ -140,6 +140,7 @@ Partial Class BranchCodesForm
         Me.Lanlafen_branch_codesDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.Lanlafen_branch_codesDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn1, Me.DataGridViewTextBoxColumn2, Me.DataGridViewTextBoxColumn3})
         Me.Lanlafen_branch_codesDataGridView.DataSource = Me.Lanlafen_branch_codesBindingSource
+        Me.Lanlafen_branch_codesDataGridView.AllowUserToAddRows = False
         Me.Lanlafen_branch_codesDataGridView.Dock = System.Windows.Forms.DockStyle.Fill
         Me.Lanlafen_branch_codesDataGridView.Location = New System.Drawing.Point(0, 0)
         Me.Lanlafen_branch_codesDataGridView.Name = "Lanlafen_branch_codesDataGridView"

@@ -137,6 +137,7 @@ Partial Class CCCardPremiumSetupForm
         Me.Lanlafen_cc_cardpremiumDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.Lanlafen_cc_cardpremiumDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn1, Me.DataGridViewTextBoxColumn2, Me.DataGridViewTextBoxColumn3})
         Me.Lanlafen_cc_cardpremiumDataGridView.DataSource = Me.Lanlafen_cc_cardpremiumBindingSource
+        Me.Lanlafen_cc_cardpremiumDataGridView.AllowUserToAddRows = False
         Me.Lanlafen_cc_cardpremiumDataGridView.Dock = System.Windows.Forms.DockStyle.Fill
         Me.Lanlafen_cc_cardpremiumDataGridView.Location = New System.Drawing.Point(0, 0)
         Me.Lanlafen_cc_cardpremiumDataGridView.Name = "Lanlafen_cc_cardpremiumDataGridView"

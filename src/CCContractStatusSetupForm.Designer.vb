@@ -137,6 +137,7 @@ Partial Class CCContractStatusSetupForm
         Me.Lanlafen_cc_contractstatusDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.Lanlafen_cc_contractstatusDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn1, Me.DataGridViewTextBoxColumn2, Me.DataGridViewTextBoxColumn3})
         Me.Lanlafen_cc_contractstatusDataGridView.DataSource = Me.Lanlafen_cc_contractstatusBindingSource
+        Me.Lanlafen_cc_contractstatusDataGridView.AllowUserToAddRows = False
         Me.Lanlafen_cc_contractstatusDataGridView.Dock = System.Windows.Forms.DockStyle.Fill
         Me.Lanlafen_cc_contractstatusDataGridView.Location = New System.Drawing.Point(0, 0)
         Me.Lanlafen_cc_contractstatusDataGridView.Name = "Lanlafen_cc_contractstatusDataGridView"

@@ -137,6 +137,7 @@ Partial Class CCContractTypeSetupForm
         Me.Lanlafen_cc_contracttypeDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.Lanlafen_cc_contracttypeDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn1, Me.DataGridViewTextBoxColumn2, Me.DataGridViewTextBoxColumn3})
         Me.Lanlafen_cc_contracttypeDataGridView.DataSource = Me.Lanlafen_cc_contracttypeBindingSource
+        Me.Lanlafen_cc_contracttypeDataGridView.AllowUserToAddRows = False
         Me.Lanlafen_cc_contracttypeDataGridView.Dock = System.Windows.Forms.DockStyle.Fill
         Me.Lanlafen_cc_contracttypeDataGridView.Location = New System.Drawing.Point(0, 0)
         Me.Lanlafen_cc_contracttypeDataGridView.Name = "Lanlafen_cc_contracttypeDataGridView"

@@ -137,6 +137,7 @@ Partial Class CIContractPhaseSetupForm
         Me.Lanlafen_ci_contractphaseDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.Lanlafen_ci_contractphaseDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn1, Me.DataGridViewTextBoxColumn2, Me.DataGridViewTextBoxColumn3})
         Me.Lanlafen_ci_contractphaseDataGridView.DataSource = Me.Lanlafen_ci_contractphaseBindingSource
+        Me.Lanlafen_ci_contractphaseDataGridView.AllowUserToAddRows = False
         Me.Lanlafen_ci_contractphaseDataGridView.Dock = System.Windows.Forms.DockStyle.Fill
         Me.Lanlafen_ci_contractphaseDataGridView.Location = New System.Drawing.Point(0, 0)
         Me.Lanlafen_ci_contractphaseDataGridView.Name = "Lanlafen_ci_contractphaseDataGridView"

@@ -137,6 +137,7 @@ Partial Class CIContractStatusSetupForm
         Me.Lanlafen_ci_contractstatusDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.Lanlafen_ci_contractstatusDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn1, Me.DataGridViewTextBoxColumn2, Me.DataGridViewTextBoxColumn3})
         Me.Lanlafen_ci_contractstatusDataGridView.DataSource = Me.Lanlafen_ci_contractstatusBindingSource
+        Me.Lanlafen_ci_contractstatusDataGridView.AllowUserToAddRows = False
         Me.Lanlafen_ci_contractstatusDataGridView.Dock = System.Windows.Forms.DockStyle.Fill
         Me.Lanlafen_ci_contractstatusDataGridView.Location = New System.Drawing.Point(0, 0)
         Me.Lanlafen_ci_contractstatusDataGridView.Name = "Lanlafen_ci_contractstatusDataGridView"

@@ -137,6 +137,7 @@ Partial Class CIGoodsTypeSetupForm
         Me.Lanlafen_ci_goodtypeDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.Lanlafen_ci_goodtypeDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn1, Me.DataGridViewTextBoxColumn2, Me.DataGridViewTextBoxColumn3})
         Me.Lanlafen_ci_goodtypeDataGridView.DataSource = Me.Lanlafen_ci_goodtypeBindingSource
+        Me.Lanlafen_ci_goodtypeDataGridView.AllowUserToAddRows = False
         Me.Lanlafen_ci_goodtypeDataGridView.Dock = System.Windows.Forms.DockStyle.Fill
         Me.Lanlafen_ci_goodtypeDataGridView.Location = New System.Drawing.Point(0, 0)
         Me.Lanlafen_ci_goodtypeDataGridView.Name = "Lanlafen_ci_goodtypeDataGridView"

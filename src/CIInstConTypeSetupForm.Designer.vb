@@ -137,6 +137,7 @@ Partial Class CIInstConTypeSetupForm
         Me.Lanlafen_ci_installmentcontracttypeDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.Lanlafen_ci_installmentcontracttypeDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn1, Me.DataGridViewTextBoxColumn2, Me.DataGridViewTextBoxColumn3})
         Me.Lanlafen_ci_installmentcontracttypeDataGridView.DataSource = Me.Lanlafen_ci_installmentcontracttypeBindingSource
+        Me.Lanlafen_ci_installmentcontracttypeDataGridView.AllowUserToAddRows = False
         Me.Lanlafen_ci_installmentcontracttypeDataGridView.Dock = System.Windows.Forms.DockStyle.Fill
         Me.Lanlafen_ci_installmentcontracttypeDataGridView.Location = New System.Drawing.Point(0, 0)
         Me.Lanlafen_ci_installmentcontracttypeDataGridView.Name = "Lanlafen_ci_installmentcontracttypeDataGridView"

@@ -137,6 +137,7 @@ Partial Class CIInstallmentTypeSetupForm
         Me.Lanlafen_ci_installmenttypeDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.Lanlafen_ci_installmenttypeDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn1, Me.DataGridViewTextBoxColumn2, Me.DataGridViewTextBoxColumn3})
         Me.Lanlafen_ci_installmenttypeDataGridView.DataSource = Me.Lanlafen_ci_installmenttypeBindingSource
+        Me.Lanlafen_ci_installmenttypeDataGridView.AllowUserToAddRows = False
         Me.Lanlafen_ci_installmenttypeDataGridView.Dock = System.Windows.Forms.DockStyle.Fill
         Me.Lanlafen_ci_installmenttypeDataGridView.Location = New System.Drawing.Point(0, 0)
         Me.Lanlafen_ci_installmenttypeDataGridView.Name = "Lanlafen_ci_installmenttypeDataGridView"

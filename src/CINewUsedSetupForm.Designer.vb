@@ -137,6 +137,7 @@ Partial Class CINewUsedSetupForm
         Me.Lanlafen_ci_newusedDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.Lanlafen_ci_newusedDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn1, Me.DataGridViewTextBoxColumn2, Me.DataGridViewTextBoxColumn3})
         Me.Lanlafen_ci_newusedDataGridView.DataSource = Me.Lanlafen_ci_newusedBindingSource
+        Me.Lanlafen_ci_newusedDataGridView.AllowUserToAddRows = False
         Me.Lanlafen_ci_newusedDataGridView.Dock = System.Windows.Forms.DockStyle.Fill
         Me.Lanlafen_ci_newusedDataGridView.Location = New System.Drawing.Point(0, 0)
         Me.Lanlafen_ci_newusedDataGridView.Name = "Lanlafen_ci_newusedDataGridView"

@@ -137,6 +137,7 @@ Partial Class CIOverdueDaysSetupForm
         Me.Lanlafen_ci_overduedaysDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.Lanlafen_ci_overduedaysDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn1, Me.DataGridViewTextBoxColumn2, Me.DataGridViewTextBoxColumn3})
         Me.Lanlafen_ci_overduedaysDataGridView.DataSource = Me.Lanlafen_ci_overduedaysBindingSource
+        Me.Lanlafen_ci_overduedaysDataGridView.AllowUserToAddRows = False
         Me.Lanlafen_ci_overduedaysDataGridView.Dock = System.Windows.Forms.DockStyle.Fill
         Me.Lanlafen_ci_overduedaysDataGridView.Location = New System.Drawing.Point(0, 0)
         Me.Lanlafen_ci_overduedaysDataGridView.Name = "Lanlafen_ci_overduedaysDataGridView"

@@ -137,6 +137,7 @@ Partial Class CIPaymentMethodSetupForm
         Me.Lanlafen_ci_paymentmethodDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.Lanlafen_ci_paymentmethodDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn1, Me.DataGridViewTextBoxColumn2, Me.DataGridViewTextBoxColumn3})
         Me.Lanlafen_ci_paymentmethodDataGridView.DataSource = Me.Lanlafen_ci_paymentmethodBindingSource
+        Me.Lanlafen_ci_paymentmethodDataGridView.AllowUserToAddRows = False
         Me.Lanlafen_ci_paymentmethodDataGridView.Dock = System.Windows.Forms.DockStyle.Fill
         Me.Lanlafen_ci_paymentmethodDataGridView.Location = New System.Drawing.Point(0, 0)
         Me.Lanlafen_ci_paymentmethodDataGridView.Name = "Lanlafen_ci_paymentmethodDataGridView"

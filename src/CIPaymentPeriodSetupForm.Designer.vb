@@ -138,6 +138,7 @@ Partial Class CIPaymentPeriodSetupForm
         Me.Lanlafen_ci_paymentperiodicityDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.Lanlafen_ci_paymentperiodicityDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn1, Me.DataGridViewTextBoxColumn2, Me.DataGridViewTextBoxColumn3})
         Me.Lanlafen_ci_paymentperiodicityDataGridView.DataSource = Me.Lanlafen_ci_paymentperiodicityBindingSource
+        Me.Lanlafen_ci_paymentperiodicityDataGridView.AllowUserToAddRows = False
         Me.Lanlafen_ci_paymentperiodicityDataGridView.Dock = System.Windows.Forms.DockStyle.Fill
         Me.Lanlafen_ci_paymentperiodicityDataGridView.Location = New System.Drawing.Point(0, 0)
         Me.Lanlafen_ci_paymentperiodicityDataGridView.Name = "Lanlafen_ci_paymentperiodicityDataGridView"

@@ -137,6 +137,7 @@ Partial Class CIReorgCreditSetupForm
         Me.Lanlafen_ci_reorgcreditDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.Lanlafen_ci_reorgcreditDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn1, Me.DataGridViewTextBoxColumn2, Me.DataGridViewTextBoxColumn3})
         Me.Lanlafen_ci_reorgcreditDataGridView.DataSource = Me.Lanlafen_ci_reorgcreditBindingSource
+        Me.Lanlafen_ci_reorgcreditDataGridView.AllowUserToAddRows = False
         Me.Lanlafen_ci_reorgcreditDataGridView.Dock = System.Windows.Forms.DockStyle.Fill
         Me.Lanlafen_ci_reorgcreditDataGridView.Location = New System.Drawing.Point(0, 0)
         Me.Lanlafen_ci_reorgcreditDataGridView.Name = "Lanlafen_ci_reorgcreditDataGridView"

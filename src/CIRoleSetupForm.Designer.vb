@@ -139,6 +139,7 @@ Partial Class CIRoleSetupForm
         Me.Lanlafen_ci_roleDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.Lanlafen_ci_roleDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn1, Me.DataGridViewTextBoxColumn2, Me.DataGridViewTextBoxColumn3})
         Me.Lanlafen_ci_roleDataGridView.DataSource = Me.Lanlafen_ci_roleBindingSource
+        Me.Lanlafen_ci_roleDataGridView.AllowUserToAddRows = False
         Me.Lanlafen_ci_roleDataGridView.Dock = System.Windows.Forms.DockStyle.Fill
         Me.Lanlafen_ci_roleDataGridView.Location = New System.Drawing.Point(0, 0)
         Me.Lanlafen_ci_roleDataGridView.Name = "Lanlafen_ci_roleDataGridView"

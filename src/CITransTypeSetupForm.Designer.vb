@@ -137,6 +137,7 @@ Partial Class CITransTypeSetupForm
         Me.Lanlafen_ci_transactiontypeDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.Lanlafen_ci_transactiontypeDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn1, Me.DataGridViewTextBoxColumn2, Me.DataGridViewTextBoxColumn3})
         Me.Lanlafen_ci_transactiontypeDataGridView.DataSource = Me.Lanlafen_ci_transactiontypeBindingSource
+        Me.Lanlafen_ci_transactiontypeDataGridView.AllowUserToAddRows = False
         Me.Lanlafen_ci_transactiontypeDataGridView.Dock = System.Windows.Forms.DockStyle.Fill
         Me.Lanlafen_ci_transactiontypeDataGridView.Location = New System.Drawing.Point(0, 0)
         Me.Lanlafen_ci_transactiontypeDataGridView.Name = "Lanlafen_ci_transactiontypeDataGridView"

@@ -137,6 +137,7 @@ Partial Class CNContractStatusSetupForm
         Me.Lanlafen_cn_contractstatusDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.Lanlafen_cn_contractstatusDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn1, Me.DataGridViewTextBoxColumn2, Me.DataGridViewTextBoxColumn3})
         Me.Lanlafen_cn_contractstatusDataGridView.DataSource = Me.Lanlafen_cn_contractstatusBindingSource
+        Me.Lanlafen_cn_contractstatusDataGridView.AllowUserToAddRows = False
         Me.Lanlafen_cn_contractstatusDataGridView.Dock = System.Windows.Forms.DockStyle.Fill
         Me.Lanlafen_cn_contractstatusDataGridView.Location = New System.Drawing.Point(0, 0)
         Me.Lanlafen_cn_contractstatusDataGridView.Name = "Lanlafen_cn_contractstatusDataGridView"

@@ -137,6 +137,7 @@ Partial Class CNContractTypeSetupForm
         Me.Lanlafen_cn_contracttypeDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.Lanlafen_cn_contracttypeDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn1, Me.DataGridViewTextBoxColumn2, Me.DataGridViewTextBoxColumn3})
         Me.Lanlafen_cn_contracttypeDataGridView.DataSource = Me.Lanlafen_cn_contracttypeBindingSource
+        Me.Lanlafen_cn_contracttypeDataGridView.AllowUserToAddRows = False
         Me.Lanlafen_cn_contracttypeDataGridView.Dock = System.Windows.Forms.DockStyle.Fill
         Me.Lanlafen_cn_contracttypeDataGridView.Location = New System.Drawing.Point(0, 0)
         Me.Lanlafen_cn_contracttypeDataGridView.Name = "Lanlafen_cn_contracttypeDataGridView"

@@ -138,6 +138,7 @@ Partial Class CNCreditPurposeSetupForm
         Me.Lanlafen_cn_creditpurposeDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.Lanlafen_cn_creditpurposeDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn1, Me.DataGridViewTextBoxColumn2, Me.DataGridViewTextBoxColumn3})
         Me.Lanlafen_cn_creditpurposeDataGridView.DataSource = Me.Lanlafen_cn_creditpurposeBindingSource
+        Me.Lanlafen_cn_creditpurposeDataGridView.AllowUserToAddRows = False
         Me.Lanlafen_cn_creditpurposeDataGridView.Dock = System.Windows.Forms.DockStyle.Fill
         Me.Lanlafen_cn_creditpurposeDataGridView.Location = New System.Drawing.Point(0, 0)
         Me.Lanlafen_cn_creditpurposeDataGridView.Name = "Lanlafen_cn_creditpurposeDataGridView"

@@ -137,6 +137,7 @@ Partial Class CNGteeCustTypeSetupForm
         Me.Lanlafen_cn_guaranteecustomertypeDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.Lanlafen_cn_guaranteecustomertypeDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn1, Me.DataGridViewTextBoxColumn2, Me.DataGridViewTextBoxColumn3})
         Me.Lanlafen_cn_guaranteecustomertypeDataGridView.DataSource = Me.Lanlafen_cn_guaranteecustomertypeBindingSource
+        Me.Lanlafen_cn_guaranteecustomertypeDataGridView.AllowUserToAddRows = False
         Me.Lanlafen_cn_guaranteecustomertypeDataGridView.Dock = System.Windows.Forms.DockStyle.Fill
         Me.Lanlafen_cn_guaranteecustomertypeDataGridView.Location = New System.Drawing.Point(0, 0)
         Me.Lanlafen_cn_guaranteecustomertypeDataGridView.Name = "Lanlafen_cn_guaranteecustomertypeDataGridView"

@@ -138,6 +138,7 @@ Partial Class CNGuaranteesSetupForm
         Me.Lanlafen_cn_guaranteesDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.Lanlafen_cn_guaranteesDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn1, Me.DataGridViewTextBoxColumn2, Me.DataGridViewTextBoxColumn3})
         Me.Lanlafen_cn_guaranteesDataGridView.DataSource = Me.Lanlafen_cn_guaranteesBindingSource
+        Me.Lanlafen_cn_guaranteesDataGridView.AllowUserToAddRows = False
         Me.Lanlafen_cn_guaranteesDataGridView.Dock = System.Windows.Forms.DockStyle.Fill
         Me.Lanlafen_cn_guaranteesDataGridView.Location = New System.Drawing.Point(0, 0)
         Me.Lanlafen_cn_guaranteesDataGridView.Name = "Lanlafen_cn_guaranteesDataGridView"

@@ -138,6 +138,7 @@ Partial Class CivilStatusSetupForm
         Me.Lanlafen_id_civilstatusDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.Lanlafen_id_civilstatusDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn1, Me.DataGridViewTextBoxColumn2, Me.DataGridViewTextBoxColumn3})
         Me.Lanlafen_id_civilstatusDataGridView.DataSource = Me.Lanlafen_id_civilstatusBindingSource
+        Me.Lanlafen_id_civilstatusDataGridView.AllowUserToAddRows = False
         Me.Lanlafen_id_civilstatusDataGridView.Dock = System.Windows.Forms.DockStyle.Fill
         Me.Lanlafen_id_civilstatusDataGridView.Location = New System.Drawing.Point(0, 0)
         Me.Lanlafen_id_civilstatusDataGridView.Name = "Lanlafen_id_civilstatusDataGridView"

@@ -138,6 +138,7 @@ Partial Class CountryForm
         Me.Lanlafen_id_countryDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.Lanlafen_id_countryDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn1, Me.DataGridViewTextBoxColumn2, Me.DataGridViewTextBoxColumn3})
         Me.Lanlafen_id_countryDataGridView.DataSource = Me.Lanlafen_id_countryBindingSource
+        Me.Lanlafen_id_countryDataGridView.AllowUserToAddRows = False
         Me.Lanlafen_id_countryDataGridView.Dock = System.Windows.Forms.DockStyle.Fill
         Me.Lanlafen_id_countryDataGridView.Location = New System.Drawing.Point(0, 0)
         Me.Lanlafen_id_countryDataGridView.Name = "Lanlafen_id_countryDataGridView"

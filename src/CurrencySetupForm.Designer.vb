@@ -138,6 +138,7 @@ Partial Class CurrencySetupForm
         Me.Lanlafen_id_currencyDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.Lanlafen_id_currencyDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn1, Me.DataGridViewTextBoxColumn2, Me.DataGridViewTextBoxColumn3})
         Me.Lanlafen_id_currencyDataGridView.DataSource = Me.Lanlafen_id_currencyBindingSource
+        Me.Lanlafen_id_currencyDataGridView.AllowUserToAddRows = False
         Me.Lanlafen_id_currencyDataGridView.Dock = System.Windows.Forms.DockStyle.Fill
         Me.Lanlafen_id_currencyDataGridView.Location = New System.Drawing.Point(0, 0)
         Me.Lanlafen_id_currencyDataGridView.Name = "Lanlafen_id_currencyDataGridView"

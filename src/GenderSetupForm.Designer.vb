@@ -138,6 +138,7 @@ Partial Class GenderSetupForm
         Me.Lanlafen_id_genderDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.Lanlafen_id_genderDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn1, Me.DataGridViewTextBoxColumn2, Me.DataGridViewTextBoxColumn3})
         Me.Lanlafen_id_genderDataGridView.DataSource = Me.Lanlafen_id_genderBindingSource
+        Me.Lanlafen_id_genderDataGridView.AllowUserToAddRows = False
         Me.Lanlafen_id_genderDataGridView.Dock = System.Windows.Forms.DockStyle.Fill
         Me.Lanlafen_id_genderDataGridView.Location = New System.Drawing.Point(0, 0)
         Me.Lanlafen_id_genderDataGridView.Name = "Lanlafen_id_genderDataGridView"

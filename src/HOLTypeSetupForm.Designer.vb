@@ -138,6 +138,7 @@ Partial Class HOLTypeSetupForm
         Me.Lanlafen_id_holtypeDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.Lanlafen_id_holtypeDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn1, Me.DataGridViewTextBoxColumn2, Me.DataGridViewTextBoxColumn3})
         Me.Lanlafen_id_holtypeDataGridView.DataSource = Me.Lanlafen_id_holtypeBindingSource
+        Me.Lanlafen_id_holtypeDataGridView.AllowUserToAddRows = False
         Me.Lanlafen_id_holtypeDataGridView.Dock = System.Windows.Forms.DockStyle.Fill
         Me.Lanlafen_id_holtypeDataGridView.Location = New System.Drawing.Point(0, 0)
         Me.Lanlafen_id_holtypeDataGridView.Name = "Lanlafen_id_holtypeDataGridView"

@@ -140,6 +140,7 @@ Partial Class IDCardTypeSetupForm
         Me.Lanlafen_id_idtypeDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.Lanlafen_id_idtypeDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn1, Me.DataGridViewTextBoxColumn2, Me.DataGridViewTextBoxColumn3})
         Me.Lanlafen_id_idtypeDataGridView.DataSource = Me.Lanlafen_id_idtypeBindingSource
+        Me.Lanlafen_id_idtypeDataGridView.AllowUserToAddRows = False
         Me.Lanlafen_id_idtypeDataGridView.Dock = System.Windows.Forms.DockStyle.Fill
         Me.Lanlafen_id_idtypeDataGridView.Location = New System.Drawing.Point(0, 0)
         Me.Lanlafen_id_idtypeDataGridView.Name = "Lanlafen_id_idtypeDataGridView"

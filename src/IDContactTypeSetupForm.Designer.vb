@@ -139,6 +139,7 @@ Partial Class IDContactTypeSetupForm
         Me.Lanlafen_id_contacttypeDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.Lanlafen_id_contacttypeDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn1, Me.DataGridViewTextBoxColumn2, Me.DataGridViewTextBoxColumn3})
         Me.Lanlafen_id_contacttypeDataGridView.DataSource = Me.Lanlafen_id_contacttypeBindingSource
+        Me.Lanlafen_id_contacttypeDataGridView.AllowUserToAddRows = False
         Me.Lanlafen_id_contacttypeDataGridView.Dock = System.Windows.Forms.DockStyle.Fill
         Me.Lanlafen_id_contacttypeDataGridView.Location = New System.Drawing.Point(0, 0)
         Me.Lanlafen_id_contacttypeDataGridView.Name = "Lanlafen_id_contacttypeDataGridView"

@@ -139,6 +139,7 @@ Partial Class IDYesNoSetupForm
         Me.Lanlafen_id_yesnoDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.Lanlafen_id_yesnoDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn1, Me.DataGridViewTextBoxColumn2, Me.DataGridViewTextBoxColumn3})
         Me.Lanlafen_id_yesnoDataGridView.DataSource = Me.Lanlafen_id_yesnoBindingSource
+        Me.Lanlafen_id_yesnoDataGridView.AllowUserToAddRows = False
         Me.Lanlafen_id_yesnoDataGridView.Dock = System.Windows.Forms.DockStyle.Fill
         Me.Lanlafen_id_yesnoDataGridView.Location = New System.Drawing.Point(0, 0)
         Me.Lanlafen_id_yesnoDataGridView.Name = "Lanlafen_id_yesnoDataGridView"

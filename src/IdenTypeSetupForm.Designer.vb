@@ -139,6 +139,7 @@ Partial Class IdenTypeSetupForm
         Me.Lanlafen_id_identtypeDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.Lanlafen_id_identtypeDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn1, Me.DataGridViewTextBoxColumn2, Me.DataGridViewTextBoxColumn3})
         Me.Lanlafen_id_identtypeDataGridView.DataSource = Me.Lanlafen_id_identtypeBindingSource
+        Me.Lanlafen_id_identtypeDataGridView.AllowUserToAddRows = False
         Me.Lanlafen_id_identtypeDataGridView.Dock = System.Windows.Forms.DockStyle.Fill
         Me.Lanlafen_id_identtypeDataGridView.Location = New System.Drawing.Point(0, 0)
         Me.Lanlafen_id_identtypeDataGridView.Name = "Lanlafen_id_identtypeDataGridView"

@@ -137,6 +137,7 @@ Partial Class NEEventStatusSetupForm
         Me.Lanlafen_ne_eventstatusDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.Lanlafen_ne_eventstatusDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn1, Me.DataGridViewTextBoxColumn2, Me.DataGridViewTextBoxColumn3})
         Me.Lanlafen_ne_eventstatusDataGridView.DataSource = Me.Lanlafen_ne_eventstatusBindingSource
+        Me.Lanlafen_ne_eventstatusDataGridView.AllowUserToAddRows = False
         Me.Lanlafen_ne_eventstatusDataGridView.Dock = System.Windows.Forms.DockStyle.Fill
         Me.Lanlafen_ne_eventstatusDataGridView.Location = New System.Drawing.Point(0, 0)
         Me.Lanlafen_ne_eventstatusDataGridView.Name = "Lanlafen_ne_eventstatusDataGridView"

@@ -137,6 +137,7 @@ Partial Class NESubInfoTypeSetupForm
         Me.Lanlafen_ne_subjectinfotypeDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.Lanlafen_ne_subjectinfotypeDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn1, Me.DataGridViewTextBoxColumn2, Me.DataGridViewTextBoxColumn3})
         Me.Lanlafen_ne_subjectinfotypeDataGridView.DataSource = Me.Lanlafen_ne_subjectinfotypeBindingSource
+        Me.Lanlafen_ne_subjectinfotypeDataGridView.AllowUserToAddRows = False
         Me.Lanlafen_ne_subjectinfotypeDataGridView.Dock = System.Windows.Forms.DockStyle.Fill
         Me.Lanlafen_ne_subjectinfotypeDataGridView.Location = New System.Drawing.Point(0, 0)
         Me.Lanlafen_ne_subjectinfotypeDataGridView.Name = "Lanlafen_ne_subjectinfotypeDataGridView"

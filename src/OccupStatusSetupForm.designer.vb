@@ -138,6 +138,7 @@ Partial Class OccupStatusSetupForm
         Me.Lanlafen_id_occupstatusDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.Lanlafen_id_occupstatusDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn1, Me.DataGridViewTextBoxColumn2, Me.DataGridViewTextBoxColumn3})
         Me.Lanlafen_id_occupstatusDataGridView.DataSource = Me.Lanlafen_id_occupstatusBindingSource
+        Me.Lanlafen_id_occupstatusDataGridView.AllowUserToAddRows = False
         Me.Lanlafen_id_occupstatusDataGridView.Dock = System.Windows.Forms.DockStyle.Fill
         Me.Lanlafen_id_occupstatusDataGridView.Location = New System.Drawing.Point(0, 0)
         Me.Lanlafen_id_occupstatusDataGridView.Name = "Lanlafen_id_occupstatusDataGridView"

@@ -139,6 +139,7 @@ Partial Class PSICSetupForm
         Me.Lanlafen_id_psicDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.Lanlafen_id_psicDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn1, Me.DataGridViewTextBoxColumn2, Me.DataGridViewTextBoxColumn3})
         Me.Lanlafen_id_psicDataGridView.DataSource = Me.Lanlafen_id_psicBindingSource
+        Me.Lanlafen_id_psicDataGridView.AllowUserToAddRows = False
         Me.Lanlafen_id_psicDataGridView.Dock = System.Windows.Forms.DockStyle.Fill
         Me.Lanlafen_id_psicDataGridView.Location = New System.Drawing.Point(0, 0)
         Me.Lanlafen_id_psicDataGridView.Name = "Lanlafen_id_psicDataGridView"

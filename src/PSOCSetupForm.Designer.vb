@@ -139,6 +139,7 @@ Partial Class PSOCSetupForm
         Me.Lanlafen_id_psocDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.Lanlafen_id_psocDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn1, Me.DataGridViewTextBoxColumn2, Me.DataGridViewTextBoxColumn3})
         Me.Lanlafen_id_psocDataGridView.DataSource = Me.Lanlafen_id_psocBindingSource
+        Me.Lanlafen_id_psocDataGridView.AllowUserToAddRows = False
         Me.Lanlafen_id_psocDataGridView.Dock = System.Windows.Forms.DockStyle.Fill
         Me.Lanlafen_id_psocDataGridView.Location = New System.Drawing.Point(0, 0)
         Me.Lanlafen_id_psocDataGridView.Name = "Lanlafen_id_psocDataGridView"

@@ -137,6 +137,7 @@ Partial Class SLCompanyRoleSetupForm
         Me.Lanlafen_sl_companyroleDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.Lanlafen_sl_companyroleDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn1, Me.DataGridViewTextBoxColumn2, Me.DataGridViewTextBoxColumn3})
         Me.Lanlafen_sl_companyroleDataGridView.DataSource = Me.Lanlafen_sl_companyroleBindingSource
+        Me.Lanlafen_sl_companyroleDataGridView.AllowUserToAddRows = False
         Me.Lanlafen_sl_companyroleDataGridView.Dock = System.Windows.Forms.DockStyle.Fill
         Me.Lanlafen_sl_companyroleDataGridView.Location = New System.Drawing.Point(0, 0)
         Me.Lanlafen_sl_companyroleDataGridView.Name = "Lanlafen_sl_companyroleDataGridView"

@@ -213,6 +213,7 @@ Partial Class IDTitleForm
         Me.Lanlafen_id_titleDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.Lanlafen_id_titleDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.idtitle, Me.DataGridViewTextBoxColumn2, Me.DataGridViewTextBoxColumn3})
         Me.Lanlafen_id_titleDataGridView.DataSource = Me.Lanlafen_id_titleBindingSource
+        Me.Lanlafen_id_titleDataGridView.AllowUserToAddRows = False
         Me.Lanlafen_id_titleDataGridView.Dock = System.Windows.Forms.DockStyle.Fill
         Me.Lanlafen_id_titleDataGridView.Location = New System.Drawing.Point(0, 0)
         Me.Lanlafen_id_titleDataGridView.MultiSelect = False
