@@ -208,6 +208,8 @@ Namespace Microsoft.Reporting.WinForms
             Catch ex As Exception
                 mPage.Text = "An error occurred during local report processing." & vbCrLf & ex.Message
             End Try
+            ' Under Mono a new font sets the text box back to one line's height until the next layout.
+            PerformLayout()
         End Sub
     End Class
 
