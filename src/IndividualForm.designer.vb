@@ -380,6 +380,7 @@ Partial Class IndividualForm
         '
         'Lanlafen_individualDataGridView
         '
+        Me.Lanlafen_individualDataGridView.AllowUserToAddRows = False
         Me.Lanlafen_individualDataGridView.AllowUserToResizeRows = False
         DataGridViewCellStyle1.BackColor = System.Drawing.Color.WhiteSmoke
         Me.Lanlafen_individualDataGridView.AlternatingRowsDefaultCellStyle = DataGridViewCellStyle1
