@@ -563,6 +563,9 @@ Partial Public Class ExcelClientsDataSet
             Me.columnAddressPostalCode = New Global.System.Data.DataColumn("AddressPostalCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnAddressPostalCode)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnidxlclient}, true))
+            Me.columnidxlclient.AutoIncrement = true
+            Me.columnidxlclient.AutoIncrementSeed = -1
+            Me.columnidxlclient.AutoIncrementStep = -1
             Me.columnidxlclient.AllowDBNull = false
             Me.columnidxlclient.Unique = true
             Me.columnClientCode.MaxLength = 38

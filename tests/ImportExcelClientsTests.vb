@@ -1,0 +1,50 @@
+''' <summary>
+''' File > Import Excel Clients: a workbook's clients land in lanlafen_xlclients, then in
+''' lanlafen_individual.
+''' </summary>
+Public Class ImportExcelClientsTests
+
+    Private Shared ReadOnly Workbook As String = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "data", "clients.xlsx")
+
+    ''' <summary>Runs a step whose handler ends in MsgBox, answering each message box with OK.</summary>
+    Private Sub Answered(ByVal body As Action)
+        Dim closer As New Timer With {.Interval = 100}
+        AddHandler closer.Tick, Sub()
+                                    For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                                        If f.GetType().Name.Contains("MessageBox") Then f.DialogResult = DialogResult.OK
+                                    Next
+                                End Sub
+        closer.Start()
+        Try
+            body()
+        Finally
+            closer.Stop()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub WorkbookClientsLandInHoldingTableThenSelectedOnesInIndividuals()
+        TestDatabase.Execute("DELETE FROM lanlafen_individual WHERE ProviderSubjectNo LIKE 'XL-%'")
+        TestDatabase.Execute("INSERT INTO lanlafen_header (RecordType, ProviderCode, FileReferenceDate) SELECT 'HD', 'XLPC0001', '2026-11-30' FROM DUAL WHERE NOT EXISTS (SELECT 1 FROM lanlafen_header)")
+        Dim f As New SelroZo.ImportExcelClientsForm()
+        Try
+            f.Show()
+            f.ReadWorkbook(Workbook)
+            Assert.Equal(3L, TestDatabase.Scalar("SELECT COUNT(*) FROM lanlafen_xlclients WHERE ClientCode LIKE 'XL-%'"))
+            Assert.Equal("Cruz", TestDatabase.Scalar("SELECT LastName FROM lanlafen_xlclients WHERE ClientCode = 'XL-0002'"))
+
+            f.Lanlafen_xlclientsDataGridView.ClearSelection()
+            f.Lanlafen_xlclientsDataGridView.Rows(1).Selected = True
+            Answered(Sub() f.ImportClients(True))
+            Assert.Equal(1L, TestDatabase.Scalar("SELECT COUNT(*) FROM lanlafen_individual WHERE ProviderSubjectNo LIKE 'XL-%'"))
+            Assert.Equal("Davao City", TestDatabase.Scalar("SELECT Address1City FROM lanlafen_individual WHERE ProviderSubjectNo = 'XL-0002' AND RecordType = 'ID'"))
+
+            Answered(Sub() f.ImportClients(False))
+            Assert.Equal(4L, TestDatabase.Scalar("SELECT COUNT(*) FROM lanlafen_individual WHERE ProviderSubjectNo LIKE 'XL-%'"))
+        Finally
+            f.Close()
+            TestDatabase.Execute("DELETE FROM lanlafen_individual WHERE ProviderSubjectNo LIKE 'XL-%'")
+            TestDatabase.Execute("DELETE FROM lanlafen_xlclients WHERE ClientCode LIKE 'XL-%'")
+        End Try
+    End Sub
+End Class
