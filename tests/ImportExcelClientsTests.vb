@@ -25,7 +25,7 @@ Public Class ImportExcelClientsTests
     <Fact>
     Public Sub WorkbookClientsLandInHoldingTableThenSelectedOnesInIndividuals()
         TestDatabase.Execute("DELETE FROM lanlafen_individual WHERE ProviderSubjectNo LIKE 'XL-%'")
-        TestDatabase.Execute("INSERT INTO lanlafen_header (RecordType, ProviderCode, FileReferenceDate) SELECT 'HD', 'XLPC0001', '2026-11-30' FROM DUAL WHERE NOT EXISTS (SELECT 1 FROM lanlafen_header)")
+        TestDatabase.Execute("INSERT INTO lanlafen_header (RecordType, ProviderCode, FileReferenceDate, Version, SubmissionType, ProviderComments) SELECT 'HD', 'XLPC0001', '2026-11-30', '1.0', '1', 'ZTXL' FROM DUAL WHERE NOT EXISTS (SELECT 1 FROM lanlafen_header)")
         Dim f As New SelroZo.ImportExcelClientsForm()
         Try
             f.Show()
@@ -45,6 +45,7 @@ Public Class ImportExcelClientsTests
             f.Close()
             TestDatabase.Execute("DELETE FROM lanlafen_individual WHERE ProviderSubjectNo LIKE 'XL-%'")
             TestDatabase.Execute("DELETE FROM lanlafen_xlclients WHERE ClientCode LIKE 'XL-%'")
+            TestDatabase.Execute("DELETE FROM lanlafen_header WHERE ProviderComments = 'ZTXL'")
         End Try
     End Sub
 End Class

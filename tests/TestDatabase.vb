@@ -7,7 +7,11 @@
 Public Module TestDatabase
     Public Const AdminPassword As String = "admin"
 
+    <ThreadStatic> Private mWatchdog As Timer
+    <ThreadStatic> Private mOpenDialogs As List(Of Form)
+
     Public Sub SignIn()
+        StartWatchdog()
         Dim vConnBuilder As New MySqlConnectionStringBuilder
         vConnBuilder.Server = "Localhost"
         vConnBuilder.UserID = "admin"
@@ -16,6 +20,24 @@ Public Module TestDatabase
         vConnBuilder.Database = "citrussldb"
         SelroZo.My.MySettings.Default.UserDBConnectionString = vConnBuilder.ConnectionString
         SelroZo.My.MySettings.Default.RunTimeConnectionString = SelroZo.My.MySettings.Default.UserDBConnectionString
+    End Sub
+
+    ''' <summary>
+    ''' A modal dialog that no test answers within ten seconds is closed, so that a test that
+    ''' runs into an unexpected message box fails instead of hanging the run.
+    ''' </summary>
+    Private Sub StartWatchdog()
+        If mWatchdog IsNot Nothing Then Return
+        mOpenDialogs = New List(Of Form)
+        mWatchdog = New Timer With {.Interval = 10000}
+        AddHandler mWatchdog.Tick, Sub()
+                                       Dim open = Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Modal).ToList()
+                                       For Each f In open.Where(Function(d) mOpenDialogs.Contains(d))
+                                           f.Close()
+                                       Next
+                                       mOpenDialogs = open
+                                   End Sub
+        mWatchdog.Start()
     End Sub
 
     ''' <summary>Runs one statement with parameters given as name, value pairs.</summary>
