@@ -24,7 +24,7 @@ Partial Public Class ContractsForm
 
     End Sub
 
-    Private Sub ContractsForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ContractsForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Me.Lanlafen_headerTableAdapter.Fill(Me.Lanlafen_headerDataSet.lanlafen_header)
 
@@ -125,13 +125,13 @@ Partial Public Class ContractsForm
 
     End Sub
 
-    Private Sub ContractsForm_Shown(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ContractsForm_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Shown
         ''set focus on DataGridView
         Lanlafen_inscontractDataGridView.Focus()
         Application.DoEvents()
     End Sub
 
-    Private Sub FindToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub FindToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FindToolStripButton.Click
         'Manually find a specific Subject No
         Dim sFindText As String = ""
         Dim iRecNo As Integer = 0
@@ -158,11 +158,11 @@ Partial Public Class ContractsForm
         Application.DoEvents()
     End Sub
 
-    Private Sub FindTextToolStripTextBox_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub FindTextToolStripTextBox_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FindTextToolStripTextBox.Click
 
     End Sub
 
-    Private Sub FindTextToolStripTextBox_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub FindTextToolStripTextBox_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles FindTextToolStripTextBox.KeyDown
         If e.KeyCode = Keys.Enter Then
             ' Enter always runs the subject-number search, never the contract-number search.
             FindToolStripButton_Click(sender, e)
@@ -171,7 +171,7 @@ Partial Public Class ContractsForm
     End Sub
 
 
-    Private Sub DeleteAllToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub DeleteAllToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DeleteAllToolStripButton.Click
         'Delete ALL Records in Table
         Dim oMysqlconn As MySql.Data.MySqlClient.MySqlConnection
         Dim oMysqlcmd As MySql.Data.MySqlClient.MySqlCommand
@@ -217,7 +217,7 @@ Partial Public Class ContractsForm
         Lanlafen_inscontractDataGridView.Focus()
     End Sub
 
-    Private Sub FindContractNoToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub FindContractNoToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FindContractNoToolStripButton.Click
         'Manually find a specific Contract No
         Dim sFindText As String = ""
         Dim iRecNo As Integer = 0
@@ -241,7 +241,7 @@ Partial Public Class ContractsForm
         Application.DoEvents()
     End Sub
 
-    Private Sub UpdateLoansBalToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub UpdateLoansBalToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UpdateLoansBalToolStripButton.Click
         'Update All Loans, Ref. Date and Outstanding Balances as at Latest Report Date
         If MsgBox("This will Update All Loans on Contract Ref. Date and Outstanding Balances" + vbNewLine + vbNewLine + _
           "Click OK to continue...", MsgBoxStyle.OkCancel + MsgBoxStyle.Exclamation) = MsgBoxResult.Cancel Then

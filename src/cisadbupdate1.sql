@@ -577,6 +577,12 @@ CREATE TABLE IF NOT EXISTS lanlafen_inscontract (
   loan_short_name VARCHAR(15)
 );
 
+CREATE TABLE IF NOT EXISTS lanlafen_loanplus (
+  idloan INT UNSIGNED,
+  loan_balance DECIMAL(15,2),
+  amort_count INT
+);
+
 
 -- Negative events
 

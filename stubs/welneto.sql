@@ -19,6 +19,29 @@ CREATE TABLE IF NOT EXISTS users (
 -- clients (Import Welneto Clients, Individuals)
 
 -- loans (Import Welneto Loans, Contracts' Update Balances)
+CREATE TABLE IF NOT EXISTS amort (
+  idloan INT UNSIGNED NOT NULL
+);
+
+CREATE TABLE IF NOT EXISTS tran (
+  idtran INT UNSIGNED NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  doc_date DATE,
+  posted TINYINT(1) NOT NULL DEFAULT 0,
+  cancelled TINYINT(1) NOT NULL DEFAULT 0
+);
+
+CREATE TABLE IF NOT EXISTS trandet (
+  idtrandet INT UNSIGNED NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  idtran INT UNSIGNED NOT NULL,
+  idgl4 SMALLINT UNSIGNED,
+  debit DECIMAL(15,2) NOT NULL DEFAULT 0,
+  credit DECIMAL(15,2) NOT NULL DEFAULT 0
+);
+
+CREATE TABLE IF NOT EXISTS trandet_loan (
+  idtrandet INT UNSIGNED NOT NULL,
+  idloan INT UNSIGNED NOT NULL
+);
 
 INSERT IGNORE INTO users (user_name, user_login, closed, admin, blocked, password)
   VALUES ('Administrator', 'admin', 0, 1, 0, 'admin');
