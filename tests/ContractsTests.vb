@@ -59,11 +59,11 @@ Public Class ContractsTests
         CleanUp()
         Dim f = OpenForm()
         Try
-            Dim row = CType(f.InsContractsDataSet.lanlafen_inscontract.NewRow(), SelroZo.InsContractsDataSet.lanlafen_inscontractRow)
+            f.BindingNavigatorAddNewItem.PerformClick()
+            Dim row = CType(CType(f.Lanlafen_inscontractBindingSource.Current, DataRowView).Row, SelroZo.InsContractsDataSet.lanlafen_inscontractRow)
             row.ProvContractNo = ContractNo
             row.ProvSubjectNo = "ZT7-SUBJECT"
             row.ContractStartDate = New Date(2024, 3, 1)
-            f.InsContractsDataSet.lanlafen_inscontract.Rows.Add(row)
             Dim t = Answer(DialogResult.OK)
             f.Lanlafen_inscontractBindingNavigatorSaveItem.PerformClick()
             t.Stop()
