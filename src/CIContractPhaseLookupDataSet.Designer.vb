@@ -153,11 +153,7 @@ Partial Public Class CIContractPhaseLookupDataSet
             Me.columndesc_contractphase = New Global.System.Data.DataColumn("desc_contractphase", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columndesc_contractphase)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnidcontractphase}, true))
-            Me.columnidcontractphase.AutoIncrement = true
-            Me.columnidcontractphase.AutoIncrementSeed = -1
-            Me.columnidcontractphase.AutoIncrementStep = -1
             Me.columnidcontractphase.AllowDBNull = false
-            Me.columnidcontractphase.ReadOnly = true
             Me.columnidcontractphase.Unique = true
             Me.columndesc_contractphase.MaxLength = 20
         End Sub

@@ -153,11 +153,7 @@ Partial Public Class CIContractStatusLookupDataSet
             Me.columndesc_cicontractstatus = New Global.System.Data.DataColumn("desc_cicontractstatus", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columndesc_cicontractstatus)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnidcicontractstatus}, true))
-            Me.columnidcicontractstatus.AutoIncrement = true
-            Me.columnidcicontractstatus.AutoIncrementSeed = -1
-            Me.columnidcicontractstatus.AutoIncrementStep = -1
             Me.columnidcicontractstatus.AllowDBNull = false
-            Me.columnidcicontractstatus.ReadOnly = true
             Me.columnidcicontractstatus.Unique = true
             Me.columndesc_cicontractstatus.MaxLength = 80
         End Sub

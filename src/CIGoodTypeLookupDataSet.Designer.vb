@@ -153,11 +153,7 @@ Partial Public Class CIGoodTypeLookupDataSet
             Me.columndesc_goodtype = New Global.System.Data.DataColumn("desc_goodtype", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columndesc_goodtype)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnidgoodtype}, true))
-            Me.columnidgoodtype.AutoIncrement = true
-            Me.columnidgoodtype.AutoIncrementSeed = -1
-            Me.columnidgoodtype.AutoIncrementStep = -1
             Me.columnidgoodtype.AllowDBNull = false
-            Me.columnidgoodtype.ReadOnly = true
             Me.columnidgoodtype.Unique = true
             Me.columndesc_goodtype.MaxLength = 50
         End Sub

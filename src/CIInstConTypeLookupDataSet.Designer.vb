@@ -153,11 +153,7 @@ Partial Public Class CIInstConTypeLookupDataSet
             Me.columndesc_instcontype = New Global.System.Data.DataColumn("desc_instcontype", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columndesc_instcontype)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnidinstallmentcontracttype}, true))
-            Me.columnidinstallmentcontracttype.AutoIncrement = true
-            Me.columnidinstallmentcontracttype.AutoIncrementSeed = -1
-            Me.columnidinstallmentcontracttype.AutoIncrementStep = -1
             Me.columnidinstallmentcontracttype.AllowDBNull = false
-            Me.columnidinstallmentcontracttype.ReadOnly = true
             Me.columnidinstallmentcontracttype.Unique = true
             Me.columndesc_instcontype.MaxLength = 30
         End Sub

@@ -153,11 +153,7 @@ Partial Public Class CINewUsedLookupDataSet
             Me.columndesc_newused = New Global.System.Data.DataColumn("desc_newused", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columndesc_newused)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnidnewused}, true))
-            Me.columnidnewused.AutoIncrement = true
-            Me.columnidnewused.AutoIncrementSeed = -1
-            Me.columnidnewused.AutoIncrementStep = -1
             Me.columnidnewused.AllowDBNull = false
-            Me.columnidnewused.ReadOnly = true
             Me.columnidnewused.Unique = true
             Me.columndesc_newused.MaxLength = 10
         End Sub

@@ -153,11 +153,7 @@ Partial Public Class CIOverdueDaysLookupDataSet
             Me.columndesc_overduedays = New Global.System.Data.DataColumn("desc_overduedays", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columndesc_overduedays)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnidoverduedays}, true))
-            Me.columnidoverduedays.AutoIncrement = true
-            Me.columnidoverduedays.AutoIncrementSeed = -1
-            Me.columnidoverduedays.AutoIncrementStep = -1
             Me.columnidoverduedays.AllowDBNull = false
-            Me.columnidoverduedays.ReadOnly = true
             Me.columnidoverduedays.Unique = true
             Me.columndesc_overduedays.MaxLength = 50
         End Sub

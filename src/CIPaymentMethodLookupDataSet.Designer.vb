@@ -153,11 +153,7 @@ Partial Public Class CIPaymentMethodLookupDataSet
             Me.columndesc_paymentmethod = New Global.System.Data.DataColumn("desc_paymentmethod", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columndesc_paymentmethod)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnidpaymentmethod}, true))
-            Me.columnidpaymentmethod.AutoIncrement = true
-            Me.columnidpaymentmethod.AutoIncrementSeed = -1
-            Me.columnidpaymentmethod.AutoIncrementStep = -1
             Me.columnidpaymentmethod.AllowDBNull = false
-            Me.columnidpaymentmethod.ReadOnly = true
             Me.columnidpaymentmethod.Unique = true
             Me.columndesc_paymentmethod.MaxLength = 50
         End Sub

@@ -153,11 +153,7 @@ Partial Public Class CIPaymentPeriodLookupDataSet
             Me.columndesc_paymentperiodicity = New Global.System.Data.DataColumn("desc_paymentperiodicity", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columndesc_paymentperiodicity)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnidpaymentperiodicity}, true))
-            Me.columnidpaymentperiodicity.AutoIncrement = true
-            Me.columnidpaymentperiodicity.AutoIncrementSeed = -1
-            Me.columnidpaymentperiodicity.AutoIncrementStep = -1
             Me.columnidpaymentperiodicity.AllowDBNull = false
-            Me.columnidpaymentperiodicity.ReadOnly = true
             Me.columnidpaymentperiodicity.Unique = true
             Me.columndesc_paymentperiodicity.MaxLength = 50
         End Sub

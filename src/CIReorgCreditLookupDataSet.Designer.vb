@@ -153,11 +153,7 @@ Partial Public Class CIReorgCreditLookupDataSet
             Me.columndesc_cireorgcredit = New Global.System.Data.DataColumn("desc_cireorgcredit", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columndesc_cireorgcredit)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnidcireorgcredit}, true))
-            Me.columnidcireorgcredit.AutoIncrement = true
-            Me.columnidcireorgcredit.AutoIncrementSeed = -1
-            Me.columnidcireorgcredit.AutoIncrementStep = -1
             Me.columnidcireorgcredit.AllowDBNull = false
-            Me.columnidcireorgcredit.ReadOnly = true
             Me.columnidcireorgcredit.Unique = true
             Me.columndesc_cireorgcredit.MaxLength = 200
         End Sub

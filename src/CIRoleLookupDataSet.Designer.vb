@@ -153,11 +153,7 @@ Partial Public Class CIRoleLookupDataSet
             Me.columndesc_cirole = New Global.System.Data.DataColumn("desc_cirole", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columndesc_cirole)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnidcirole}, true))
-            Me.columnidcirole.AutoIncrement = true
-            Me.columnidcirole.AutoIncrementSeed = -1
-            Me.columnidcirole.AutoIncrementStep = -1
             Me.columnidcirole.AllowDBNull = false
-            Me.columnidcirole.ReadOnly = true
             Me.columnidcirole.Unique = true
             Me.columndesc_cirole.MaxLength = 20
         End Sub

@@ -153,11 +153,7 @@ Partial Public Class CITransTypeLookupDataSet
             Me.columndesc_txntype = New Global.System.Data.DataColumn("desc_txntype", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columndesc_txntype)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnidtxntype}, true))
-            Me.columnidtxntype.AutoIncrement = true
-            Me.columnidtxntype.AutoIncrementSeed = -1
-            Me.columnidtxntype.AutoIncrementStep = -1
             Me.columnidtxntype.AllowDBNull = false
-            Me.columnidtxntype.ReadOnly = true
             Me.columnidtxntype.Unique = true
             Me.columndesc_txntype.MaxLength = 50
         End Sub

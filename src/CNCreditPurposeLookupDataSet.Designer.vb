@@ -153,11 +153,7 @@ Partial Public Class CNCreditPurposeLookupDataSet
             Me.columndesc_creditpurpose = New Global.System.Data.DataColumn("desc_creditpurpose", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columndesc_creditpurpose)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnidcreditpurpose}, true))
-            Me.columnidcreditpurpose.AutoIncrement = true
-            Me.columnidcreditpurpose.AutoIncrementSeed = -1
-            Me.columnidcreditpurpose.AutoIncrementStep = -1
             Me.columnidcreditpurpose.AllowDBNull = false
-            Me.columnidcreditpurpose.ReadOnly = true
             Me.columnidcreditpurpose.Unique = true
             Me.columndesc_creditpurpose.MaxLength = 120
         End Sub

@@ -153,11 +153,7 @@ Partial Public Class CNGteeCustTypeLookupDataSet
             Me.columndesc_gteecustomertype = New Global.System.Data.DataColumn("desc_gteecustomertype", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columndesc_gteecustomertype)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnidgteecustomertype}, true))
-            Me.columnidgteecustomertype.AutoIncrement = true
-            Me.columnidgteecustomertype.AutoIncrementSeed = -1
-            Me.columnidgteecustomertype.AutoIncrementStep = -1
             Me.columnidgteecustomertype.AllowDBNull = false
-            Me.columnidgteecustomertype.ReadOnly = true
             Me.columnidgteecustomertype.Unique = true
             Me.columndesc_gteecustomertype.MaxLength = 10
         End Sub

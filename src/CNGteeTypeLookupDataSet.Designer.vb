@@ -153,11 +153,7 @@ Partial Public Class CNGteeTypeLookupDataSet
             Me.columndesc_guarantees = New Global.System.Data.DataColumn("desc_guarantees", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columndesc_guarantees)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnidguarantees}, true))
-            Me.columnidguarantees.AutoIncrement = true
-            Me.columnidguarantees.AutoIncrementSeed = -1
-            Me.columnidguarantees.AutoIncrementStep = -1
             Me.columnidguarantees.AllowDBNull = false
-            Me.columnidguarantees.ReadOnly = true
             Me.columnidguarantees.Unique = true
             Me.columndesc_guarantees.MaxLength = 100
         End Sub
