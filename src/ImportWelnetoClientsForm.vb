@@ -42,11 +42,13 @@ Partial Public Class ImportWelnetoClientsForm
     Friend WithEvents ActiveClientsOnlyCheckBox As System.Windows.Forms.CheckBox
     Friend WithEvents ClientsWithLoansOnlyCheckBox As System.Windows.Forms.CheckBox
 
+    Private mbCancelProcess As Boolean    'flag, process cancelled
+
     Private Sub ClientBindingNavigatorSaveItem_Click(ByVal sender As Object, ByVal e As EventArgs)
 
     End Sub
 
-    Private Sub ImportWelnetoClientsForm_Load(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ImportWelnetoClientsForm_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         ' The header table is filled before the client table. If either Fill throws, the steps
         ' after it never run, so a failed header load also leaves the client list empty.
@@ -66,6 +68,104 @@ Partial Public Class ImportWelnetoClientsForm
         ' including those raised by closing, before this click handler returns.
         Application.DoEvents()
 
+    End Sub
+
+    Private Sub ImportClientsToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ImportClientsToolStripButton.Click
+        'Import all clients listed in the grid
+        Dim oClientRows As New List(Of WelnetoClientsDataSet.clientRow)
+        For Each oRowView As DataRowView In ClientBindingSource
+            oClientRows.Add(CType(oRowView.Row, WelnetoClientsDataSet.clientRow))
+        Next
+        ImportClients(oClientRows)
+    End Sub
+
+    Private Sub ImpSelOnlyToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ImpSelOnlyToolStripButton.Click
+        'Import only the clients whose rows have a selected cell
+        Dim oClientRows As New List(Of WelnetoClientsDataSet.clientRow)
+        Dim oClientRow As WelnetoClientsDataSet.clientRow
+        For Each oCell As DataGridViewCell In ClientDataGridView.SelectedCells
+            oClientRow = CType(CType(oCell.OwningRow.DataBoundItem, DataRowView).Row, WelnetoClientsDataSet.clientRow)
+            If Not oClientRows.Contains(oClientRow) Then oClientRows.Add(oClientRow)
+        Next
+        ImportClients(oClientRows)
+    End Sub
+
+    Private Sub CancelToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CancelToolStripButton.Click
+        mbCancelProcess = True
+    End Sub
+
+    ''' <summary>
+    ''' Copies the given Welneto clients into lanlafen_individual, keeping idclient: record type
+    ''' "ID", provider code and subject reference date from the LANLAFEN header.
+    ''' </summary>
+    Private Sub ImportClients(ByVal oClientRows As List(Of WelnetoClientsDataSet.clientRow))
+        Dim oHeaderRow As lanlafen_headerDataSet.lanlafen_headerRow
+        Dim oIndividualTableAdapter As New IndividualDataSetTableAdapters.lanlafen_individualTableAdapter
+        Dim iRecCount As Integer = oClientRows.Count
+        Dim iProgCnt As Integer
+        Dim iImported As Integer = 0
+
+        If LanlafenHeaderBindingSource.Current Is Nothing Then
+            MsgBox("No LANLAFEN Header record!", MsgBoxStyle.Exclamation)
+            Exit Sub
+        End If
+        oHeaderRow = CType((LanlafenHeaderBindingSource.Current), DataRowView).Row
+
+        ImportClientsToolStripButton.Enabled = False
+        ImpSelOnlyToolStripButton.Enabled = False
+        CloseToolStripButton.Enabled = False
+        ToolStripSeparator1.Visible = True
+        CancelToolStripButton.Visible = True
+        Main.AppProgressBar.Value = 0
+        Main.AppProgressBar.Visible = True
+        mbCancelProcess = False
+
+        For Each oClient As WelnetoClientsDataSet.clientRow In oClientRows
+            iProgCnt = CInt(Int((iImported + 1) / iRecCount * 100))
+            Main.AppStatusLabel.Text = "Importing Clients...  " & iProgCnt & "%"
+            Main.AppProgressBar.Step = iProgCnt - Main.AppProgressBar.Value
+            Main.AppProgressBar.PerformStep()
+            My.Application.DoEvents()
+
+            If mbCancelProcess = True Then
+                If (MsgBox("Cancel Import Clients process?", MsgBoxStyle.YesNo + MsgBoxStyle.Question _
+                    + MsgBoxStyle.DefaultButton2)) = MsgBoxResult.Yes Then
+
+                    Exit For
+                End If
+                mbCancelProcess = False
+            End If
+
+            'idclient, record type, provider/branch code, reference date, subject no, title, names
+            With oClient
+                oIndividualTableAdapter.Insert(.idclient, "ID", oHeaderRow.ProviderCode, Nothing, oHeaderRow.FileReferenceDate, _
+                    .client_code, Nothing, If(.IsfirstnameNull, Nothing, .firstname), If(.IslastnameNull, Nothing, .lastname), _
+                    If(.IsmidnameNull, Nothing, .midname), Nothing, Nothing, Nothing, Nothing, _
+                    If(.IsbirthdateNull, New Date?, .birthdate), Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, _
+                    Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, _
+                    Trim(If(.IsstreetNull, "", .street) & " " & If(.IstownNull, "", .town) & " " & If(.IscityNull, "", .city)), _
+                    Nothing, Nothing, Nothing, Nothing, If(.IscityNull, Nothing, .city), Nothing, Nothing, Nothing, Nothing, _
+                    Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, _
+                    Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, _
+                    Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, _
+                    Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, _
+                    Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, _
+                    Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, _
+                    Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, _
+                    Nothing, Nothing, Nothing, Nothing)
+            End With
+            iImported = iImported + 1
+        Next
+
+        MsgBox(iImported & " Clients imported successfully!", MsgBoxStyle.Information)
+        ToolStripSeparator1.Visible = False
+        CancelToolStripButton.Visible = False
+        Main.AppStatusLabel.Text = "Ready"
+        Main.AppProgressBar.Visible = False
+        ImportClientsToolStripButton.Enabled = True
+        ImpSelOnlyToolStripButton.Enabled = True
+        CloseToolStripButton.Enabled = True
+        Application.DoEvents()
     End Sub
 
 End Class

@@ -602,6 +602,13 @@ CREATE TABLE IF NOT EXISTS lanlafen_negaevents (
 );
 
 -- Imports
+CREATE TABLE IF NOT EXISTS lanlafen_loantypes (
+  idloantype INT UNSIGNED NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  idgl4 INT UNSIGNED,
+  glshortname VARCHAR(15),
+  idinstallmentcontracttype INT UNSIGNED,
+  gl4_code VARCHAR(8)
+);
 
 -- Views: the display queries join the same lookup table again under these names
 CREATE OR REPLACE VIEW lanlafen_id_country2 AS SELECT * FROM lanlafen_id_country;
