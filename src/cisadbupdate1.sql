@@ -36,7 +36,7 @@ CREATE TABLE IF NOT EXISTS lanlafen_id_addresstype (
 
 CREATE TABLE IF NOT EXISTS lanlafen_id_annualmonthly (
   idannualmonthly INT UNSIGNED NOT NULL AUTO_INCREMENT PRIMARY KEY,
-  val_annualmonthly VARCHAR(1),
+  val_annualmonthly CHAR(1),
   desc_annualmonthly VARCHAR(10)
 );
 
@@ -609,6 +609,27 @@ CREATE TABLE IF NOT EXISTS lanlafen_loantypes (
   idinstallmentcontracttype INT UNSIGNED,
   gl4_code VARCHAR(8)
 );
+CREATE TABLE IF NOT EXISTS lanlafen_xlclients (
+  idxlclient INT UNSIGNED NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  ClientCode VARCHAR(38),
+  ClientName VARCHAR(200),
+  FirstName VARCHAR(70),
+  LastName VARCHAR(70),
+  MiddleName VARCHAR(70),
+  SuffixName VARCHAR(40),
+  Gender VARCHAR(10),
+  DateOfBirth DATE,
+  CivilStatus VARCHAR(20),
+  AddressFullAddress VARCHAR(400),
+  AddressStreetNo VARCHAR(100),
+  AddressSubdivision VARCHAR(100),
+  AddressBarangay VARCHAR(60),
+  AddressCity VARCHAR(50),
+  AddressProvince VARCHAR(50),
+  AddressCountry VARCHAR(20),
+  AddressPostalCode VARCHAR(4)
+);
+
 
 -- Views: the display queries join the same lookup table again under these names
 CREATE OR REPLACE VIEW lanlafen_id_country2 AS SELECT * FROM lanlafen_id_country;
