@@ -608,6 +608,13 @@ CREATE TABLE IF NOT EXISTS lanlafen_negaevents (
 );
 
 -- Imports
+CREATE TABLE IF NOT EXISTS lanlafen_loantypes (
+  idloantype INT UNSIGNED NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  idgl4 INT UNSIGNED,
+  glshortname VARCHAR(15),
+  idinstallmentcontracttype INT UNSIGNED,
+  gl4_code VARCHAR(8)
+);
 CREATE TABLE IF NOT EXISTS lanlafen_xlclients (
   idxlclient INT UNSIGNED NOT NULL AUTO_INCREMENT PRIMARY KEY,
   ClientCode VARCHAR(38),
