@@ -153,11 +153,7 @@ Partial Public Class AnnualMonthlyLookupDataSet
             Me.columndesc_annualmonthly = New Global.System.Data.DataColumn("desc_annualmonthly", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columndesc_annualmonthly)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnidannualmonthly}, true))
-            Me.columnidannualmonthly.AutoIncrement = true
-            Me.columnidannualmonthly.AutoIncrementSeed = -1
-            Me.columnidannualmonthly.AutoIncrementStep = -1
             Me.columnidannualmonthly.AllowDBNull = false
-            Me.columnidannualmonthly.ReadOnly = true
             Me.columnidannualmonthly.Unique = true
             Me.columndesc_annualmonthly.MaxLength = 10
         End Sub

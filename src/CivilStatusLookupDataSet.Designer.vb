@@ -153,11 +153,7 @@ Partial Public Class CivilStatusLookupDataSet
             Me.columndesc_civilstatus = New Global.System.Data.DataColumn("desc_civilstatus", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columndesc_civilstatus)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnidcivilstatus}, true))
-            Me.columnidcivilstatus.AutoIncrement = true
-            Me.columnidcivilstatus.AutoIncrementSeed = -1
-            Me.columnidcivilstatus.AutoIncrementStep = -1
             Me.columnidcivilstatus.AllowDBNull = false
-            Me.columnidcivilstatus.ReadOnly = true
             Me.columnidcivilstatus.Unique = true
             Me.columndesc_civilstatus.MaxLength = 20
         End Sub

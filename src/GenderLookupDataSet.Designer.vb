@@ -153,11 +153,7 @@ Partial Public Class GenderLookupDataSet
             Me.columndesc_gender = New Global.System.Data.DataColumn("desc_gender", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columndesc_gender)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnidgender}, true))
-            Me.columnidgender.AutoIncrement = true
-            Me.columnidgender.AutoIncrementSeed = -1
-            Me.columnidgender.AutoIncrementStep = -1
             Me.columnidgender.AllowDBNull = false
-            Me.columnidgender.ReadOnly = true
             Me.columnidgender.Unique = true
             Me.columndesc_gender.MaxLength = 10
         End Sub

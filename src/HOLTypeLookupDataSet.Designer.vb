@@ -153,11 +153,7 @@ Partial Public Class HOLTypeLookupDataSet
             Me.columndesc_holtype = New Global.System.Data.DataColumn("desc_holtype", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columndesc_holtype)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnidholtype}, true))
-            Me.columnidholtype.AutoIncrement = true
-            Me.columnidholtype.AutoIncrementSeed = -1
-            Me.columnidholtype.AutoIncrementStep = -1
             Me.columnidholtype.AllowDBNull = false
-            Me.columnidholtype.ReadOnly = true
             Me.columnidholtype.Unique = true
             Me.columndesc_holtype.MaxLength = 10
         End Sub

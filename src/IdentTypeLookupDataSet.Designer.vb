@@ -153,11 +153,7 @@ Partial Public Class IdentTypeLookupDataSet
             Me.columndesc_idtype = New Global.System.Data.DataColumn("desc_idtype", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columndesc_idtype)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnididenttype}, true))
-            Me.columnididenttype.AutoIncrement = true
-            Me.columnididenttype.AutoIncrementSeed = -1
-            Me.columnididenttype.AutoIncrementStep = -1
             Me.columnididenttype.AllowDBNull = false
-            Me.columnididenttype.ReadOnly = true
             Me.columnididenttype.Unique = true
             Me.columndesc_idtype.MaxLength = 30
         End Sub

@@ -153,11 +153,7 @@ Partial Public Class LANLAFENIndividualLookupDataSet
             Me.columnSelClientName = New Global.System.Data.DataColumn("SelClientName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnSelClientName)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnidindividual}, true))
-            Me.columnidindividual.AutoIncrement = true
-            Me.columnidindividual.AutoIncrementSeed = -1
-            Me.columnidindividual.AutoIncrementStep = -1
             Me.columnidindividual.AllowDBNull = false
-            Me.columnidindividual.ReadOnly = true
             Me.columnidindividual.Unique = true
             Me.columnSelClientName.MaxLength = 212
         End Sub

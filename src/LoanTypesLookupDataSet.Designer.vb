@@ -165,11 +165,7 @@ Partial Public Class LoanTypesLookupDataSet
             Me.columnglshortname = New Global.System.Data.DataColumn("glshortname", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnglshortname)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnidloantype}, true))
-            Me.columnidloantype.AutoIncrement = true
-            Me.columnidloantype.AutoIncrementSeed = -1
-            Me.columnidloantype.AutoIncrementStep = -1
             Me.columnidloantype.AllowDBNull = false
-            Me.columnidloantype.ReadOnly = true
             Me.columnidloantype.Unique = true
             Me.columnglshortname.MaxLength = 15
         End Sub

@@ -153,11 +153,7 @@ Partial Public Class NEEventStatusLookupDataSet
             Me.columndesc_eventstatus = New Global.System.Data.DataColumn("desc_eventstatus", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columndesc_eventstatus)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnideventstatus}, true))
-            Me.columnideventstatus.AutoIncrement = true
-            Me.columnideventstatus.AutoIncrementSeed = -1
-            Me.columnideventstatus.AutoIncrementStep = -1
             Me.columnideventstatus.AllowDBNull = false
-            Me.columnideventstatus.ReadOnly = true
             Me.columnideventstatus.Unique = true
             Me.columndesc_eventstatus.MaxLength = 20
         End Sub

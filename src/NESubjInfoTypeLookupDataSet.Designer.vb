@@ -153,11 +153,7 @@ Partial Public Class NESubjInfoTypeLookupDataSet
             Me.columndesc_subjectinfotype = New Global.System.Data.DataColumn("desc_subjectinfotype", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columndesc_subjectinfotype)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnidsubjectinfotype}, true))
-            Me.columnidsubjectinfotype.AutoIncrement = true
-            Me.columnidsubjectinfotype.AutoIncrementSeed = -1
-            Me.columnidsubjectinfotype.AutoIncrementStep = -1
             Me.columnidsubjectinfotype.AllowDBNull = false
-            Me.columnidsubjectinfotype.ReadOnly = true
             Me.columnidsubjectinfotype.Unique = true
             Me.columndesc_subjectinfotype.MaxLength = 100
         End Sub

@@ -153,11 +153,7 @@ Partial Public Class PSICLookupDataSet
             Me.columndesc_psic = New Global.System.Data.DataColumn("desc_psic", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columndesc_psic)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnidpsic}, true))
-            Me.columnidpsic.AutoIncrement = true
-            Me.columnidpsic.AutoIncrementSeed = -1
-            Me.columnidpsic.AutoIncrementStep = -1
             Me.columnidpsic.AllowDBNull = false
-            Me.columnidpsic.ReadOnly = true
             Me.columnidpsic.Unique = true
             Me.columndesc_psic.MaxLength = 200
         End Sub

@@ -153,11 +153,7 @@ Partial Public Class PSOCLookupDataSet
             Me.columndesc_psoc = New Global.System.Data.DataColumn("desc_psoc", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columndesc_psoc)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnidpsoc}, true))
-            Me.columnidpsoc.AutoIncrement = true
-            Me.columnidpsoc.AutoIncrementSeed = -1
-            Me.columnidpsoc.AutoIncrementStep = -1
             Me.columnidpsoc.AllowDBNull = false
-            Me.columnidpsoc.ReadOnly = true
             Me.columnidpsoc.Unique = true
             Me.columndesc_psoc.MaxLength = 100
         End Sub

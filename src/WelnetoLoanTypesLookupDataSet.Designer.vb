@@ -153,11 +153,7 @@ Partial Public Class WelnetoLoanTypesLookupDataSet
             Me.columnshort_name = New Global.System.Data.DataColumn("short_name", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnshort_name)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnidgl4}, true))
-            Me.columnidgl4.AutoIncrement = true
-            Me.columnidgl4.AutoIncrementSeed = -1
-            Me.columnidgl4.AutoIncrementStep = -1
             Me.columnidgl4.AllowDBNull = false
-            Me.columnidgl4.ReadOnly = true
             Me.columnidgl4.Unique = true
             Me.columnshort_name.MaxLength = 15
         End Sub

@@ -11,61 +11,9 @@ CREATE TABLE IF NOT EXISTS users (
   user_name VARCHAR(50) NOT NULL,
   user_login VARCHAR(16) NOT NULL UNIQUE,
   closed TINYINT(1) NOT NULL DEFAULT 0,
-  diminishing TINYINT(1) NOT NULL DEFAULT 0,
-  addon TINYINT(1) NOT NULL DEFAULT 0,
-  deducted TINYINT(1) NOT NULL DEFAULT 0,
-  posted TINYINT(1) NOT NULL DEFAULT 0,
-  cancelled TINYINT(1) NOT NULL DEFAULT 0,
-  last_update DATE NOT NULL DEFAULT '2000-01-01',
-  date_created DATE NOT NULL DEFAULT '2000-01-01',
-  loan_status VARCHAR(1),
-  loan_balance DECIMAL(15,2) NOT NULL DEFAULT 0,
-  interest_forward DECIMAL(15,2) NOT NULL DEFAULT 0,
-  service_forward DECIMAL(15,2) NOT NULL DEFAULT 0,
-  declining TINYINT(1) NOT NULL DEFAULT 0,
-  payroll TINYINT(1) NOT NULL DEFAULT 0,
-  total_loan_amount DECIMAL(15,2),
-  salary DECIMAL(15,2),
-  payslip_deduction DECIMAL(15,2),
-  service_add_on TINYINT(1) NOT NULL DEFAULT 0,
-  service_amount DECIMAL(15,2),
-  idtran INT UNSIGNED,
-  share_amort DECIMAL(15,2),
-  savings_amort DECIMAL(15,2)
-);
-CREATE TABLE IF NOT EXISTS gl4 (
-  idgl4 SMALLINT UNSIGNED NOT NULL AUTO_INCREMENT PRIMARY KEY,
-  gl4_code VARCHAR(8),
-  short_name VARCHAR(15),
-  debit TINYINT(1) NOT NULL DEFAULT 0,
-  subsidiary TINYINT(1) NOT NULL DEFAULT 0,
-  account TINYINT(1) NOT NULL DEFAULT 0
-);
-CREATE TABLE IF NOT EXISTS modepayment (
-  idmodepayment TINYINT UNSIGNED NOT NULL AUTO_INCREMENT PRIMARY KEY,
-  modepayment VARCHAR(12)
-);
-CREATE TABLE IF NOT EXISTS doc_num (
-  iddoc_num INT UNSIGNED NOT NULL AUTO_INCREMENT PRIMARY KEY,
-  doc_number VARCHAR(10)
-);
-  closed TINYINT(1) NOT NULL DEFAULT 0,
   admin TINYINT(1) NOT NULL DEFAULT 0,
   blocked TINYINT(1) NOT NULL DEFAULT 0,
   password VARCHAR(45) NOT NULL
-);
-CREATE TABLE IF NOT EXISTS client_category (
-  idclient_category INT UNSIGNED NOT NULL AUTO_INCREMENT PRIMARY KEY,
-  client_category VARCHAR(45)
-);
-CREATE TABLE IF NOT EXISTS civil_status (
-  idcivil_status INT UNSIGNED NOT NULL AUTO_INCREMENT PRIMARY KEY,
-  civil_status VARCHAR(45)
-);
-CREATE TABLE IF NOT EXISTS gender (
-  idgender INT UNSIGNED NOT NULL AUTO_INCREMENT PRIMARY KEY,
-  gender VARCHAR(45)
-);
 );
 
 -- clients (Import Welneto Clients, Individuals)
@@ -137,6 +85,17 @@ CREATE TABLE IF NOT EXISTS client (
   date_change_status DATE,
   idcollector INT UNSIGNED
 );
+CREATE TABLE IF NOT EXISTS gender (
+  idgender INT UNSIGNED NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  gender VARCHAR(45)
+);
+CREATE TABLE IF NOT EXISTS civil_status (
+  idcivil_status INT UNSIGNED NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  civil_status VARCHAR(45)
+);
+CREATE TABLE IF NOT EXISTS client_category (
+  idclient_category INT UNSIGNED NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  client_category VARCHAR(45)
 );
 
 -- loans (Import Welneto Loans, Contracts' Update Balances)
@@ -167,21 +126,55 @@ CREATE TABLE IF NOT EXISTS loan (
   released TINYINT(1) NOT NULL DEFAULT 0,
   restructured TINYINT(1) NOT NULL DEFAULT 0,
   litigation TINYINT(1) NOT NULL DEFAULT 0,
+  closed TINYINT(1) NOT NULL DEFAULT 0,
+  diminishing TINYINT(1) NOT NULL DEFAULT 0,
+  addon TINYINT(1) NOT NULL DEFAULT 0,
+  deducted TINYINT(1) NOT NULL DEFAULT 0,
+  posted TINYINT(1) NOT NULL DEFAULT 0,
+  cancelled TINYINT(1) NOT NULL DEFAULT 0,
+  last_update DATE NOT NULL DEFAULT '2000-01-01',
+  date_created DATE NOT NULL DEFAULT '2000-01-01',
+  loan_status VARCHAR(1),
+  loan_balance DECIMAL(15,2) NOT NULL DEFAULT 0,
+  interest_forward DECIMAL(15,2) NOT NULL DEFAULT 0,
+  service_forward DECIMAL(15,2) NOT NULL DEFAULT 0,
+  declining TINYINT(1) NOT NULL DEFAULT 0,
+  payroll TINYINT(1) NOT NULL DEFAULT 0,
+  total_loan_amount DECIMAL(15,2),
+  salary DECIMAL(15,2),
+  payslip_deduction DECIMAL(15,2),
+  service_add_on TINYINT(1) NOT NULL DEFAULT 0,
+  service_amount DECIMAL(15,2),
+  idtran INT UNSIGNED,
+  share_amort DECIMAL(15,2),
+  savings_amort DECIMAL(15,2)
+);
+CREATE TABLE IF NOT EXISTS doc_num (
+  iddoc_num INT UNSIGNED NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  doc_number VARCHAR(10)
+);
+CREATE TABLE IF NOT EXISTS modepayment (
+  idmodepayment TINYINT UNSIGNED NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  modepayment VARCHAR(12)
+);
+CREATE TABLE IF NOT EXISTS gl4 (
+  idgl4 SMALLINT UNSIGNED NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  gl4_code VARCHAR(8),
+  short_name VARCHAR(15),
+  debit TINYINT(1) NOT NULL DEFAULT 0,
+  subsidiary TINYINT(1) NOT NULL DEFAULT 0,
+  account TINYINT(1) NOT NULL DEFAULT 0
+);
 CREATE TABLE IF NOT EXISTS amort (
   idamort INT UNSIGNED NOT NULL AUTO_INCREMENT PRIMARY KEY,
   idloan INT UNSIGNED NOT NULL
 );
-);
-
 CREATE TABLE IF NOT EXISTS tran (
   idtran INT UNSIGNED NOT NULL AUTO_INCREMENT PRIMARY KEY,
   doc_date DATE,
   posted TINYINT(1) NOT NULL DEFAULT 0,
-  posted TINYINT(1) NOT NULL DEFAULT 0,
   cancelled TINYINT(1) NOT NULL DEFAULT 0
 );
-);
-
 CREATE TABLE IF NOT EXISTS trandet (
   idtrandet INT UNSIGNED NOT NULL AUTO_INCREMENT PRIMARY KEY,
   idtran INT UNSIGNED NOT NULL,
@@ -189,7 +182,6 @@ CREATE TABLE IF NOT EXISTS trandet (
   debit DECIMAL(15,2) NOT NULL DEFAULT 0,
   credit DECIMAL(15,2) NOT NULL DEFAULT 0
 );
-
 CREATE TABLE IF NOT EXISTS trandet_loan (
   idtrandet INT UNSIGNED NOT NULL,
   idloan INT UNSIGNED NOT NULL

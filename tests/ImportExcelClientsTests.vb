@@ -4,7 +4,7 @@
 ''' </summary>
 Public Class ImportExcelClientsTests
 
-    Private Shared ReadOnly Workbook As String = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "data", "clients.xlsx")
+    Private Shared ReadOnly Workbook As String = IO.Path.Combine(IO.Path.GetDirectoryName(GetType(ImportExcelClientsTests).Assembly.Location), "data", "clients.xlsx")
 
     ''' <summary>Runs a step whose handler ends in MsgBox, answering each message box with OK.</summary>
     Private Sub Answered(ByVal body As Action)
