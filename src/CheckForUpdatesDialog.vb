@@ -169,7 +169,9 @@ Public Class CheckForUpdatesDialog
 
     Private Function IsInsideFolder(ByVal baseFolder As String, ByVal fileName As String) As Boolean
         Try
-            Dim lsBase As String = Path.GetFullPath(baseFolder)
+            ' Mono turns backslashes into slashes only in a rooted path, as lsFull is below, so the
+            ' base is rooted first and then made full the same way.
+            Dim lsBase As String = Path.GetFullPath(Path.GetFullPath(baseFolder))
             If Not lsBase.EndsWith(Path.DirectorySeparatorChar.ToString()) Then
                 lsBase = lsBase + Path.DirectorySeparatorChar
             End If

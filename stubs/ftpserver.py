@@ -33,5 +33,17 @@ class AnyLogin(DummyAuthorizer):
         return "Goodbye."
 
 
-FTPHandler.authorizer = AnyLogin()
-FTPServer(("127.0.0.1", 21), FTPHandler).serve_forever()
+class Handler(FTPHandler):
+    authorizer = AnyLogin()
+
+    def ftp_SIZE(self, path):
+        # The update check asks SIZE before any TYPE; answer it in ASCII mode too, with the size
+        # on disk.
+        current, self._current_type = self._current_type, "i"
+        try:
+            FTPHandler.ftp_SIZE(self, path)
+        finally:
+            self._current_type = current
+
+
+FTPServer(("127.0.0.1", 21), Handler).serve_forever()

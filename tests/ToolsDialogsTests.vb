@@ -1,0 +1,139 @@
+''' <summary>
+''' Tools > Backup and Restore, Setup LANLAFEN Database, Help > Check for Updates and Product
+''' Activation, each through its dialog and the stand-ins of stubs/ that .ci/db sets up.
+''' </summary>
+Public Class ToolsDialogsTests
+
+    ''' <summary>Runs action while every message box is answered OK; gives their texts.</summary>
+    Private Function Answered(ByVal action As Action) As List(Of String)
+        Dim said As New List(Of String)
+        Dim timer As New Timer With {.Interval = 100}
+        AddHandler timer.Tick,
+            Sub()
+                For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                    If f.GetType().Name = "MessageBoxForm" AndAlso f.Visible Then
+                        said.Add(CStr(f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f)))
+                        f.DialogResult = DialogResult.OK
+                    ElseIf TypeOf f Is SelroZo.EnterPasswordDialog AndAlso f.Visible AndAlso f.Enabled Then
+                        Dim password = DirectCast(f, SelroZo.EnterPasswordDialog)
+                        password.PasswordTextBox.Text = "guess"
+                        password.BeginInvoke(New Action(AddressOf password.OK_Button.PerformClick))
+                    End If
+                Next
+            End Sub
+        timer.Start()
+        Try
+            action()
+        Finally
+            timer.Dispose()
+        End Try
+        Return said
+    End Function
+
+    Private Sub Pump(ByVal done As Func(Of Boolean))
+        Dim until = Now.AddSeconds(30)
+        Do Until done() OrElse Now > until
+            Application.DoEvents()
+            Threading.Thread.Sleep(20)
+        Loop
+    End Sub
+
+    Private Function Shown(Of T As Form)(ByVal f As T) As T
+        TestDatabase.SignIn()
+        SelroZo.My.MySettings.Default.ServerName = "Localhost"
+        f.Show()
+        Application.DoEvents()
+        Return f
+    End Function
+
+    <Fact>
+    Public Sub BackupThenRestoreBringsRowsBack()
+        TestDatabase.Execute("DELETE FROM lanlafen_branch_codes WHERE branchcode = 'zt12'")
+        TestDatabase.Execute("INSERT INTO lanlafen_branch_codes (branchcode, branchname) VALUES ('zt12', 'Before backup')")
+        Dim backupFile As String = ""
+        Try
+            Using f = Shown(New SelroZo.BackupLANLAFENDataDialog())
+                Assert.Contains("Backup LANLAFEN Data completed successfully!", Answered(Sub() f.BackupLANLAFENButton.PerformClick()))
+                backupFile = IO.Path.GetFullPath("C:/LANLAFEN_BACKUP/" & f.BackupFileLabel.Text.Replace("File Created:", "").Trim())
+            End Using
+            Assert.Contains("'zt12','Before backup'", IO.File.ReadAllText(backupFile))
+
+            TestDatabase.Execute("UPDATE lanlafen_branch_codes SET branchname = 'Changed' WHERE branchcode = 'zt12'")
+            Using f = Shown(New SelroZo.RestoreLANLAFENDataDialog())
+                f.BackupFileTextBox.Text = backupFile
+                f.AdminPwdTextBox.Text = TestDatabase.AdminPassword
+                Assert.Contains("Restore LANLAFEN Data completed successfully!", Answered(Sub() f.RestoreLANLAFENButton.PerformClick()))
+            End Using
+            Assert.Equal("Before backup", TestDatabase.Scalar("SELECT branchname FROM lanlafen_branch_codes WHERE branchcode = 'zt12'"))
+        Finally
+            TestDatabase.Execute("DELETE FROM lanlafen_branch_codes WHERE branchcode = 'zt12'")
+            If backupFile <> "" Then IO.File.Delete(backupFile)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub SetupDatabaseFeedsTheScriptToTheServer()
+        Dim created = Function() CLng(TestDatabase.Scalar("SELECT VARIABLE_VALUE FROM information_schema.GLOBAL_STATUS WHERE VARIABLE_NAME = 'COM_CREATE_DB'"))
+        Dim before = created()
+        Using f = Shown(New SelroZo.SetupCISADBDialog())
+            f.PwdTextBox.Text = "SETUP_PASSWORD"
+            Assert.Contains("LANLAFEN Database Setup completed successfully!", Answered(Sub() f.SetupCISADBButton.PerformClick()))
+        End Using
+        Assert.True(created() > before)
+        For Each table As Text.RegularExpressions.Match In Text.RegularExpressions.Regex.Matches(IO.File.ReadAllText("cisadbupdate1.sql"), "CREATE TABLE IF NOT EXISTS (\w+)")
+            Assert.Equal(1L, TestDatabase.Scalar("SELECT COUNT(*) FROM information_schema.TABLES WHERE TABLE_SCHEMA = 'citrussldb' AND TABLE_NAME = @t", "@t", table.Groups(1).Value))
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub UpdateIsFetchedOnlyWhenTheServedVersionIsNewer()
+        Dim served = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../../../../stubs/ftp/")
+        Dim ini = served & "welneto_lanlafen_dm_latest_installer.ini"
+        Dim given = IO.File.ReadAllText(ini)
+        SelroZo.gsAppVersion = "2.27"
+        Try
+            IO.File.WriteAllText(ini, "[PROGRAM_UPDATE]" & vbCrLf & "VERSION=2.27" & vbCrLf & "INSTALLER=zt12_setup.exe" & vbCrLf)
+            Dim said As List(Of String) = Nothing
+            Using f = Shown(New SelroZo.CheckForUpdatesDialog())
+                said = Answered(Sub() Pump(Function() f.IsDisposed))
+            End Using
+            Assert.Equal({"No updates available yet!"}, said)
+
+            IO.File.WriteAllText(ini, "[Program_Update]" & vbCrLf & "Version = 2.28" & vbCrLf & "Installer = zt12_setup.exe" & vbCrLf)
+            IO.File.WriteAllText(served & "zt12_setup.exe", "stand-in installer 2.28")
+            Using f = Shown(New SelroZo.CheckForUpdatesDialog())
+                Pump(Function() IO.File.Exists("C:/SOLMELINAPPS/zt12_setup.exe") AndAlso New IO.FileInfo("C:/SOLMELINAPPS/zt12_setup.exe").Length = 23)
+                Threading.Thread.Sleep(300)
+                ' Once fetched, the installer is started and the program ended: not in a test.
+                f.bWorker = Nothing
+                Assert.Equal("File:  zt12_setup.exe", f.FileLabel.Text)
+            End Using
+            Assert.Equal("stand-in installer 2.28", IO.File.ReadAllText("C:\SOLMELINAPPS\zt12_setup.exe"))
+        Finally
+            IO.File.WriteAllText(ini, given)
+            IO.File.Delete(served & "zt12_setup.exe")
+            IO.File.Delete("C:/SOLMELINAPPS/zt12_setup.exe")
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub ActivationIsRefused()
+        Using f = Shown(New SelroZo.ProductActivationDialog())
+            f.CoopNameTextBox.Text = "Short Coop"
+            f.UserNameTextBox.Text = "ab"
+            Assert.Equal({"Please enter longer User Name!"}, Answered(Sub() f.RegisterButton.PerformClick()))
+            f.UserNameTextBox.Text = "abc"
+            Assert.Empty(Answered(Sub() f.RegisterButton.PerformClick()))
+            Assert.Equal("STATUS:  Registration not found!", f.StatusLabel.Text)
+
+            f.OK_Button.PerformClick()
+            Assert.Equal("STATUS:  No Account Number!", f.StatusLabel.Text)
+
+            Assert.Equal({"Incorrect Password!"}, Answered(Sub() f.ActivateOfflineButton.PerformClick()))
+            Assert.Equal("  Activate Offline", f.ActivateOfflineButton.Text)
+            Assert.True(f.LicenseStatusTextBox.ReadOnly)
+        End Using
+        SelroZo.My.MyProject.Forms.EnterPasswordDialog = Nothing
+        Assert.NotEqual("ACTIVATED", SelroZo.My.MySettings.Default.LicenseStatus)
+    End Sub
+End Class
