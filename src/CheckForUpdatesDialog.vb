@@ -15,7 +15,6 @@ Public Class CheckForUpdatesDialog
 
     Private lbDownloadingInstaller As Boolean = False
 
-
     Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Me.DialogResult = System.Windows.Forms.DialogResult.OK
         Me.Close()
