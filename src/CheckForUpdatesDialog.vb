@@ -15,8 +15,6 @@ Public Class CheckForUpdatesDialog
 
     Private lbDownloadingInstaller As Boolean = False
 
-    Private Declare Auto Function GetPrivateProfileString Lib "kernel32" (ByVal lpAppName As String, ByVal lpKeyName As String, ByVal lpDefault As String, ByVal lpReturnedString As System.Text.StringBuilder, ByVal nSize As Integer, ByVal lpFileName As String) As Integer
-
     Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Me.DialogResult = System.Windows.Forms.DialogResult.OK
         Me.Close()
@@ -170,7 +168,9 @@ Public Class CheckForUpdatesDialog
 
     Private Function IsInsideFolder(ByVal baseFolder As String, ByVal fileName As String) As Boolean
         Try
-            Dim lsBase As String = Path.GetFullPath(baseFolder)
+            ' Mono turns backslashes into slashes only in a rooted path, as lsFull is below, so the
+            ' base is rooted first and then made full the same way.
+            Dim lsBase As String = Path.GetFullPath(Path.GetFullPath(baseFolder))
             If Not lsBase.EndsWith(Path.DirectorySeparatorChar.ToString()) Then
                 lsBase = lsBase + Path.DirectorySeparatorChar
             End If
