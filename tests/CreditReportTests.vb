@@ -23,7 +23,7 @@ Public Class CreditReportTests
         ' Generate reads CreditReport.rdlc from Application.StartupPath, under the runner the runner's folder.
         Dim rdlc = IO.Path.Combine(Application.StartupPath, "CreditReport.rdlc")
         Dim placed = Not IO.File.Exists(rdlc)
-        If placed Then IO.File.Copy(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "CreditReport.rdlc"), rdlc)
+        If placed Then IO.File.Copy(IO.Path.Combine(IO.Path.GetDirectoryName(GetType(CreditReportTests).Assembly.Location), "CreditReport.rdlc"), rdlc)
         Dim f = OpenForm()
         Try
             Dim lookup = f.LANLAFENIndividualLookupDataSet.lanlafen_individual

@@ -87,7 +87,7 @@ Public Class ToolsDialogsTests
 
     <Fact>
     Public Sub UpdateIsFetchedOnlyWhenTheServedVersionIsNewer()
-        Dim served = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../../../../stubs/ftp/")
+        Dim served = IO.Path.Combine(IO.Path.GetDirectoryName(GetType(ToolsDialogsTests).Assembly.Location), "../../../../stubs/ftp/")
         Dim ini = served & "welneto_lanlafen_dm_latest_installer.ini"
         Dim given = IO.File.ReadAllText(ini)
         SelroZo.gsAppVersion = "2.27"
