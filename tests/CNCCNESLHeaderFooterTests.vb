@@ -6,25 +6,6 @@ Public Class CNCCNESLHeaderFooterTests
 
     Private Const TestCode As String = "H5PC0001"
 
-    ''' <summary>Clicks a button whose handler shows MsgBox, closing each message box; returns how
-    ''' many were shown.</summary>
-    Private Function Click(ByVal item As ToolStripItem) As Integer
-        Dim shown As Integer = 0
-        Dim closer As New Timer With {.Interval = 100}
-        AddHandler closer.Tick, Sub()
-                                    For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
-                                        If f.GetType().Name.Contains("MessageBox") Then
-                                            shown += 1
-                                            f.Close()
-                                        End If
-                                    Next
-                                End Sub
-        closer.Start()
-        item.PerformClick()
-        closer.Stop()
-        Return shown
-    End Function
-
     Private Function Open(Of T As {Form, New})() As T
         TestDatabase.SignIn()
         Dim f As New T()
@@ -56,7 +37,7 @@ Public Class CNCCNESLHeaderFooterTests
                                  f.SubmissionTypeComboBox.SelectedIndex = 0
                                  f.GetProviderCodeButton.PerformClick()
                                  Assert.Equal(TestCode, f.ProviderCodeTextBox.Text)
-                                 Assert.Equal(1, Click(f.Lanlafen_headerBindingNavigatorSaveItem))
+                                 Assert.Equal(1, TestDatabase.Answering(AddressOf f.Lanlafen_headerBindingNavigatorSaveItem.PerformClick))
                              End Using
                              Assert.Equal("HD|1.0|0", TestDatabase.Scalar("SELECT CONCAT_WS('|', RecordType, Version, SubmissionType) FROM lanlafen_header WHERE ProviderCode = @v", "@v", TestCode))
                          End Sub)
@@ -70,7 +51,7 @@ Public Class CNCCNESLHeaderFooterTests
                                  f.RecordTypeTextBox.Text = "FT"
                                  f.Num_RecordsTextBox.Text = "25"
                                  f.GetProviderCodeButton.PerformClick()
-                                 Click(f.Lanlafen_footerBindingNavigatorSaveItem)
+                                 TestDatabase.Answering(AddressOf f.Lanlafen_footerBindingNavigatorSaveItem.PerformClick)
                              End Using
                              Assert.Equal("FT|25", TestDatabase.Scalar("SELECT CONCAT_WS('|', RecordType, Num_Records) FROM lanlafen_footer WHERE ProviderCode = @v", "@v", TestCode))
                          End Sub)
@@ -84,10 +65,10 @@ Public Class CNCCNESLHeaderFooterTests
                                  f.GetProviderCodeButton.PerformClick()
                                  f.Num_RecordsTextBox.Text = "abc"
                                  ' "Not a valid value!", then "Please enter a Numeric Value!", and no save.
-                                 Assert.Equal(2, Click(f.Lanlafen_footerBindingNavigatorSaveItem))
+                                 Assert.Equal(2, TestDatabase.Answering(AddressOf f.Lanlafen_footerBindingNavigatorSaveItem.PerformClick))
                                  Assert.Equal(0L, CLng(TestDatabase.Scalar("SELECT COUNT(*) FROM lanlafen_footer WHERE ProviderCode = @v", "@v", TestCode)))
                                  f.Num_RecordsTextBox.Text = "7.9"
-                                 Click(f.Lanlafen_footerBindingNavigatorSaveItem)
+                                 TestDatabase.Answering(AddressOf f.Lanlafen_footerBindingNavigatorSaveItem.PerformClick)
                              End Using
                              Assert.Equal("7", TestDatabase.Scalar("SELECT Num_Records FROM lanlafen_footer WHERE ProviderCode = @v", "@v", TestCode))
                          End Sub)
@@ -104,7 +85,7 @@ Public Class CNCCNESLHeaderFooterTests
         Try
             table.Rows.Add(Nothing, value, "h5 test row")
             grid.CurrentCell = grid(1, grid.Rows.Count - 1)
-            Click(save)
+            TestDatabase.Answering(AddressOf save.PerformClick)
             Return table.Select(table.Columns(2).ColumnName & " = 'h5 test row'")
         Finally
             TestDatabase.Execute("DELETE FROM " & table.TableName & " WHERE " & id & " > @last", "@last", lastId)

@@ -4,21 +4,6 @@
 ''' </summary>
 Public Class IDSetupTests
 
-    ''' <summary>Clicks a button whose handler ends in a MsgBox, and answers the box with OK.</summary>
-    Private Shared Sub ClickAndAnswer(ByVal click As Action)
-        Dim answer As New Timer With {.Interval = 50}
-        AddHandler answer.Tick, Sub()
-                                    For Each f As Form In Application.OpenForms
-                                        If f.GetType().Name = "MessageBoxForm" Then f.Close() : Exit For
-                                    Next
-                                End Sub
-        answer.Start()
-        click()
-        answer.Stop()
-        answer.Dispose()
-        Application.DoEvents()
-    End Sub
-
     Private Shared Function Find(Of T As Control)(ByVal parent As Control) As T
         For Each c As Control In parent.Controls
             If TypeOf c Is T Then Return CType(c, T)
@@ -98,13 +83,13 @@ Public Class IDSetupTests
                 Application.DoEvents()
                 f.Lanlafen_set_valueTextBox.Text = "ZTH3CODE"
                 f.SaveButton.Focus()
-                ClickAndAnswer(AddressOf f.SaveButton.PerformClick)
+                TestDatabase.Answering(AddressOf f.SaveButton.PerformClick)
                 Assert.Equal(1L, Count("lanlafen_settings", "lanlafen_set_value", "ZTH3CODE"))
 
                 f.Lanlafen_set_valueTextBox.Focus()
                 f.Lanlafen_set_valueTextBox.Text = "ZTH3"
                 f.SaveButton.Focus()
-                ClickAndAnswer(AddressOf f.SaveButton.PerformClick)
+                TestDatabase.Answering(AddressOf f.SaveButton.PerformClick)
                 Assert.Equal(0L, Count("lanlafen_settings", "lanlafen_set_value", "ZTH3"))
                 Assert.Equal(1L, Count("lanlafen_settings", "lanlafen_set_value", "ZTH3CODE"))
             Finally

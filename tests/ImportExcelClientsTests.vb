@@ -6,22 +6,6 @@ Public Class ImportExcelClientsTests
 
     Private Shared ReadOnly Workbook As String = IO.Path.Combine(IO.Path.GetDirectoryName(GetType(ImportExcelClientsTests).Assembly.Location), "data", "clients.xlsx")
 
-    ''' <summary>Runs a step whose handler ends in MsgBox, answering each message box with OK.</summary>
-    Private Sub Answered(ByVal body As Action)
-        Dim closer As New Timer With {.Interval = 100}
-        AddHandler closer.Tick, Sub()
-                                    For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
-                                        If f.GetType().Name.Contains("MessageBox") Then f.DialogResult = DialogResult.OK
-                                    Next
-                                End Sub
-        closer.Start()
-        Try
-            body()
-        Finally
-            closer.Stop()
-        End Try
-    End Sub
-
     <Fact>
     Public Sub WorkbookClientsLandInHoldingTableThenSelectedOnesInIndividuals()
         TestDatabase.Execute("DELETE FROM lanlafen_individual WHERE ProviderSubjectNo LIKE 'XL-%'")
@@ -35,11 +19,11 @@ Public Class ImportExcelClientsTests
 
             f.Lanlafen_xlclientsDataGridView.ClearSelection()
             f.Lanlafen_xlclientsDataGridView.Rows(1).Selected = True
-            Answered(Sub() f.ImportClients(True))
+            TestDatabase.Answering(Sub() f.ImportClients(True))
             Assert.Equal(1L, TestDatabase.Scalar("SELECT COUNT(*) FROM lanlafen_individual WHERE ProviderSubjectNo LIKE 'XL-%'"))
             Assert.Equal("Davao City", TestDatabase.Scalar("SELECT Address1City FROM lanlafen_individual WHERE ProviderSubjectNo = 'XL-0002' AND RecordType = 'ID'"))
 
-            Answered(Sub() f.ImportClients(False))
+            TestDatabase.Answering(Sub() f.ImportClients(False))
             Assert.Equal(4L, TestDatabase.Scalar("SELECT COUNT(*) FROM lanlafen_individual WHERE ProviderSubjectNo LIKE 'XL-%'"))
         Finally
             f.Close()

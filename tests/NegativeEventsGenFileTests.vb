@@ -44,7 +44,7 @@ Public Class NegativeEventsGenFileTests
             ' The user clicks into the new row, then on Set Provider Code.
             f.Lanlafen_negaeventsDataGridView.CurrentCell = f.Lanlafen_negaeventsDataGridView.Rows(f.Lanlafen_negaeventsBindingSource.Position).Cells(5)
             f.SetProvCodeToolStripButton.PerformClick()
-            Click(f.Lanlafen_negaeventsBindingNavigatorSaveItem)
+            TestDatabase.Answering(AddressOf f.Lanlafen_negaeventsBindingNavigatorSaveItem.PerformClick)
 
             Assert.Equal("NE", TestDatabase.Scalar("SELECT RecordType FROM lanlafen_negaevents WHERE ProviderSubjectNo = 'ZTH8-SAVED' AND EventDetail = 'Account written off'"))
         Finally
@@ -83,7 +83,7 @@ Public Class NegativeEventsGenFileTests
             Dim name = Mid(f.LANLAFENTextFileLabel.Text, 11).Trim()
             IO.File.Delete("c:\cic\logs\" & name.Replace(".txt", ".log"))
 
-            Click(f.RunCICCheckerButton)
+            TestDatabase.Answering(AddressOf f.RunCICCheckerButton.PerformClick)
 
             Assert.Equal(name.Replace(".txt", ".log"), f.LogFileLabel.Text)
             Assert.Equal(5, f.TabControl1.SelectedIndex)
@@ -93,18 +93,5 @@ Public Class NegativeEventsGenFileTests
             f.Close()
             CleanUp()
         End Try
-    End Sub
-
-    ''' <summary>Clicks a button and closes the message boxes it shows, as the user would.</summary>
-    Private Sub Click(ByVal button As Object)
-        Using closer As New Timer With {.Interval = 200}
-            AddHandler closer.Tick, Sub()
-                                        For Each open As Form In Application.OpenForms.Cast(Of Form)().ToList()
-                                            If open.GetType().Name.Contains("MessageBox") Then open.Close()
-                                        Next
-                                    End Sub
-            closer.Start()
-            button.PerformClick()
-        End Using
     End Sub
 End Class

@@ -40,6 +40,28 @@ Public Module TestDatabase
         mWatchdog.Start()
     End Sub
 
+    ''' <summary>
+    ''' Runs a step whose handlers show MsgBox, giving every message box the answer as the user
+    ''' would; returns how many were shown.
+    ''' </summary>
+    Public Function Answering(ByVal body As Action, Optional ByVal answer As DialogResult = DialogResult.OK) As Integer
+        Dim shown As Integer = 0
+        Using closer As New Timer With {.Interval = 50}
+            AddHandler closer.Tick, Sub()
+                                        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                                            If f.GetType().Name = "MessageBoxForm" AndAlso f.DialogResult = DialogResult.None Then
+                                                shown += 1
+                                                f.DialogResult = answer
+                                            End If
+                                        Next
+                                    End Sub
+            closer.Start()
+            body()
+        End Using
+        Application.DoEvents()
+        Return shown
+    End Function
+
     ''' <summary>Runs one statement with parameters given as name, value pairs.</summary>
     Public Function Execute(ByVal sql As String, ByVal ParamArray args() As Object) As Integer
         SignIn()

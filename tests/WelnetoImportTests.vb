@@ -4,18 +4,6 @@
 ''' </summary>
 Public Class WelnetoImportTests
 
-    ''' <summary>Answers every message box that opens while the test runs (MsgBox is modal).</summary>
-    Private Function AnswerMessageBoxes(ByVal answer As DialogResult) As Timer
-        Dim t As New Timer With {.Interval = 50}
-        AddHandler t.Tick, Sub()
-                               For Each f As Form In Application.OpenForms.Cast(Of Form)().ToArray()
-                                   If f.GetType().Name = "MessageBoxForm" Then f.DialogResult = answer
-                               Next
-                           End Sub
-        t.Start()
-        Return t
-    End Function
-
     Private Sub CleanUp()
         TestDatabase.Execute("DELETE FROM lanlafen_individual WHERE idclient IN (910001, 910002)")
         TestDatabase.Execute("DELETE FROM lanlafen_inscontract WHERE idloan = 910101")
@@ -34,7 +22,6 @@ Public Class WelnetoImportTests
     <Fact>
     Public Sub ClientsImportSelectedThenAll()
         CleanUp()
-        Dim answer = AnswerMessageBoxes(DialogResult.OK)
         Try
             AddClients()
             TestDatabase.Execute("INSERT INTO lanlafen_header (RecordType, ProviderCode, FileReferenceDate) VALUES ('HD', 'ZT10HD', '2026-06-30')")
@@ -49,17 +36,16 @@ Public Class WelnetoImportTests
             Dim rowB = f.ClientDataGridView.Rows.Cast(Of DataGridViewRow)().Single(Function(r) CStr(r.Cells(0).Value) = "910002")
             f.ClientDataGridView.ClearSelection()
             rowB.Cells(2).Selected = True
-            f.ImpSelOnlyToolStripButton.PerformClick()
+            TestDatabase.Answering(AddressOf f.ImpSelOnlyToolStripButton.PerformClick)
             Assert.Equal(0L, CLng(TestDatabase.Scalar("SELECT COUNT(*) FROM lanlafen_individual WHERE idclient = 910001")))
             Assert.Equal("ID " & hd.ProviderCode & " " & hd.FileReferenceDate.ToString("yyyy-MM-dd") & " ZT-2 Ben ZtWelnetoB",
                          TestDatabase.Scalar("SELECT CONCAT_WS(' ', RecordType, ProviderCode, SubjectReferenceDate, ProviderSubjectNo, FirstName, LastName) FROM lanlafen_individual WHERE idclient = 910002"))
 
-            f.ImportClientsToolStripButton.PerformClick()
+            TestDatabase.Answering(AddressOf f.ImportClientsToolStripButton.PerformClick)
             Assert.Equal("Cebu", TestDatabase.Scalar("SELECT Address1City FROM lanlafen_individual WHERE idclient = 910001"))
             Assert.Equal(3L, CLng(TestDatabase.Scalar("SELECT COUNT(*) FROM lanlafen_individual WHERE idclient IN (910001, 910002)")))
             f.Close()
         Finally
-            answer.Stop()
             CleanUp()
         End Try
     End Sub
@@ -67,7 +53,6 @@ Public Class WelnetoImportTests
     <Fact>
     Public Sub LoansImportWithMappedContractType()
         CleanUp()
-        Dim answer = AnswerMessageBoxes(DialogResult.OK)
         Try
             AddClients()
             TestDatabase.Execute("INSERT INTO gl4 (idgl4, gl4_code, short_name, debit, subsidiary) VALUES (65101, '1362-ZT', 'ZT Loans', 1, 1)")
@@ -78,13 +63,12 @@ Public Class WelnetoImportTests
             f.Show()
             Application.DoEvents()
             f.LoanBindingSource.Filter = "idloan = 910101"
-            f.ImportLoansToolStripButton.PerformClick()
+            TestDatabase.Answering(AddressOf f.ImportLoansToolStripButton.PerformClick)
             f.Close()
 
             Assert.Equal("910001 ZT-1 1362-ZT ZT Loans 7",
                          TestDatabase.Scalar("SELECT CONCAT_WS(' ', idclient, client_code, loan_gl4_code, loan_short_name, idinstallmentcontracttype) FROM lanlafen_inscontract WHERE idloan = 910101 AND idgl4 = 65101"))
         Finally
-            answer.Stop()
             CleanUp()
         End Try
     End Sub
@@ -92,7 +76,6 @@ Public Class WelnetoImportTests
     <Fact>
     Public Sub LoanTypesDialogSavesMapping()
         CleanUp()
-        Dim answer = AnswerMessageBoxes(DialogResult.OK)
         Try
             TestDatabase.Execute("INSERT INTO lanlafen_loantypes (idgl4, glshortname, gl4_code) VALUES (65101, 'ZT Loans', '1362-ZT')")
             TestDatabase.SignIn()
@@ -100,12 +83,11 @@ Public Class WelnetoImportTests
             dlg.Show()
             Application.DoEvents()
             dlg.SetupLoanTypesNewDataSet.lanlafen_loantypes.Single(Function(r) r.idgl4 = 65101UI).idinstallmentcontracttype = 3UI
-            dlg.Lanlafen_loantypesBindingNavigatorSaveItem.PerformClick()
+            TestDatabase.Answering(AddressOf dlg.Lanlafen_loantypesBindingNavigatorSaveItem.PerformClick)
             dlg.Close()
 
             Assert.Equal(3UI, Convert.ToUInt32(TestDatabase.Scalar("SELECT idinstallmentcontracttype FROM lanlafen_loantypes WHERE idgl4 = 65101")))
         Finally
-            answer.Stop()
             CleanUp()
         End Try
     End Sub
