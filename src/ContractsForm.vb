@@ -27,6 +27,7 @@ Partial Public Class ContractsForm
     End Sub
 
     Private Sub ContractsForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ShowLookupDescriptions(Me.Lanlafen_inscontractDataGridView)
 
         Me.Lanlafen_headerTableAdapter.Fill(Me.Lanlafen_headerDataSet.lanlafen_header)
 

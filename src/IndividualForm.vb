@@ -13,6 +13,7 @@ Public Class IndividualForm
     End Sub
 
     Private Sub IndividualForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ShowLookupDescriptions(Me.Lanlafen_individualDataGridView)
 
         Me.ClientTableAdapter.Fill(Me.WelnetoClientLookupDataSet.client)
         Me.Lanlafen_id_titleTableAdapter.Fill(Me.TitleLookupDataSet.lanlafen_id_title)

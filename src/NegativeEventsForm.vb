@@ -24,6 +24,7 @@ Public Class NegativeEventsForm
     ''' and ideventstatus values as the rows bind.
     ''' </summary>
     Private Sub NegativeEventsForm_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+        ShowLookupDescriptions(Me.Lanlafen_negaeventsDataGridView)
 
         ' LANLAFEN Event Status Lookups
         Me.Lanlafen_ne_eventstatusTableAdapter.Fill(Me.NEEventStatusLookupDataSet.lanlafen_ne_eventstatus)

@@ -34,6 +34,7 @@ Public Class SetupLoanTypesDialog
     ''' Load data from DB
     ''' </summary>
     Private Sub SetupLoanTypesDialog_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ShowLookupDescriptions(Me.Lanlafen_ci_installmentcontracttypeDataGridView)
         ' The two lookups are filled before the mapping rows so that each idgl4 in the combo
         ' column resolves to a name. Both fills must also happen before the count check below.
         Me.Lanlafen_loantypesTableAdapter.Fill(Me.LoanTypesLookupDataSet.lanlafen_loantypes)

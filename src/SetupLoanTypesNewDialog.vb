@@ -22,6 +22,7 @@ Public Class SetupLoanTypesNewDialog
     End Sub
 
     Private Sub SetupLoanTypesNewDialog_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ShowLookupDescriptions(Me.Lanlafen_loantypesDataGridView)
         ' The lookup is filled first so the type column can show the stored ids once the loan rows
         ' bind.
         Me.Lanlafen_ci_installmentcontracttypeTableAdapter.Fill(Me.CIInstConTypeLookupDataSet.lanlafen_ci_installmentcontracttype)

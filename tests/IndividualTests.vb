@@ -141,4 +141,20 @@ Public Class IndividualTests
             CleanUp()
         End Try
     End Sub
+    <Fact>
+    Public Sub LookupColumnShowsTheDescriptionOfTheStoredId()
+        CleanUp()
+        TestDatabase.Execute("DELETE FROM lanlafen_id_title WHERE desc_title = 'ZtTitle'")
+        TestDatabase.Execute("INSERT INTO lanlafen_id_title (val_title, desc_title) VALUES ('ZT', 'ZtTitle')")
+        TestDatabase.Execute("INSERT INTO lanlafen_individual (RecordType, LastName, idtitle) SELECT 'ID', 'ZtIndividualT', idtitle FROM lanlafen_id_title WHERE desc_title = 'ZtTitle'")
+        Dim f = OpenForm()
+        Try
+            Dim row = f.Lanlafen_individualDataGridView.Rows.Cast(Of DataGridViewRow)().Single(Function(r) CStr(CType(r.DataBoundItem, DataRowView)("LastName")) = "ZtIndividualT")
+            Assert.Equal("ZtTitle", row.Cells(f.DataGridViewTextBoxColumn8.Index).FormattedValue)
+        Finally
+            f.Close()
+            CleanUp()
+            TestDatabase.Execute("DELETE FROM lanlafen_id_title WHERE desc_title = 'ZtTitle'")
+        End Try
+    End Sub
 End Class
