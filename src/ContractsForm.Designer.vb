@@ -2186,6 +2186,7 @@ Partial Class ContractsForm
         Me.FindTextToolStripTextBox.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.FindTextToolStripTextBox.Name = "FindTextToolStripTextBox"
         Me.FindTextToolStripTextBox.Size = New System.Drawing.Size(100, 41)
+        Me.FindTextToolStripTextBox.TextBox.MinimumSize = New System.Drawing.Size(100, 0)
         Me.FindTextToolStripTextBox.ToolTipText = "What to find?"
         '
         'FindToolStripButton

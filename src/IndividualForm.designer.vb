@@ -2001,6 +2001,7 @@ Partial Class IndividualForm
         Me.FindTextToolStripTextBox.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.FindTextToolStripTextBox.Name = "FindTextToolStripTextBox"
         Me.FindTextToolStripTextBox.Size = New System.Drawing.Size(100, 41)
+        Me.FindTextToolStripTextBox.TextBox.MinimumSize = New System.Drawing.Size(100, 0)
         Me.FindTextToolStripTextBox.ToolTipText = "What to find?"
         '
         'FindToolStripButton

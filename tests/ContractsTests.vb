@@ -75,6 +75,21 @@ Public Class ContractsTests
     End Sub
 
     <Fact>
+    Public Sub FindSubjectNoTypedInTheFindBoxMakesItsContractCurrent()
+        CleanUp()
+        TestDatabase.Execute("INSERT INTO lanlafen_inscontract (ProvContractNo, ProvSubjectNo) VALUES (@no, 'ZT7-S1'), (@no, 'ZT7-S2')", "@no", ContractNo)
+        Dim f = OpenForm()
+        Try
+            TestDatabase.TypeInto(f.FindTextToolStripTextBox, "ZT7-S2")
+            f.FindToolStripButton.PerformClick()
+            Assert.Equal("ZT7-S2", CType(f.Lanlafen_inscontractBindingSource.Current, DataRowView)("ProvSubjectNo"))
+        Finally
+            f.Close()
+            CleanUp()
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub UpdateBalancesGivesDebitsLessCreditsUpToTheReferenceDateAndTheAmortCount()
         CleanUp()
         Dim refDate As New Date(2024, 6, 30)

@@ -127,8 +127,7 @@ Public Class IndividualTests
         TestDatabase.Execute("INSERT INTO lanlafen_individual (LastName, ProviderSubjectNo) VALUES ('ZtIndividualF1', 'ZTS1'), ('ZtIndividualF2', 'ZTS2')")
         Dim f = OpenForm()
         Try
-            f.FindTextToolStripTextBox.Text = "ZtIndividualF2"
-            f.FindToolStripButton.PerformClick()
+            TestDatabase.TypeInto(f.FindTextToolStripTextBox, "ZtIndividualF2", enter:=True)
             Assert.Equal("ZtIndividualF2", Current(f)("LastName"))
             f.FindTextToolStripTextBox.Text = "ZTS1"
             f.FindSubjectNoToolStripButton.PerformClick()

@@ -62,6 +62,20 @@ Public Module TestDatabase
         Return shown
     End Function
 
+    ''' <summary>
+    ''' Clicks into a toolbar's text box half-way along its designed width, where the user sees it,
+    ''' types the text there and, when asked, presses Enter (the box's KeyDown, as a key press raises it).
+    ''' </summary>
+    Public Sub TypeInto(ByVal box As ToolStripTextBox, ByVal text As String, Optional ByVal enter As Boolean = False)
+        Assert.Same(box, box.Owner.GetItemAt(box.Bounds.X + 50, box.Bounds.Y + box.Bounds.Height \ 2))
+        box.Focus()
+        box.TextBox.SelectedText = text
+        If enter Then
+            GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(box.TextBox, {New KeyEventArgs(Keys.Enter)})
+        End If
+        Application.DoEvents()
+    End Sub
+
     ''' <summary>Runs one statement with parameters given as name, value pairs.</summary>
     Public Function Execute(ByVal sql As String, ByVal ParamArray args() As Object) As Integer
         SignIn()
