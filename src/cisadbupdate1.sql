@@ -26,6 +26,8 @@ CREATE TABLE IF NOT EXISTS lanlafen_header (
   SubmissionType CHAR(1),
   ProviderComments VARCHAR(100)
 );
+INSERT INTO lanlafen_header (RecordType)
+  SELECT 'HD' FROM DUAL WHERE NOT EXISTS (SELECT 1 FROM lanlafen_header);
 
 -- ID - Individual lookups
 CREATE TABLE IF NOT EXISTS lanlafen_id_addresstype (
@@ -298,6 +300,8 @@ CREATE TABLE IF NOT EXISTS lanlafen_footer (
   FileReferenceDate DATE,
   Num_Records VARCHAR(8)
 );
+INSERT INTO lanlafen_footer (RecordType)
+  SELECT 'FT' FROM DUAL WHERE NOT EXISTS (SELECT 1 FROM lanlafen_footer);
 
 
 -- Individuals

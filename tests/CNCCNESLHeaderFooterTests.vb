@@ -14,16 +14,15 @@ Public Class CNCCNESLHeaderFooterTests
         Return f
     End Function
 
-    ''' <summary>Sets the provider code in the settings for the test, and puts the old one back.</summary>
+    ''' <summary>Sets the provider code in the settings for the test, and puts the old one back, and
+    ''' the header and footer rows' values.</summary>
     Private Sub WithProviderCode(ByVal body As Action)
         Dim old = TestDatabase.Scalar("SELECT lanlafen_set_value FROM lanlafen_settings WHERE lanlafen_set_key = 'PROVIDERCODE'")
         TestDatabase.Execute("UPDATE lanlafen_settings SET lanlafen_set_value = @v WHERE lanlafen_set_key = 'PROVIDERCODE'", "@v", TestCode)
         Try
-            body()
+            TestDatabase.KeepingHeaderAndFooter(body)
         Finally
             TestDatabase.Execute("UPDATE lanlafen_settings SET lanlafen_set_value = @v WHERE lanlafen_set_key = 'PROVIDERCODE'", "@v", old)
-            TestDatabase.Execute("DELETE FROM lanlafen_header WHERE ProviderCode = @v", "@v", TestCode)
-            TestDatabase.Execute("DELETE FROM lanlafen_footer WHERE ProviderCode = @v", "@v", TestCode)
         End Try
     End Sub
 
@@ -31,8 +30,6 @@ Public Class CNCCNESLHeaderFooterTests
     Public Sub HeaderIsSavedWithTheProviderCodeFromSettings()
         WithProviderCode(Sub()
                              Using f = Open(Of SelroZo.LANLAFENHeaderForm)()
-                                 f.Lanlafen_headerBindingSource.AddNew()
-                                 f.RecordTypeTextBox.Text = "HD"
                                  f.VersionTextBox.Text = "1.0"
                                  f.SubmissionTypeComboBox.SelectedIndex = 0
                                  f.GetProviderCodeButton.PerformClick()
@@ -47,8 +44,6 @@ Public Class CNCCNESLHeaderFooterTests
     Public Sub FooterIsSavedWithTheProviderCodeFromSettings()
         WithProviderCode(Sub()
                              Using f = Open(Of SelroZo.LANLAFENFooterForm)()
-                                 f.Lanlafen_footerBindingSource.AddNew()
-                                 f.RecordTypeTextBox.Text = "FT"
                                  f.Num_RecordsTextBox.Text = "25"
                                  f.GetProviderCodeButton.PerformClick()
                                  TestDatabase.Answering(AddressOf f.Lanlafen_footerBindingNavigatorSaveItem.PerformClick)
@@ -61,7 +56,6 @@ Public Class CNCCNESLHeaderFooterTests
     Public Sub FooterRecordCountMustBeANumberAndIsCutToAWholeOne()
         WithProviderCode(Sub()
                              Using f = Open(Of SelroZo.LANLAFENFooterForm)()
-                                 f.Lanlafen_footerBindingSource.AddNew()
                                  f.GetProviderCodeButton.PerformClick()
                                  f.Num_RecordsTextBox.Text = "abc"
                                  ' "Not a valid value!", then "Please enter a Numeric Value!", and no save.

@@ -8,8 +8,12 @@ Public Class ImportExcelClientsTests
 
     <Fact>
     Public Sub WorkbookClientsLandInHoldingTableThenSelectedOnesInIndividuals()
+        TestDatabase.KeepingHeaderAndFooter(AddressOf ImportWorkbook)
+    End Sub
+
+    Private Sub ImportWorkbook()
+        TestDatabase.Execute("UPDATE lanlafen_header SET ProviderCode = 'XLPC0001', FileReferenceDate = '2026-11-30'")
         TestDatabase.Execute("DELETE FROM lanlafen_individual WHERE ProviderSubjectNo LIKE 'XL-%'")
-        TestDatabase.Execute("INSERT INTO lanlafen_header (RecordType, ProviderCode, FileReferenceDate, Version, SubmissionType, ProviderComments) SELECT 'HD', 'XLPC0001', '2026-11-30', '1.0', '1', 'ZTXL' FROM DUAL WHERE NOT EXISTS (SELECT 1 FROM lanlafen_header)")
         Dim f As New SelroZo.ImportExcelClientsForm()
         Try
             f.Show()
@@ -29,7 +33,6 @@ Public Class ImportExcelClientsTests
             f.Close()
             TestDatabase.Execute("DELETE FROM lanlafen_individual WHERE ProviderSubjectNo LIKE 'XL-%'")
             TestDatabase.Execute("DELETE FROM lanlafen_xlclients WHERE ClientCode LIKE 'XL-%'")
-            TestDatabase.Execute("DELETE FROM lanlafen_header WHERE ProviderComments = 'ZTXL'")
         End Try
     End Sub
 End Class

@@ -7,19 +7,13 @@ Public Class NegativeEventsGenFileTests
     Private Sub CleanUp()
         TestDatabase.Execute("DELETE FROM lanlafen_negaevents WHERE ProviderSubjectNo LIKE 'ZTH8%'")
         TestDatabase.Execute("DELETE FROM lanlafen_individual WHERE ProviderSubjectNo LIKE 'ZTH8%'")
-        TestDatabase.Execute("DELETE FROM lanlafen_header WHERE ProviderComments = 'ZTH8'")
-        TestDatabase.Execute("DELETE FROM lanlafen_footer WHERE ProviderCode = 'ZTH8'")
     End Sub
 
     ''' <summary>Opens the Generate form on a header, a footer, an individual and an event.</summary>
     Private Function OpenGenerateForm() As SelroZo.GenLANLAFENFileForm
         CleanUp()
-        If CInt(TestDatabase.Scalar("SELECT COUNT(*) FROM lanlafen_header")) = 0 Then
-            TestDatabase.Execute("INSERT INTO lanlafen_header (RecordType, ProviderCode, FileReferenceDate, Version, SubmissionType, ProviderComments) VALUES ('HD', 'ZTH8', '2024-01-31', '1.0', '1', 'ZTH8')")
-        End If
-        If CInt(TestDatabase.Scalar("SELECT COUNT(*) FROM lanlafen_footer")) = 0 Then
-            TestDatabase.Execute("INSERT INTO lanlafen_footer (RecordType, ProviderCode, FileReferenceDate) VALUES ('FT', 'ZTH8', '2024-01-31')")
-        End If
+        TestDatabase.Execute("UPDATE lanlafen_header SET ProviderCode = 'ZTH8', FileReferenceDate = '2024-01-31', Version = '1.0', SubmissionType = '1'")
+        TestDatabase.Execute("UPDATE lanlafen_footer SET ProviderCode = 'ZTH8', FileReferenceDate = '2024-01-31'")
         TestDatabase.Execute("INSERT INTO lanlafen_individual (RecordType, ProviderCode, ProviderSubjectNo, FirstName, DateOfBirth) VALUES ('ID', 'ZTH8', 'ZTH8-IND', 'Zed', '1980-02-03')")
         TestDatabase.Execute("INSERT INTO lanlafen_negaevents (RecordType, ProviderCode, ProviderSubjectNo, EventDetail) VALUES ('NE', 'ZTH8', 'ZTH8-NE', 'Returned cheque')")
         TestDatabase.SignIn()
@@ -55,43 +49,47 @@ Public Class NegativeEventsGenFileTests
 
     <Fact>
     Public Sub GeneratedFileHasHeaderOneLinePerRecordAndFooterCount()
-        Dim f = OpenGenerateForm()
-        Try
-            f.TabControl1.SelectedTab = f.TabPage4
-            f.GenerateTextFileButton.PerformClick()
-            Dim lines = IO.File.ReadAllLines("c:\cic\" & Mid(f.LANLAFENTextFileLabel.Text, 11).Trim())
-            Dim records = f.DisplayIndividualDataSet.lanlafen_individual.Count + f.DisplayInsContractsDataSet.lanlafen_inscontract.Count + f.DisplayNegaEventsDataSet.lanlafen_negaevents.Count
+        TestDatabase.KeepingHeaderAndFooter(Sub()
+            Dim f = OpenGenerateForm()
+            Try
+                f.TabControl1.SelectedTab = f.TabPage4
+                f.GenerateTextFileButton.PerformClick()
+                Dim lines = IO.File.ReadAllLines("c:\cic\" & Mid(f.LANLAFENTextFileLabel.Text, 11).Trim())
+                Dim records = f.DisplayIndividualDataSet.lanlafen_individual.Count + f.DisplayInsContractsDataSet.lanlafen_inscontract.Count + f.DisplayNegaEventsDataSet.lanlafen_negaevents.Count
 
-            Assert.Equal(records + 2, lines.Length)
-            Assert.StartsWith("HD|", lines(0))
-            Assert.Contains(lines, Function(l) l.StartsWith("ID|ZTH8|||ZTH8-IND|Zed||||||03021980|"))
-            Assert.Contains("NE|ZTH8|||ZTH8-NE|Returned cheque||||", lines)
-            Assert.Equal("FT", lines(lines.Length - 1).Split("|"c)(0))
-            Assert.Equal(CStr(records), lines(lines.Length - 1).Split("|"c).Last())
-        Finally
-            f.Close()
-            CleanUp()
-        End Try
+                Assert.Equal(records + 2, lines.Length)
+                Assert.StartsWith("HD|", lines(0))
+                Assert.Contains(lines, Function(l) l.StartsWith("ID|ZTH8|||ZTH8-IND|Zed||||||03021980|"))
+                Assert.Contains("NE|ZTH8|||ZTH8-NE|Returned cheque||||", lines)
+                Assert.Equal("FT", lines(lines.Length - 1).Split("|"c)(0))
+                Assert.Equal(CStr(records), lines(lines.Length - 1).Split("|"c).Last())
+            Finally
+                f.Close()
+                CleanUp()
+            End Try
+        End Sub)
     End Sub
 
     <Fact>
     Public Sub CheckersLogForTheFileIsShown()
-        Dim f = OpenGenerateForm()
-        Try
-            f.TabControl1.SelectedTab = f.TabPage4
-            f.GenerateTextFileButton.PerformClick()
-            Dim name = Mid(f.LANLAFENTextFileLabel.Text, 11).Trim()
-            IO.File.Delete("c:\cic\logs\" & name.Replace(".txt", ".log"))
+        TestDatabase.KeepingHeaderAndFooter(Sub()
+            Dim f = OpenGenerateForm()
+            Try
+                f.TabControl1.SelectedTab = f.TabPage4
+                f.GenerateTextFileButton.PerformClick()
+                Dim name = Mid(f.LANLAFENTextFileLabel.Text, 11).Trim()
+                IO.File.Delete("c:\cic\logs\" & name.Replace(".txt", ".log"))
 
-            TestDatabase.Answering(AddressOf f.RunCICCheckerButton.PerformClick)
+                TestDatabase.Answering(AddressOf f.RunCICCheckerButton.PerformClick)
 
-            Assert.Equal(name.Replace(".txt", ".log"), f.LogFileLabel.Text)
-            Assert.Equal(5, f.TabControl1.SelectedIndex)
-            Assert.Contains("File: " & name, f.CICCheckerResultTextBox.Text)
-            Assert.Equal(IO.File.ReadAllText("c:\cic\logs\" & f.LogFileLabel.Text), f.CICCheckerResultTextBox.Text)
-        Finally
-            f.Close()
-            CleanUp()
-        End Try
+                Assert.Equal(name.Replace(".txt", ".log"), f.LogFileLabel.Text)
+                Assert.Equal(5, f.TabControl1.SelectedIndex)
+                Assert.Contains("File: " & name, f.CICCheckerResultTextBox.Text)
+                Assert.Equal(IO.File.ReadAllText("c:\cic\logs\" & f.LogFileLabel.Text), f.CICCheckerResultTextBox.Text)
+            Finally
+                f.Close()
+                CleanUp()
+            End Try
+        End Sub)
     End Sub
 End Class

@@ -76,6 +76,31 @@ Public Module TestDatabase
         Application.DoEvents()
     End Sub
 
+    ''' <summary>
+    ''' Runs the body on the one header row and the one footer row that src/cisadbupdate1.sql makes,
+    ''' and puts their values back afterwards.
+    ''' </summary>
+    Public Sub KeepingHeaderAndFooter(ByVal body As Action)
+        SignIn()
+        Dim saved As New DataSet()
+        For Each table In {"lanlafen_header", "lanlafen_footer"}
+            Dim adapter As New MySqlDataAdapter("SELECT * FROM " & table, SelroZo.My.MySettings.Default.citrussldbConnectionString)
+            adapter.Fill(saved, table)
+        Next
+        Try
+            body()
+        Finally
+            For Each table As DataTable In saved.Tables
+                Dim adapter As New MySqlDataAdapter("SELECT * FROM " & table.TableName, SelroZo.My.MySettings.Default.citrussldbConnectionString)
+                Dim builder As New MySqlCommandBuilder(adapter) With {.ConflictOption = ConflictOption.OverwriteChanges, .SetAllValues = True}
+                For Each row As DataRow In table.Rows
+                    row.SetModified()
+                Next
+                adapter.Update(table)
+            Next
+        End Try
+    End Sub
+
     ''' <summary>Runs one statement with parameters given as name, value pairs.</summary>
     Public Function Execute(ByVal sql As String, ByVal ParamArray args() As Object) As Integer
         SignIn()

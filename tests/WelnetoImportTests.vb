@@ -7,7 +7,6 @@ Public Class WelnetoImportTests
     Private Sub CleanUp()
         TestDatabase.Execute("DELETE FROM lanlafen_individual WHERE idclient IN (910001, 910002)")
         TestDatabase.Execute("DELETE FROM lanlafen_inscontract WHERE idloan = 910101")
-        TestDatabase.Execute("DELETE FROM lanlafen_header WHERE ProviderCode = 'ZT10HD'")
         TestDatabase.Execute("DELETE FROM lanlafen_loantypes WHERE idgl4 = 65101")
         TestDatabase.Execute("DELETE FROM client WHERE idclient IN (910001, 910002)")
         TestDatabase.Execute("DELETE FROM loan WHERE idloan = 910101")
@@ -21,33 +20,35 @@ Public Class WelnetoImportTests
 
     <Fact>
     Public Sub ClientsImportSelectedThenAll()
-        CleanUp()
-        Try
-            AddClients()
-            TestDatabase.Execute("INSERT INTO lanlafen_header (RecordType, ProviderCode, FileReferenceDate) VALUES ('HD', 'ZT10HD', '2026-06-30')")
-            TestDatabase.SignIn()
-            Dim f As New SelroZo.ImportWelnetoClientsForm()
-            f.Show()
-            Application.DoEvents()
-            f.ClientBindingSource.Filter = "lastname LIKE 'ZtWelneto*'"
-            Application.DoEvents()
-            Dim hd = CType(CType(f.LanlafenHeaderBindingSource.Current, DataRowView).Row, SelroZo.lanlafen_headerDataSet.lanlafen_headerRow)
-
-            Dim rowB = f.ClientDataGridView.Rows.Cast(Of DataGridViewRow)().Single(Function(r) CStr(r.Cells(0).Value) = "910002")
-            f.ClientDataGridView.ClearSelection()
-            rowB.Cells(2).Selected = True
-            TestDatabase.Answering(AddressOf f.ImpSelOnlyToolStripButton.PerformClick)
-            Assert.Equal(0L, CLng(TestDatabase.Scalar("SELECT COUNT(*) FROM lanlafen_individual WHERE idclient = 910001")))
-            Assert.Equal("ID " & hd.ProviderCode & " " & hd.FileReferenceDate.ToString("yyyy-MM-dd") & " ZT-2 Ben ZtWelnetoB",
-                         TestDatabase.Scalar("SELECT CONCAT_WS(' ', RecordType, ProviderCode, SubjectReferenceDate, ProviderSubjectNo, FirstName, LastName) FROM lanlafen_individual WHERE idclient = 910002"))
-
-            TestDatabase.Answering(AddressOf f.ImportClientsToolStripButton.PerformClick)
-            Assert.Equal("Cebu", TestDatabase.Scalar("SELECT Address1City FROM lanlafen_individual WHERE idclient = 910001"))
-            Assert.Equal(3L, CLng(TestDatabase.Scalar("SELECT COUNT(*) FROM lanlafen_individual WHERE idclient IN (910001, 910002)")))
-            f.Close()
-        Finally
+        TestDatabase.KeepingHeaderAndFooter(Sub()
             CleanUp()
-        End Try
+            Try
+                AddClients()
+                TestDatabase.Execute("UPDATE lanlafen_header SET ProviderCode = 'ZT10HD', FileReferenceDate = '2026-06-30'")
+                TestDatabase.SignIn()
+                Dim f As New SelroZo.ImportWelnetoClientsForm()
+                f.Show()
+                Application.DoEvents()
+                f.ClientBindingSource.Filter = "lastname LIKE 'ZtWelneto*'"
+                Application.DoEvents()
+                Dim hd = CType(CType(f.LanlafenHeaderBindingSource.Current, DataRowView).Row, SelroZo.lanlafen_headerDataSet.lanlafen_headerRow)
+
+                Dim rowB = f.ClientDataGridView.Rows.Cast(Of DataGridViewRow)().Single(Function(r) CStr(r.Cells(0).Value) = "910002")
+                f.ClientDataGridView.ClearSelection()
+                rowB.Cells(2).Selected = True
+                TestDatabase.Answering(AddressOf f.ImpSelOnlyToolStripButton.PerformClick)
+                Assert.Equal(0L, CLng(TestDatabase.Scalar("SELECT COUNT(*) FROM lanlafen_individual WHERE idclient = 910001")))
+                Assert.Equal("ID " & hd.ProviderCode & " " & hd.FileReferenceDate.ToString("yyyy-MM-dd") & " ZT-2 Ben ZtWelnetoB",
+                             TestDatabase.Scalar("SELECT CONCAT_WS(' ', RecordType, ProviderCode, SubjectReferenceDate, ProviderSubjectNo, FirstName, LastName) FROM lanlafen_individual WHERE idclient = 910002"))
+
+                TestDatabase.Answering(AddressOf f.ImportClientsToolStripButton.PerformClick)
+                Assert.Equal("Cebu", TestDatabase.Scalar("SELECT Address1City FROM lanlafen_individual WHERE idclient = 910001"))
+                Assert.Equal(3L, CLng(TestDatabase.Scalar("SELECT COUNT(*) FROM lanlafen_individual WHERE idclient IN (910001, 910002)")))
+                f.Close()
+            Finally
+                CleanUp()
+            End Try
+        End Sub)
     End Sub
 
     <Fact>
