@@ -11,7 +11,7 @@ Public Class AddressTypeSetupForm
         ' Validate and EndEdit first commit the cell still being edited to the DataSet, so
         ' UpdateAll sends it too.
         Me.Validate()
-        Me.Lanlafen_id_addresstypeDataGridView.CommitEdit(DataGridViewDataErrorContexts.Commit)
+        Me.Lanlafen_id_addresstypeDataGridView.EndEdit()
         Lanlafen_id_addresstypeBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.IDAddressTypeDataSet)
         Me.Lanlafen_id_addresstypeTableAdapter.Fill(Me.IDAddressTypeDataSet.lanlafen_id_addresstype)

@@ -15,7 +15,7 @@ Public Class AnnualMonthlySetupForm
         ' Validate commits the cell being edited and EndEdit pushes the current row into the
         ' table, so UpdateAll also saves the last change.
         Me.Validate()
-        Me.Lanlafen_id_annualmonthlyDataGridView.CommitEdit(DataGridViewDataErrorContexts.Commit)
+        Me.Lanlafen_id_annualmonthlyDataGridView.EndEdit()
         Me.Lanlafen_id_annualmonthlyBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.IDAnnualMonthlyDataSet)
 

@@ -14,7 +14,7 @@ Public Class BDAddressTypeSetupForm
         ' Validate and EndEdit push any pending cell or row edit into the dataset, so UpdateAll
         ' also sends it.
         Me.Validate()
-        Me.Lanlafen_bd_addresstypeDataGridView.CommitEdit(DataGridViewDataErrorContexts.Commit)
+        Me.Lanlafen_bd_addresstypeDataGridView.EndEdit()
         Me.Lanlafen_bd_addresstypeBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.BDAddressTypeDataSet)
 

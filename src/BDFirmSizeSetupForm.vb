@@ -11,7 +11,7 @@ Public Class BDFirmSizeSetupForm
         End If
 
         Me.Validate()
-        Me.Lanlafen_bd_firmsizeDataGridView.CommitEdit(DataGridViewDataErrorContexts.Commit)
+        Me.Lanlafen_bd_firmsizeDataGridView.EndEdit()
         Me.Lanlafen_bd_firmsizeBindingSource.EndEdit()
         ' Writes inserts, then updates, then deletes, as UpdateOrder is set in the designer.
         Me.TableAdapterManager.UpdateAll(Me.BDFirmSizeDataSet)

@@ -11,7 +11,7 @@ Public Class BDLegalSetupForm
             col = Lanlafen_bd_legalformDataGridView.CurrentCell.ColumnIndex
         End If
         Me.Validate()
-        Me.Lanlafen_bd_legalformDataGridView.CommitEdit(DataGridViewDataErrorContexts.Commit)
+        Me.Lanlafen_bd_legalformDataGridView.EndEdit()
         ' EndEdit pushes the pending row edit into the DataTable so UpdateAll includes it.
         Me.Lanlafen_bd_legalformBindingSource.EndEdit()
         ' UpdateAll writes inserts, then updates, then deletes, as the manager's update order is

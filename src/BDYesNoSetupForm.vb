@@ -20,7 +20,7 @@ Public Class BDYesNoSetupForm
 
         'Proceed with saving
         Me.Validate()
-        Me.Lanlafen_bd_yesnoDataGridView.CommitEdit(DataGridViewDataErrorContexts.Commit)
+        Me.Lanlafen_bd_yesnoDataGridView.EndEdit()
         ' Commits the edit still open in the grid, so UpdateAll also sends that row.
         Me.Lanlafen_bd_yesnoBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.BDYesNoDataSet)

@@ -12,7 +12,7 @@ Public Class BranchCodesForm
         End If
         ' Validate and EndEdit commit any cell or row still being edited, so UpdateAll sees it.
         Me.Validate()
-        Me.Lanlafen_branch_codesDataGridView.CommitEdit(DataGridViewDataErrorContexts.Commit)
+        Me.Lanlafen_branch_codesDataGridView.EndEdit()
         Me.Lanlafen_branch_codesBindingSource.EndEdit()
         ' UpdateAll sends inserts, then updates, then deletes, per the manager's update order.
         Me.TableAdapterManager.UpdateAll(Me.Lanlafen_branchcodesDataSet)

@@ -12,7 +12,7 @@ Public Class CCCardPremiumSetupForm
         ' Validate and EndEdit commit the cell being edited into the DataTable; without them
         ' UpdateAll would skip the last typed value.
         Me.Validate()
-        Me.Lanlafen_cc_cardpremiumDataGridView.CommitEdit(DataGridViewDataErrorContexts.Commit)
+        Me.Lanlafen_cc_cardpremiumDataGridView.EndEdit()
         Me.Lanlafen_cc_cardpremiumBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.CCCardPremiumDataSet)
         ' Reloading after the update brings back the database's current rows, including the hidden

@@ -15,7 +15,7 @@ Public Class CCContractStatusSetupForm
         ' Validate pushes the cell being edited into its row, and EndEdit commits that row, so
         ' UpdateAll sees the change.
         Validate()
-        Me.Lanlafen_cc_contractstatusDataGridView.CommitEdit(DataGridViewDataErrorContexts.Commit)
+        Me.Lanlafen_cc_contractstatusDataGridView.EndEdit()
         Me.Lanlafen_cc_contractstatusBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.CCContractStatusDataSet)
         ' ClearBeforeFill is set, so this replaces the rows with what the database now holds.

@@ -18,7 +18,7 @@ Public Class CCContractTypeSetupForm
         ' Validate and EndEdit must come before UpdateAll, or the cell still being edited is not
         ' saved.
         Me.Validate()
-        Me.Lanlafen_cc_contracttypeDataGridView.CommitEdit(DataGridViewDataErrorContexts.Commit)
+        Me.Lanlafen_cc_contracttypeDataGridView.EndEdit()
         Me.Lanlafen_cc_contracttypeBindingSource.EndEdit()
         ' Inserts, updates and deletes are sent in that order, as set on the manager.
         Me.TableAdapterManager.UpdateAll(Me.CCContractTypeDataSet)

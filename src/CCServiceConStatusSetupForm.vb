@@ -14,7 +14,7 @@ Public Class CCServiceConStatusSetupForm
         ' Validate commits the cell being edited and EndEdit pushes the pending row into the
         ' table; without both, UpdateAll misses the latest edits.
         Me.Validate()
-        Me.Lanlafen_cc_svc_contractstatusDataGridView.CommitEdit(DataGridViewDataErrorContexts.Commit)
+        Me.Lanlafen_cc_svc_contractstatusDataGridView.EndEdit()
         Me.Lanlafen_cc_svc_contractstatusBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.CCServicesConStatusDataSet)
         ' ClearBeforeFill is set, so this replaces the table with the stored rows and their saved

@@ -16,7 +16,7 @@ Public Class CIContractPhaseSetupForm
         End If
         ' Validate and EndEdit commit the cell still being edited, or UpdateAll would miss it.
         Me.Validate()
-        Me.Lanlafen_ci_contractphaseDataGridView.CommitEdit(DataGridViewDataErrorContexts.Commit)
+        Me.Lanlafen_ci_contractphaseDataGridView.EndEdit()
         Me.Lanlafen_ci_contractphaseBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.CIContractPhaseDataSet)
         ' Reloading shows the rows as the database now holds them after the save.

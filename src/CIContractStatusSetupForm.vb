@@ -14,7 +14,7 @@ Public Class CIContractStatusSetupForm
         ' Validate and EndEdit push any cell still being edited into the DataSet, so UpdateAll
         ' also writes it.
         Me.Validate()
-        Me.Lanlafen_ci_contractstatusDataGridView.CommitEdit(DataGridViewDataErrorContexts.Commit)
+        Me.Lanlafen_ci_contractstatusDataGridView.EndEdit()
         Me.Lanlafen_ci_contractstatusBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.CIContractStatusDataSet)
         ' Fill clears the table before reloading it, which resets the grid's current cell; that is

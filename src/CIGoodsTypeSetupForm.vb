@@ -15,7 +15,7 @@ Public Class CIGoodsTypeSetupForm
         ' Validate commits the grid's pending cell edit and EndEdit commits the row to the table,
         ' in that order. Otherwise UpdateAll misses the last typed change.
         Me.Validate()
-        Me.Lanlafen_ci_goodtypeDataGridView.CommitEdit(DataGridViewDataErrorContexts.Commit)
+        Me.Lanlafen_ci_goodtypeDataGridView.EndEdit()
         Me.Lanlafen_ci_goodtypeBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.CIGoodsTypeDataSet)
 

@@ -12,7 +12,7 @@ Public Class CIInstConTypeSetupForm
         End If
         ' Commit any cell still being edited so UpdateAll sees it.
         Me.Validate()
-        Me.Lanlafen_ci_installmentcontracttypeDataGridView.CommitEdit(DataGridViewDataErrorContexts.Commit)
+        Me.Lanlafen_ci_installmentcontracttypeDataGridView.EndEdit()
         Me.Lanlafen_ci_installmentcontracttypeBindingSource.EndEdit()
         ' Inserts are written first, then updates, then deletes, per the manager's UpdateOrder.
         Me.TableAdapterManager.UpdateAll(Me.CIInstConTypeDataSet)

@@ -16,7 +16,7 @@ Public Class CIInstallmentTypeSetupForm
         ' Validate and EndEdit push the cell still being edited into the DataSet, or UpdateAll
         ' would miss the last typed value.
         Me.Validate()
-        Me.Lanlafen_ci_installmenttypeDataGridView.CommitEdit(DataGridViewDataErrorContexts.Commit)
+        Me.Lanlafen_ci_installmenttypeDataGridView.EndEdit()
         Me.Lanlafen_ci_installmenttypeBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.CIInstallmentTypeDataSet)
         ' ClearBeforeFill is True, so this reloads the whole table from the database.

@@ -16,7 +16,7 @@ Public Class CINewUsedSetupForm
         ' Validate and EndEdit push any cell still being edited into its row, so UpdateAll sends
         ' that edit too instead of leaving it behind.
         Me.Validate()
-        Me.Lanlafen_ci_newusedDataGridView.CommitEdit(DataGridViewDataErrorContexts.Commit)
+        Me.Lanlafen_ci_newusedDataGridView.EndEdit()
         Me.Lanlafen_ci_newusedBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.CINewUsedDataSet)
         ' Reloading after the save pulls back server-side values such as new idnewused keys.

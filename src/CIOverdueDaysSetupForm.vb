@@ -12,7 +12,7 @@ Public Class CIOverdueDaysSetupForm
         ' Validate and EndEdit commit the cell still being edited; without them UpdateAll would
         ' miss it.
         Me.Validate()
-        Me.Lanlafen_ci_overduedaysDataGridView.CommitEdit(DataGridViewDataErrorContexts.Commit)
+        Me.Lanlafen_ci_overduedaysDataGridView.EndEdit()
         Me.Lanlafen_ci_overduedaysBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.CIOverdueDaysDataSet)
         ' Reloading brings in values set by the database, such as the hidden id column.

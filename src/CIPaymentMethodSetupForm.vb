@@ -9,7 +9,7 @@ Public Class CIPaymentMethodSetupForm
             iColIndex = Me.Lanlafen_ci_paymentmethodDataGridView.CurrentCell.ColumnIndex
         End If
         Me.Validate()
-        Me.Lanlafen_ci_paymentmethodDataGridView.CommitEdit(DataGridViewDataErrorContexts.Commit)
+        Me.Lanlafen_ci_paymentmethodDataGridView.EndEdit()
         ' Validate and EndEdit commit the cell and row still being edited into the DataSet;
         ' without them UpdateAll would not see that last change.
         Me.Lanlafen_ci_paymentmethodBindingSource.EndEdit()

@@ -19,7 +19,7 @@ Public Class CIPaymentPeriodSetupForm
         ' Validate and EndEdit push any cell still being edited into the dataset first; without
         ' them that last edit would not reach UpdateAll.
         Me.Validate()
-        Me.Lanlafen_ci_paymentperiodicityDataGridView.CommitEdit(DataGridViewDataErrorContexts.Commit)
+        Me.Lanlafen_ci_paymentperiodicityDataGridView.EndEdit()
         Me.Lanlafen_ci_paymentperiodicityBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(CIPaymentPeriodDataSet)
         ' Reloading after the save shows the rows as the database now holds them.

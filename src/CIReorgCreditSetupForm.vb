@@ -10,7 +10,7 @@ Public Class CIReorgCreditSetupForm
         ' Validate and EndEdit push the cell and row still being edited into the dataset; without
         ' them UpdateAll would miss that edit.
         Me.Validate()
-        Me.Lanlafen_ci_reorgcreditDataGridView.CommitEdit(DataGridViewDataErrorContexts.Commit)
+        Me.Lanlafen_ci_reorgcreditDataGridView.EndEdit()
         Lanlafen_ci_reorgcreditBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.CIReorgCreditDataSet)
         ' Reloads the table so the grid shows what the database now holds. ClearBeforeFill is on,

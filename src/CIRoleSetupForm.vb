@@ -18,7 +18,7 @@ Public Class CIRoleSetupForm
 
         ' Commit any cell still being edited, or UpdateAll would not see it.
         Me.Validate()
-        Me.Lanlafen_ci_roleDataGridView.CommitEdit(DataGridViewDataErrorContexts.Commit)
+        Me.Lanlafen_ci_roleDataGridView.EndEdit()
         Me.Lanlafen_ci_roleBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.CIRoleDataSet)
         ' ClearBeforeFill empties and reloads the table, so the grid shows the rows as stored and

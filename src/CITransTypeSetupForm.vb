@@ -12,7 +12,7 @@ Public Class CITransTypeSetupForm
         ' Commit any cell still being edited so UpdateAll sends it. Without EndEdit the pending
         ' change is not yet in the DataSet.
         Me.Validate()
-        Me.Lanlafen_ci_transactiontypeDataGridView.CommitEdit(DataGridViewDataErrorContexts.Commit)
+        Me.Lanlafen_ci_transactiontypeDataGridView.EndEdit()
         Me.Lanlafen_ci_transactiontypeBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.CITransTypeDataSet)
         Me.Lanlafen_ci_transactiontypeTableAdapter.Fill(Me.CITransTypeDataSet.lanlafen_ci_transactiontype)

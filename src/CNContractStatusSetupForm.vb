@@ -11,7 +11,7 @@ Public Class CNContractStatusSetupForm
         ' Validate commits the cell being edited and EndEdit pushes the pending row into the
         ' table; without them the last edit would not be sent.
         Me.Validate()
-        Me.Lanlafen_cn_contractstatusDataGridView.CommitEdit(DataGridViewDataErrorContexts.Commit)
+        Me.Lanlafen_cn_contractstatusDataGridView.EndEdit()
         Me.Lanlafen_cn_contractstatusBindingSource.EndEdit()
         ' Changes are written as inserts, then updates, then deletes, per UpdateOrder; the refill
         ' then replaces the table, since ClearBeforeFill is set.

@@ -11,7 +11,7 @@ Public Class CNContractTypeSetupForm
         ' Validate and EndEdit push the cell being edited into its row, otherwise UpdateAll would
         ' not see it.
         Me.Validate()
-        Me.Lanlafen_cn_contracttypeDataGridView.CommitEdit(DataGridViewDataErrorContexts.Commit)
+        Me.Lanlafen_cn_contracttypeDataGridView.EndEdit()
         Me.Lanlafen_cn_contracttypeBindingSource.EndEdit()
         ' Writes inserts, then updates, then deletes. An exception here skips the reload and the
         ' success message.

@@ -11,7 +11,7 @@ Public Class CNCreditPurposeSetupForm
         ' Validate and EndEdit push an in-progress cell edit into the DataTable, so UpdateAll sees
         ' it. Without them the last typed value would not be saved.
         Me.Validate()
-        Me.Lanlafen_cn_creditpurposeDataGridView.CommitEdit(DataGridViewDataErrorContexts.Commit)
+        Me.Lanlafen_cn_creditpurposeDataGridView.EndEdit()
         Me.Lanlafen_cn_creditpurposeBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.CNCreditPurposeDataSet)
         ' Reload so the grid shows the rows as the database now holds them.

@@ -13,7 +13,7 @@ Public Class CNGteeCustTypeSetupForm
         ' Validate and EndEdit push any pending cell edit into the DataSet, or UpdateAll would not
         ' see it.
         Me.Validate()
-        Me.Lanlafen_cn_guaranteecustomertypeDataGridView.CommitEdit(DataGridViewDataErrorContexts.Commit)
+        Me.Lanlafen_cn_guaranteecustomertypeDataGridView.EndEdit()
         Me.Lanlafen_cn_guaranteecustomertypeBindingSource.EndEdit()
         ' Rows are written as inserts, then updates, then deletes, per the manager's UpdateOrder.
         Me.TableAdapterManager.UpdateAll(Me.CNGuaranteeCustTypeDataSet)

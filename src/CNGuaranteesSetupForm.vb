@@ -15,7 +15,7 @@ Public Class CNGuaranteesSetupForm
         End If
         ' Validate and EndEdit push an unfinished cell edit into the row so UpdateAll sends it.
         Me.Validate()
-        Me.Lanlafen_cn_guaranteesDataGridView.CommitEdit(DataGridViewDataErrorContexts.Commit)
+        Me.Lanlafen_cn_guaranteesDataGridView.EndEdit()
         Me.Lanlafen_cn_guaranteesBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.CNGuaranteesDataSet)
         ' The reload picks up values the database set, such as idguarantees on new rows.

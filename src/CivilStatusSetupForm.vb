@@ -17,7 +17,7 @@ Public Class CivilStatusSetupForm
         ' Validate and EndEdit push the cell still being edited into the DataSet; without them
         ' UpdateAll would miss the last edit.
         Me.Validate()
-        Me.Lanlafen_id_civilstatusDataGridView.CommitEdit(DataGridViewDataErrorContexts.Commit)
+        Me.Lanlafen_id_civilstatusDataGridView.EndEdit()
         Me.Lanlafen_id_civilstatusBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.CivilStatusDataSet)
         Lanlafen_id_civilstatusTableAdapter.Fill(CivilStatusDataSet.lanlafen_id_civilstatus)

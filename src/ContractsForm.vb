@@ -14,11 +14,11 @@ Partial Public Class ContractsForm
     Private mbCancelProcess As Boolean    'flag, process cancelled
 
     Private Sub Lanlafen_inscontractBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Lanlafen_inscontractBindingNavigatorSaveItem.Click
-        ' Validate and CommitEdit commit the cell being edited (Validate alone does nothing under
-        ' Mono), and EndEdit pushes the current row into the DataTable. Without them, the last edit
-        ' would be missed by UpdateAll.
+        ' Validate and the grid's EndEdit commit the cell being edited (Validate alone does nothing
+        ' under Mono), and the binding source's EndEdit pushes the current row into the DataTable.
+        ' Without them, the last edit would be missed by UpdateAll.
         Me.Validate()
-        Me.Lanlafen_inscontractDataGridView.CommitEdit(DataGridViewDataErrorContexts.Commit)
+        Me.Lanlafen_inscontractDataGridView.EndEdit()
 
         Me.Lanlafen_inscontractBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.InsContractsDataSet)

@@ -11,7 +11,7 @@ Public Class CountryForm
         End If
 
         Me.Validate()
-        Me.Lanlafen_id_countryDataGridView.CommitEdit(DataGridViewDataErrorContexts.Commit)
+        Me.Lanlafen_id_countryDataGridView.EndEdit()
         Me.Lanlafen_id_countryBindingSource.EndEdit()
         ' Validate and EndEdit first push any cell still being edited into the DataSet, so
         ' UpdateAll also saves it.

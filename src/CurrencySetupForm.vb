@@ -10,7 +10,7 @@ Public Class CurrencySetupForm
         ' Validate and EndEdit push the cell still being edited into the DataSet; without them
         ' UpdateAll misses the last edit.
         Me.Validate()
-        Me.Lanlafen_id_currencyDataGridView.CommitEdit(DataGridViewDataErrorContexts.Commit)
+        Me.Lanlafen_id_currencyDataGridView.EndEdit()
         Me.Lanlafen_id_currencyBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.CurrencyDataSet)
         ' ClearBeforeFill is True, so the table is emptied and reloaded from the database.

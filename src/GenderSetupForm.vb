@@ -15,7 +15,7 @@ Public Class GenderSetupForm
         End If
         ' Commits the cell being edited into the DataSet; otherwise UpdateAll would miss it.
         Me.Validate()
-        Me.Lanlafen_id_genderDataGridView.CommitEdit(DataGridViewDataErrorContexts.Commit)
+        Me.Lanlafen_id_genderDataGridView.EndEdit()
         Me.Lanlafen_id_genderBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.GenderDataSet)
         Me.Lanlafen_id_genderTableAdapter.Fill(Me.GenderDataSet.lanlafen_id_gender)

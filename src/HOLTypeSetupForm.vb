@@ -15,7 +15,7 @@ Public Class HOLTypeSetupForm
         ' Commit the cell still being edited into the dataset, or that edit would not reach
         ' UpdateAll.
         Me.Validate()
-        Me.Lanlafen_id_holtypeDataGridView.CommitEdit(DataGridViewDataErrorContexts.Commit)
+        Me.Lanlafen_id_holtypeDataGridView.EndEdit()
         Me.Lanlafen_id_holtypeBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.HOLTypeDataSet)
         Me.Lanlafen_id_holtypeTableAdapter.Fill(Me.HOLTypeDataSet.lanlafen_id_holtype)

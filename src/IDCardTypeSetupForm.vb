@@ -10,7 +10,7 @@ Public Class IDCardTypeSetupForm
         ' Validate and EndEdit commit the cell still being edited; without them UpdateAll would
         ' miss that edit.
         Me.Validate()
-        Me.Lanlafen_id_idtypeDataGridView.CommitEdit(DataGridViewDataErrorContexts.Commit)
+        Me.Lanlafen_id_idtypeDataGridView.EndEdit()
         Me.Lanlafen_id_idtypeBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.IDCardTypeDataSet)
         ' Reload so the grid shows the rows as stored, including the hidden ididtype column.

@@ -13,7 +13,7 @@ Public Class IDContactTypeSetupForm
         ' Validate and EndEdit push the cell being edited into the DataSet; without them that edit
         ' is left out of the save.
         Me.Validate()
-        Me.Lanlafen_id_contacttypeDataGridView.CommitEdit(DataGridViewDataErrorContexts.Commit)
+        Me.Lanlafen_id_contacttypeDataGridView.EndEdit()
         Me.Lanlafen_id_contacttypeBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.IDContactTypeDataSet)
         ' Reload so the grid shows what the database now holds, including the hidden read-only ID.

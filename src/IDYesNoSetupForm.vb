@@ -13,7 +13,7 @@ Public Class IDYesNoSetupForm
         End If
         'commit to database
         Me.Validate()
-        Me.Lanlafen_id_yesnoDataGridView.CommitEdit(DataGridViewDataErrorContexts.Commit)
+        Me.Lanlafen_id_yesnoDataGridView.EndEdit()
         ' Pushes the pending row edit into the DataSet so UpdateAll includes it.
         Me.Lanlafen_id_yesnoBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.IDYesNoDataSet)

@@ -13,7 +13,7 @@ Public Class IdenTypeSetupForm
         ' Validate commits the cell still being edited, and EndEdit pushes the pending row into
         ' the DataSet. Without both, UpdateAll would not send the last edit to the database.
         Me.Validate()
-        Me.Lanlafen_id_identtypeDataGridView.CommitEdit(DataGridViewDataErrorContexts.Commit)
+        Me.Lanlafen_id_identtypeDataGridView.EndEdit()
         Me.Lanlafen_id_identtypeBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.IdenTypeDataSet)
 

@@ -68,7 +68,7 @@ Public Class ImportExcelClientsForm
             End Using
         End Using
         Me.Validate()
-        Me.Lanlafen_xlclientsDataGridView.CommitEdit(DataGridViewDataErrorContexts.Commit)
+        Me.Lanlafen_xlclientsDataGridView.EndEdit()
         Me.Lanlafen_xlclientsBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.ExcelClientsDataSet)
         Me.Lanlafen_xlclientsTableAdapter.Fill(Me.ExcelClientsDataSet.lanlafen_xlclients)

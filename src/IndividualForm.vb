@@ -5,7 +5,7 @@ Public Class IndividualForm
 
     Private Sub Lanlafen_individualBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Lanlafen_individualBindingNavigatorSaveItem.Click
         Me.Validate()
-        Me.Lanlafen_individualDataGridView.CommitEdit(DataGridViewDataErrorContexts.Commit)
+        Me.Lanlafen_individualDataGridView.EndEdit()
         Me.Lanlafen_individualBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.IndividualDataSet)
         MsgBox("Records saved successfully!", MsgBoxStyle.Information)

@@ -11,7 +11,7 @@ Public Class NEEventStatusSetupForm
         End If
         ' Validate and EndEdit commit any cell still being edited, so UpdateAll sends it too.
         Me.Validate()
-        Me.Lanlafen_ne_eventstatusDataGridView.CommitEdit(DataGridViewDataErrorContexts.Commit)
+        Me.Lanlafen_ne_eventstatusDataGridView.EndEdit()
         Me.Lanlafen_ne_eventstatusBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.NEEventStatusDataSet)
         ' ClearBeforeFill is set, so this reload replaces every row with what the database now

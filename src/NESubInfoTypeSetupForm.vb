@@ -14,7 +14,7 @@ Public Class NESubInfoTypeSetupForm
         ' Validate commits the grid's pending cell edit and EndEdit pushes it into the DataSet, so
         ' UpdateAll must come after both or the last typed value is not saved.
         Me.Validate()
-        Me.Lanlafen_ne_subjectinfotypeDataGridView.CommitEdit(DataGridViewDataErrorContexts.Commit)
+        Me.Lanlafen_ne_subjectinfotypeDataGridView.EndEdit()
         Me.Lanlafen_ne_subjectinfotypeBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.NESubInfoTypeDataSet)
 

@@ -7,7 +7,7 @@ Public Class NegativeEventsForm
         ' Validate and EndEdit push the cell being edited into the dataset first; without them the
         ' last edit would not be saved.
         Me.Validate()
-        Me.Lanlafen_negaeventsDataGridView.CommitEdit(DataGridViewDataErrorContexts.Commit)
+        Me.Lanlafen_negaeventsDataGridView.EndEdit()
         Me.Lanlafen_negaeventsBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.NegativeEventsDataSet)
         MsgBox("Records saved successfully!", MsgBoxStyle.Information)

@@ -16,7 +16,7 @@ Public Class OccupStatusSetupForm
 
         ' Update record & refresh data grid view
         Me.Validate()
-        Me.Lanlafen_id_occupstatusDataGridView.CommitEdit(DataGridViewDataErrorContexts.Commit)
+        Me.Lanlafen_id_occupstatusDataGridView.EndEdit()
         ' EndEdit pushes the row still being edited into the DataSet, so UpdateAll includes it.
         Me.Lanlafen_id_occupstatusBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.OccupStatusDataSet)

@@ -14,7 +14,7 @@ Public Class PSICSetupForm
 
         ' Commits any cell still being edited, otherwise UpdateAll would not see it.
         Me.Validate()
-        Me.Lanlafen_id_psicDataGridView.CommitEdit(DataGridViewDataErrorContexts.Commit)
+        Me.Lanlafen_id_psicDataGridView.EndEdit()
         Me.Lanlafen_id_psicBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.PSICDataSet)
         ' ClearBeforeFill replaces every row, so the selection is restored by index, not by

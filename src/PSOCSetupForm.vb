@@ -11,7 +11,7 @@ Public Class PSOCSetupForm
 
         ' Refresh DataGrid
         Me.Validate()
-        Me.Lanlafen_id_psocDataGridView.CommitEdit(DataGridViewDataErrorContexts.Commit)
+        Me.Lanlafen_id_psocDataGridView.EndEdit()
         ' Validate pushes the cell being edited into its row and EndEdit commits that row, so both
         ' must run before UpdateAll or the last edit is not saved.
         Me.Lanlafen_id_psocBindingSource.EndEdit()

@@ -13,7 +13,7 @@ Public Class SLCompanyRoleSetupForm
         ' Validate commits the cell being edited, and EndEdit commits the pending row; without
         ' both, the last edit is not saved.
         Me.Validate()
-        Me.Lanlafen_sl_companyroleDataGridView.CommitEdit(DataGridViewDataErrorContexts.Commit)
+        Me.Lanlafen_sl_companyroleDataGridView.EndEdit()
         Me.Lanlafen_sl_companyroleBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.SLCompanyRoleDataSet)
         ' Reloading shows the rows as stored in the database after the save.

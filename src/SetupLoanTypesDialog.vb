@@ -22,7 +22,7 @@ Public Class SetupLoanTypesDialog
         ' Validate pushes the grid's current cell value into its bound row, and EndEdit then
         ' commits that row, so an edit still in progress is included in the save.
         Me.Validate()
-        Me.Lanlafen_ci_installmentcontracttypeDataGridView.CommitEdit(DataGridViewDataErrorContexts.Commit)
+        Me.Lanlafen_ci_installmentcontracttypeDataGridView.EndEdit()
         Me.Lanlafen_ci_installmentcontracttypeBindingSource.EndEdit()
         ' Only the installment contract type table is written here. The rebuilt loan account
         ' lookup is not part of this DataSet.

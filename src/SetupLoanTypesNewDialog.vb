@@ -14,7 +14,7 @@ Public Class SetupLoanTypesNewDialog
         ' Commits the cell still being edited into the dataset; otherwise the last type picked
         ' could be missed by UpdateAll.
         Me.Validate()
-        Me.Lanlafen_loantypesDataGridView.CommitEdit(DataGridViewDataErrorContexts.Commit)
+        Me.Lanlafen_loantypesDataGridView.EndEdit()
         Me.Lanlafen_loantypesBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.SetupLoanTypesNewDataSet)
         ' Only reached if UpdateAll did not throw.

@@ -11,7 +11,7 @@ Public Class IDTitleForm
         ' Validate and EndEdit push a cell still being edited into its row first, so UpdateAll
         ' writes it too.
         Me.Validate()
-        Me.Lanlafen_id_titleDataGridView.CommitEdit(DataGridViewDataErrorContexts.Commit)
+        Me.Lanlafen_id_titleDataGridView.EndEdit()
         Me.Lanlafen_id_titleBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.Lanlafen_id_titleDataSet)
 

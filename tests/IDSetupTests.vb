@@ -73,6 +73,31 @@ Public Class IDSetupTests
         End Using
     End Sub
 
+    ' The user adds a row, types into a cell and clicks Save with the cell still in edit mode:
+    ' the typed value is saved, the grid lists the reloaded rows and the message is shown.
+    ' BranchCodesForm stands for every grid form, whose Save handlers are the same.
+    <Fact>
+    Public Sub SaveWhileACellIsEditedSavesAndListsTheRows()
+        TestDatabase.Execute("DELETE FROM lanlafen_branch_codes WHERE branchname LIKE 'zth15%'")
+        TestDatabase.SignIn()
+        Using f As New SelroZo.BranchCodesForm()
+            Try
+                f.Show()
+                Application.DoEvents()
+                f.BindingNavigatorAddNewItem.PerformClick()
+                Dim grid = f.Lanlafen_branch_codesDataGridView
+                grid.CurrentCell = grid(2, f.Lanlafen_branch_codesBindingSource.Position)
+                grid.BeginEdit(True)
+                grid.EditingControl.Text = "zth15 branch"
+                Assert.Equal(1, TestDatabase.Answering(AddressOf f.Lanlafen_branch_codesBindingNavigatorSaveItem.PerformClick))
+                Assert.Equal(1L, Count("lanlafen_branch_codes", "branchname", "zth15 branch"))
+                Assert.Equal(f.Lanlafen_branch_codesBindingSource.Count, grid.Rows.Count)
+            Finally
+                TestDatabase.Execute("DELETE FROM lanlafen_branch_codes WHERE branchname LIKE 'zth15%'")
+            End Try
+        End Using
+    End Sub
+
     <Fact>
     Public Sub ProviderCodeIsSavedOnlyWithEightCharacters()
         Dim before = TestDatabase.Scalar("SELECT lanlafen_set_value FROM lanlafen_settings WHERE lanlafen_set_key = 'PROVIDERCODE'")
