@@ -41,12 +41,12 @@ Public Class NegativeEventsGenFileTests
             Dim row = CType(f.Lanlafen_negaeventsBindingSource.Current, DataRowView)
             row("ProviderSubjectNo") = "ZTH8-SAVED"
             row("EventDetail") = "Account written off"
-            ' The user clicks into the new row, then on Set Provider Code.
-            f.Lanlafen_negaeventsDataGridView.CurrentCell = f.Lanlafen_negaeventsDataGridView.Rows(f.Lanlafen_negaeventsBindingSource.Position).Cells(5)
+            ' The user clicks into the new row's empty NE Reference Date cell, then on Set Provider Code.
+            f.Lanlafen_negaeventsDataGridView.CurrentCell = f.Lanlafen_negaeventsDataGridView.Rows(f.Lanlafen_negaeventsBindingSource.Position).Cells(f.DataGridViewTextBoxColumn5.Index)
             f.SetProvCodeToolStripButton.PerformClick()
             TestDatabase.Answering(AddressOf f.Lanlafen_negaeventsBindingNavigatorSaveItem.PerformClick)
 
-            Assert.Equal("NE", TestDatabase.Scalar("SELECT RecordType FROM lanlafen_negaevents WHERE ProviderSubjectNo = 'ZTH8-SAVED' AND EventDetail = 'Account written off'"))
+            Assert.Equal("NE", TestDatabase.Scalar("SELECT RecordType FROM lanlafen_negaevents WHERE ProviderSubjectNo = 'ZTH8-SAVED' AND EventDetail = 'Account written off' AND NegEvRefDate IS NULL"))
         Finally
             f.Close()
             CleanUp()

@@ -12,6 +12,7 @@ Public Class WelnetoImportTests
         TestDatabase.Execute("DELETE FROM client WHERE idclient IN (910001, 910002)")
         TestDatabase.Execute("DELETE FROM loan WHERE idloan = 910101")
         TestDatabase.Execute("DELETE FROM gl4 WHERE idgl4 = 65101")
+        TestDatabase.Execute("DELETE FROM lanlafen_ci_installmentcontracttype WHERE desc_instcontype = 'ZT Salary'")
     End Sub
 
     Private Sub AddClients()
@@ -74,19 +75,28 @@ Public Class WelnetoImportTests
     End Sub
 
     <Fact>
-    Public Sub LoanTypesDialogSavesMapping()
+    Public Sub LoanTypesDialogSavesTheTypePickedInTheDropdown()
         CleanUp()
         Try
+            TestDatabase.Execute("INSERT INTO lanlafen_ci_installmentcontracttype (val_instcontype, desc_instcontype) VALUES ('ZT', 'ZT Salary')")
             TestDatabase.Execute("INSERT INTO lanlafen_loantypes (idgl4, glshortname, gl4_code) VALUES (65101, 'ZT Loans', '1362-ZT')")
             TestDatabase.SignIn()
             Dim dlg As New SelroZo.SetupLoanTypesNewDialog()
             dlg.Show()
             Application.DoEvents()
-            dlg.SetupLoanTypesNewDataSet.lanlafen_loantypes.Single(Function(r) r.idgl4 = 65101UI).idinstallmentcontracttype = 3UI
+            Dim grid = dlg.Lanlafen_loantypesDataGridView
+            Dim row = grid.Rows.Cast(Of DataGridViewRow)().Single(Function(r) CStr(r.Cells(dlg.gl4_code.Index).Value) = "1362-ZT")
+            ' The user opens the row's type dropdown, picks the type and leaves the cell.
+            grid.CurrentCell = row.Cells(dlg.DataGridViewTextBoxColumn4.Index)
+            grid.BeginEdit(True)
+            Dim combo = CType(grid.EditingControl, ComboBox)
+            combo.SelectedIndex = combo.FindStringExact("ZT Salary")
+            grid.CurrentCell = row.Cells(dlg.gl4_code.Index)
             TestDatabase.Answering(AddressOf dlg.Lanlafen_loantypesBindingNavigatorSaveItem.PerformClick)
             dlg.Close()
 
-            Assert.Equal(3UI, Convert.ToUInt32(TestDatabase.Scalar("SELECT idinstallmentcontracttype FROM lanlafen_loantypes WHERE idgl4 = 65101")))
+            Assert.Equal(TestDatabase.Scalar("SELECT idinstallmentcontracttype FROM lanlafen_ci_installmentcontracttype WHERE desc_instcontype = 'ZT Salary'"),
+                         TestDatabase.Scalar("SELECT idinstallmentcontracttype FROM lanlafen_loantypes WHERE idgl4 = 65101"))
         Finally
             CleanUp()
         End Try
