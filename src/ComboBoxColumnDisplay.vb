@@ -21,16 +21,26 @@ Module ComboBoxColumnDisplay
         If column Is Nothing OrElse column.DataSource Is Nothing OrElse e.Value Is Nothing OrElse IsDBNull(e.Value) Then
             Return
         End If
-        Dim lookup As CurrencyManager = CType(grid.BindingContext(column.DataSource), CurrencyManager)
-        Dim properties As System.ComponentModel.PropertyDescriptorCollection = lookup.GetItemProperties()
-        For Each item As Object In lookup.List
-            If Object.Equals(properties(column.ValueMember).GetValue(item), e.Value) Then
-                e.Value = properties(column.DisplayMember).GetValue(item)
-                e.FormattingApplied = True
-                Return
+        Dim item As Object = FindLookupItem(grid, column, column.ValueMember, e.Value)
+        If item IsNot Nothing Then
+            e.Value = LookupMember(grid, column, item, column.DisplayMember)
+            e.FormattingApplied = True
+        End If
+    End Sub
+
+    ''' <summary>The item of the column's lookup list whose member has the value, or Nothing.</summary>
+    Private Function FindLookupItem(ByVal grid As DataGridView, ByVal column As DataGridViewComboBoxColumn, ByVal member As String, ByVal value As Object) As Object
+        For Each item As Object In CType(grid.BindingContext(column.DataSource), CurrencyManager).List
+            If Object.Equals(LookupMember(grid, column, item, member), value) Then
+                Return item
             End If
         Next
-    End Sub
+        Return Nothing
+    End Function
+
+    Private Function LookupMember(ByVal grid As DataGridView, ByVal column As DataGridViewComboBoxColumn, ByVal item As Object, ByVal member As String) As Object
+        Return CType(grid.BindingContext(column.DataSource), CurrencyManager).GetItemProperties()(member).GetValue(item)
+    End Function
 
     ''' <summary>
     ''' The value for the text the grid commits into its current cell: DBNull.Value for an empty
@@ -46,14 +56,11 @@ Module ComboBoxColumnDisplay
         If column Is Nothing OrElse column.DataSource Is Nothing Then
             Return Nothing
         End If
-        Dim lookup As CurrencyManager = CType(grid.BindingContext(column.DataSource), CurrencyManager)
-        Dim properties As System.ComponentModel.PropertyDescriptorCollection = lookup.GetItemProperties()
-        For Each item As Object In lookup.List
-            If Object.Equals(properties(column.DisplayMember).GetValue(item), text) Then
-                Return Convert.ChangeType(properties(column.ValueMember).GetValue(item), grid.CurrentCell.ValueType)
-            End If
-        Next
-        Return Nothing
+        Dim item As Object = FindLookupItem(grid, column, column.DisplayMember, text)
+        If item Is Nothing Then
+            Return Nothing
+        End If
+        Return Convert.ChangeType(LookupMember(grid, column, item, column.ValueMember), grid.CurrentCell.ValueType)
     End Function
 
     ' The cell takes the value (an unchanged row stays unchanged) and leaves edit mode, where its
