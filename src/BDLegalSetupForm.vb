@@ -25,6 +25,7 @@ Public Class BDLegalSetupForm
         'so that it doesn't jump down to first row
         If Lanlafen_bd_legalformBindingSource.List.Count > 0 Then
             ' Restore the cell captured before the reload.
+            If row >= Lanlafen_bd_legalformDataGridView.RowCount Then row = Lanlafen_bd_legalformDataGridView.RowCount - 1
             Lanlafen_bd_legalformDataGridView.CurrentCell = Lanlafen_bd_legalformDataGridView.Item(col, row)
             Lanlafen_bd_legalformDataGridView.FirstDisplayedCell = Lanlafen_bd_legalformDataGridView.CurrentCell
         End If
@@ -61,5 +62,6 @@ Public Class BDLegalSetupForm
     Private Sub Lanlafen_bd_legalformDataGridView_DataError(sender As Object, e As DataGridViewDataErrorEventArgs) Handles Lanlafen_bd_legalformDataGridView.DataError
         ' Handling this stops the grid's default error dialog.
         e.Cancel = True
+        MsgBox(e.Exception.Message, MsgBoxStyle.Exclamation)
     End Sub
 End Class
