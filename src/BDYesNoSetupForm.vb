@@ -19,7 +19,7 @@ Public Class BDYesNoSetupForm
         End If
 
         'Proceed with saving
-        Me.Validate()
+        If Not Me.Validate() Then Return
         Me.Lanlafen_bd_yesnoDataGridView.EndEdit()
         ' Commits the edit still open in the grid, so UpdateAll also sends that row.
         Me.Lanlafen_bd_yesnoBindingSource.EndEdit()
@@ -68,8 +68,9 @@ Public Class BDYesNoSetupForm
 
     Private Sub Lanlafen_bd_yesnoDataGridView_DataError(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles Lanlafen_bd_yesnoDataGridView.DataError
 
-        ' With this handler set, the grid shows no error dialog for a bad cell value.
-        e.Cancel = True 'Ignore errors
+        ' With this handler set, the grid shows the error message instead of its own dialog for a bad cell value.
+        MsgBox(e.Exception.Message, MsgBoxStyle.Exclamation)
+        e.Cancel = True 'Keep the cell in edit until corrected
 
     End Sub
 
