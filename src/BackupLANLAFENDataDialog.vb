@@ -77,9 +77,17 @@ Public Class BackupLANLAFENDataDialog
         myProcess.Start()
         ' This blocks the UI thread, which is why the buttons are disabled first.
         myProcess.WaitForExit()
+        Dim DumpExitCode As Integer = myProcess.ExitCode
         myProcess.Dispose()
 
         Application.DoEvents()
+        If DumpExitCode <> 0 Then
+            MsgBox("Backup LANLAFEN Data failed!" & vbNewLine & "Exit code: " & DumpExitCode, MsgBoxStyle.Exclamation)
+            Me.StatusLabel.Text = "Backup Failed!"
+            Me.BackupLANLAFENButton.Enabled = True
+            Me.CloseButton.Enabled = True
+            Exit Sub
+        End If
         MsgBox("Backup LANLAFEN Data completed successfully!", MsgBoxStyle.Information)
         Me.StatusLabel.Text = "Backup Done!"
         Me.BackupFileLabel.Text = "File Created:  " & BackupFile
