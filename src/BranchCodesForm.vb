@@ -12,10 +12,15 @@ Public Class BranchCodesForm
         End If
         ' Validate and EndEdit commit any cell or row still being edited, so UpdateAll sees it.
         Me.Validate()
-        Me.Lanlafen_branch_codesDataGridView.EndEdit()
-        Me.Lanlafen_branch_codesBindingSource.EndEdit()
-        ' UpdateAll sends inserts, then updates, then deletes, per the manager's update order.
-        Me.TableAdapterManager.UpdateAll(Me.Lanlafen_branchcodesDataSet)
+        Try
+            Me.Lanlafen_branch_codesDataGridView.EndEdit()
+            Me.Lanlafen_branch_codesBindingSource.EndEdit()
+            ' UpdateAll sends inserts, then updates, then deletes, per the manager's update order.
+            Me.TableAdapterManager.UpdateAll(Me.Lanlafen_branchcodesDataSet)
+        Catch ex As Exception
+            MsgBox("Records could not be saved: " & ex.Message, MsgBoxStyle.Exclamation)
+            Exit Sub
+        End Try
         Me.Lanlafen_branch_codesTableAdapter.Fill(Me.Lanlafen_branchcodesDataSet.lanlafen_branch_codes)
         Me.Lanlafen_branch_codesDataGridView.Refresh()
         Application.DoEvents()
