@@ -21,6 +21,7 @@ Public Class CCCardPremiumSetupForm
         Me.Lanlafen_cc_cardpremiumDataGridView.Refresh()
         Application.DoEvents()
         If (Lanlafen_cc_cardpremiumBindingSource.List.Count > 0) Then
+            If (intRIdx >= Me.Lanlafen_cc_cardpremiumDataGridView.RowCount) Then intRIdx = Me.Lanlafen_cc_cardpremiumDataGridView.RowCount - 1
             Me.Lanlafen_cc_cardpremiumDataGridView.CurrentCell = Me.Lanlafen_cc_cardpremiumDataGridView(intCIdx, intRIdx)
             Me.Lanlafen_cc_cardpremiumDataGridView.FirstDisplayedCell = Me.Lanlafen_cc_cardpremiumDataGridView.CurrentCell
         End If
