@@ -55,6 +55,7 @@ Public Class CCContractTypeSetupForm
         Me.Lanlafen_cc_contracttypeDataGridView.Focus()
         Application.DoEvents()
         If (Me.CCContractTypeDataSet.lanlafen_cc_contracttype.Rows.Count = 0) Then
+            Me.Lanlafen_cc_contracttypeBindingSource.AddNew()
             Me.BindingNavigatorAddNewItem_Click(sender, e)
         End If
     End Sub
