@@ -53,8 +53,9 @@ Public Class CIContractPhaseSetupForm
 
     Private Sub Lanlafen_ci_contractphaseDataGridView_DataError(sender As Object, e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles Lanlafen_ci_contractphaseDataGridView.DataError
         ' Handling this event stops the grid's default error dialog, and cancelling keeps the user
-        ' in the bad cell.
+        ' in the bad cell, so the user is told what was wrong with the value.
         e.Cancel = True
+        MsgBox(e.Exception.Message, MsgBoxStyle.Exclamation)
     End Sub
 
     Private Sub BindingNavigatorAddNewItem_Click(sender As System.Object, e As System.EventArgs) Handles BindingNavigatorAddNewItem.Click
