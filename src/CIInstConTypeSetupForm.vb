@@ -21,6 +21,7 @@ Public Class CIInstConTypeSetupForm
         Application.DoEvents()
         If Lanlafen_ci_installmentcontracttypeBindingSource.List.Count > 0 Then
             ' The position is restored by row and column index, not by record.
+            j = Math.Min(j, Lanlafen_ci_installmentcontracttypeDataGridView.RowCount - 1)
             Lanlafen_ci_installmentcontracttypeDataGridView.CurrentCell = Lanlafen_ci_installmentcontracttypeDataGridView.Item(i, j)
             Lanlafen_ci_installmentcontracttypeDataGridView.FirstDisplayedCell = Lanlafen_ci_installmentcontracttypeDataGridView.CurrentCell
         End If
