@@ -27,6 +27,7 @@ Public Class CIInstallmentTypeSetupForm
 
         'Restore the cursor to last record
         If Lanlafen_ci_installmenttypeBindingSource.List.Count > 0 Then
+            rowIndex = Math.Min(rowIndex, Lanlafen_ci_installmenttypeBindingSource.List.Count - 1)
             Lanlafen_ci_installmenttypeDataGridView.CurrentCell = Lanlafen_ci_installmenttypeDataGridView.Item(columnIndex, rowIndex)
             Lanlafen_ci_installmenttypeDataGridView.FirstDisplayedCell = Lanlafen_ci_installmenttypeDataGridView.CurrentCell
         End If
