@@ -25,6 +25,7 @@ Public Class CINewUsedSetupForm
         System.Windows.Forms.Application.DoEvents()
 
         If Lanlafen_ci_newusedBindingSource.List.Count > 0 Then
+            If mRow > Lanlafen_ci_newusedBindingSource.List.Count - 1 Then mRow = Lanlafen_ci_newusedBindingSource.List.Count - 1
             Lanlafen_ci_newusedDataGridView.CurrentCell = Lanlafen_ci_newusedDataGridView.Item(mCol, mRow)
             Lanlafen_ci_newusedDataGridView.FirstDisplayedCell = Lanlafen_ci_newusedDataGridView.CurrentCell
         End If
