@@ -8,7 +8,7 @@ Public Class CIPaymentMethodSetupForm
             iRowIndex = Me.Lanlafen_ci_paymentmethodDataGridView.CurrentCell.RowIndex
             iColIndex = Me.Lanlafen_ci_paymentmethodDataGridView.CurrentCell.ColumnIndex
         End If
-        Me.Validate()
+        If Not Me.Validate() Then Exit Sub
         Me.Lanlafen_ci_paymentmethodDataGridView.EndEdit()
         ' Validate and EndEdit commit the cell and row still being edited into the DataSet;
         ' without them UpdateAll would not see that last change.
@@ -21,6 +21,7 @@ Public Class CIPaymentMethodSetupForm
         Application.DoEvents()
         If Me.Lanlafen_ci_paymentmethodBindingSource.List.Count > 0 Then
             ' Restores the cell by grid position, not by record.
+            If iRowIndex >= Me.Lanlafen_ci_paymentmethodDataGridView.RowCount Then iRowIndex = Me.Lanlafen_ci_paymentmethodDataGridView.RowCount - 1
             Me.Lanlafen_ci_paymentmethodDataGridView.CurrentCell = Me.Lanlafen_ci_paymentmethodDataGridView.Item(iColIndex, iRowIndex)
             Me.Lanlafen_ci_paymentmethodDataGridView.FirstDisplayedCell = Me.Lanlafen_ci_paymentmethodDataGridView.CurrentCell
         End If
