@@ -20,7 +20,8 @@ Public Class CNContractTypeSetupForm
         Lanlafen_cn_contracttypeDataGridView.Refresh()
         Application.DoEvents()
         If Lanlafen_cn_contracttypeBindingSource.List.Count > 0 Then
-            ' Puts the user back on the cell saved above and scrolls it into view.
+            ' Puts the user back on the cell saved above, or the last row if fewer remain, and scrolls it into view.
+            If rowIdx >= Lanlafen_cn_contracttypeDataGridView.Rows.Count Then rowIdx = Lanlafen_cn_contracttypeDataGridView.Rows.Count - 1
             Lanlafen_cn_contracttypeDataGridView.CurrentCell = Lanlafen_cn_contracttypeDataGridView(columnIdx, rowIdx)
             Lanlafen_cn_contracttypeDataGridView.FirstDisplayedCell = Lanlafen_cn_contracttypeDataGridView.CurrentCell
         End If
