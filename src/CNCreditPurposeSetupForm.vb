@@ -20,7 +20,8 @@ Public Class CNCreditPurposeSetupForm
         System.Windows.Forms.Application.DoEvents()
         If Me.Lanlafen_cn_creditpurposeBindingSource.List.Count > 0 Then
             ' Fill with ClearBeforeFill rebuilds every row, so the cell position taken before
-            ' saving is put back by index and scrolled into view.
+            ' saving is put back by index (kept within the rows now present) and scrolled into view.
+            rowIndex = Math.Min(rowIndex, Me.Lanlafen_cn_creditpurposeDataGridView.RowCount - 1)
             Me.Lanlafen_cn_creditpurposeDataGridView.CurrentCell = Me.Lanlafen_cn_creditpurposeDataGridView.Item(colIndex, rowIndex)
             Me.Lanlafen_cn_creditpurposeDataGridView.FirstDisplayedCell = Me.Lanlafen_cn_creditpurposeDataGridView.CurrentCell
         End If
