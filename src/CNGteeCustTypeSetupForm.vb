@@ -13,10 +13,15 @@ Public Class CNGteeCustTypeSetupForm
         ' Validate and EndEdit push any pending cell edit into the DataSet, or UpdateAll would not
         ' see it.
         Me.Validate()
-        Me.Lanlafen_cn_guaranteecustomertypeDataGridView.EndEdit()
-        Me.Lanlafen_cn_guaranteecustomertypeBindingSource.EndEdit()
-        ' Rows are written as inserts, then updates, then deletes, per the manager's UpdateOrder.
-        Me.TableAdapterManager.UpdateAll(Me.CNGuaranteeCustTypeDataSet)
+        Try
+            Me.Lanlafen_cn_guaranteecustomertypeDataGridView.EndEdit()
+            Me.Lanlafen_cn_guaranteecustomertypeBindingSource.EndEdit()
+            ' Rows are written as inserts, then updates, then deletes, per the manager's UpdateOrder.
+            Me.TableAdapterManager.UpdateAll(Me.CNGuaranteeCustTypeDataSet)
+        Catch ex As Exception
+            MsgBox("Records could not be saved: " & ex.Message, MsgBoxStyle.Exclamation)
+            Exit Sub
+        End Try
 
         Lanlafen_cn_guaranteecustomertypeTableAdapter.Fill(Me.CNGuaranteeCustTypeDataSet.lanlafen_cn_guaranteecustomertype)
         Lanlafen_cn_guaranteecustomertypeDataGridView.Refresh()
