@@ -49,6 +49,7 @@ Public Class CNGuaranteesSetupForm
 
     Private Sub Lanlafen_cn_guaranteesDataGridView_DataError(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles Lanlafen_cn_guaranteesDataGridView.DataError
         ' Handling this event stops the grid from showing its own error dialog.
+        MsgBox(e.Exception.Message, MsgBoxStyle.Exclamation)
         e.Cancel = True
     End Sub
 
