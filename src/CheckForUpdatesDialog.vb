@@ -39,24 +39,29 @@ Public Class CheckForUpdatesDialog
         Dim bFile(1023) As Byte
         Dim fs As Stream
         Dim TotalRead As Integer
+        Dim reader As Stream = Nothing
 
         Try
             'Get size of file
             Dim ftpRequest0 As FtpWebRequest = DirectCast(WebRequest.Create(lsFTPFile), FtpWebRequest)
             ftpRequest0.Credentials = New NetworkCredential(lsFTPUser, lsFTPPwd)
             ftpRequest0.Method = WebRequestMethods.Ftp.GetFileSize
-            TotalLength = CInt(ftpRequest0.GetResponse.ContentLength())
+            Using ftpResponse0 As WebResponse = ftpRequest0.GetResponse()
+                TotalLength = CInt(ftpResponse0.ContentLength())
+            End Using
         Catch ex As Exception
             If InStr(ex.Message, "The remote name could not be resolved") > 0 Then
                 MsgBox("No internet connection.  Please connect then try again!", MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly)
-                Me.Close()
-                Exit Sub
+            Else
+                MessageBox.Show(ex.Message)
             End If
+            e.Cancel = True
+            Exit Sub
         End Try
 
         If TotalLength = 0 Then
             MsgBox("No Updates available!", MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly)
-            Me.Close()
+            e.Cancel = True
 
             Exit Sub
         End If
@@ -67,7 +72,7 @@ Public Class CheckForUpdatesDialog
             ftpRequest.Method = WebRequestMethods.Ftp.DownloadFile
 
             ' Get the ftp file stream.
-            Dim reader As Stream = ftpRequest.GetResponse().GetResponseStream()
+            reader = ftpRequest.GetResponse().GetResponseStream()
 
             ' Setting up a file streamer to use while also storing the file b-by-b 
             fs = File.Create(OutputFilePath)
@@ -98,6 +103,10 @@ Public Class CheckForUpdatesDialog
 
         Catch ex As Exception
             MessageBox.Show(ex.Message)
+            e.Cancel = True
+        Finally
+            If fs IsNot Nothing Then fs.Close()
+            If reader IsNot Nothing Then reader.Close()
         End Try
     End Sub
 
@@ -109,6 +118,12 @@ Public Class CheckForUpdatesDialog
     Private Sub bWorker_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles bWorker.RunWorkerCompleted
 
         Dim liResult As Integer
+        If e.Cancelled OrElse e.Error IsNot Nothing Then
+            If e.Error IsNot Nothing Then MessageBox.Show(e.Error.Message)
+            Me.Close()
+            Exit Sub
+        End If
+
         If lbDownloadingInstaller Then
 
             StatusLabel.Text = "Installing updates now..."
