@@ -296,11 +296,19 @@ Partial Public Class ContractsForm
         sSQLcmd = "TRUNCATE TABLE lanlafen_loanplus"
         ' lanlafen_loanplus is rebuilt from empty on every run, so it only ever holds rows from the
         ' latest run. Cancelling part way leaves only the contracts processed so far. A failed
-        ' truncate is ignored, and the inserts then add to whatever rows remain.
+        ' truncate is shown and stops the update, as the inserts would add to the old rows.
         oMySqlCmdDel = New MySql.Data.MySqlClient.MySqlCommand(sSQLcmd, oMysqlconn)
         Try
             oMySqlCmdDel.ExecuteNonQuery()
         Catch myerror As MySql.Data.MySqlClient.MySqlException
+            MsgBox(myerror.Message)
+            oMysqlconn.Close()
+            ToolStripSeparator1.Visible = False
+            Main.AppProgressBar.Visible = False
+            UpdateLoansBalToolStripButton.Enabled = True
+            CancelToolStripButton.Visible = False
+            CloseToolStripButton.Enabled = True
+            Exit Sub
         End Try
 
         'Loan Plus Count Amortization
@@ -363,6 +371,7 @@ Partial Public Class ContractsForm
         ' The row count is read once, before the loop. The loop reads rows through
         ' BindingSource.Current, so it depends on MoveFirst above and MoveNext at the end of each
         ' pass. Skipping MoveNext would process the same contract every time.
+        Try
         For iRec As Integer = 1 To iRecCount
             iCountStep = iCountStep + 1
             ' Progress is a whole percentage of rows processed. With 200 rows, the 50th row gives
@@ -394,11 +403,11 @@ Partial Public Class ContractsForm
             iAmortCount = 0
             oMySqlCmdCountAmort.Parameters("@idloan").Value = contractRow.idloan
             Try
-                ' COUNT(*) comes back as a 64-bit value and CInt narrows it. Any failure is
-                ' treated as zero amortizations.
+                ' COUNT(*) comes back as a 64-bit value and CInt narrows it. A value that is not a
+                ' number counts as zero amortizations; a failed query stops the update.
                 iAmortCount = CInt(oMySqlCmdCountAmort.ExecuteScalar)
 
-            Catch ex As Exception
+            Catch ex As InvalidCastException
                 iAmortCount = 0
             End Try
             ' The stored amortization count is one less than the number of amort rows for the
@@ -415,7 +424,7 @@ Partial Public Class ContractsForm
                 ' When no transactions match, SUM returns NULL. CDbl on DBNull throws, and the
                 ' Catch turns that into a zero balance.
                 dLoanBalance = CDbl(oMySqlCmdSumBalance.ExecuteScalar)
-            Catch ex As Exception
+            Catch ex As InvalidCastException
                 dLoanBalance = 0
             End Try
 
@@ -427,11 +436,16 @@ Partial Public Class ContractsForm
                 ' next one.
                 oMySqlCmdPopulate.ExecuteNonQuery()
             Catch myerror As MySql.Data.MySqlClient.MySqlException
+                sErrMsg = myerror.Message
                 MsgBox(myerror.Message)
             End Try
             Lanlafen_inscontractBindingSource.MoveNext()
 
         Next
+        Catch ex As Exception
+            sErrMsg = ex.Message
+            MsgBox(ex.Message)
+        End Try
         oMysqlconn.Close()
 
         'show DataGridView
@@ -440,7 +454,11 @@ Partial Public Class ContractsForm
 
         ' This runs both when the loop completes and when it is cancelled, so the toolbar,
         ' progress bar and grid are restored either way.
-        MsgBox("Loans updated successfully!", MsgBoxStyle.Information)
+        If mbCancelProcess Or sErrMsg <> "" Then
+            MsgBox("Loans update did not complete. Some loans were not updated.", MsgBoxStyle.Exclamation)
+        Else
+            MsgBox("Loans updated successfully!", MsgBoxStyle.Information)
+        End If
         ToolStripSeparator1.Visible = False
         Main.AppStatusLabel.Text = "Ready"
         Main.AppProgressBar.Visible = False
