@@ -11,11 +11,16 @@ Public Class CountryForm
         End If
 
         Me.Validate()
-        Me.Lanlafen_id_countryDataGridView.EndEdit()
-        Me.Lanlafen_id_countryBindingSource.EndEdit()
-        ' Validate and EndEdit first push any cell still being edited into the DataSet, so
-        ' UpdateAll also saves it.
-        Me.TableAdapterManager.UpdateAll(Me.CountryDataSet)
+        Try
+            Me.Lanlafen_id_countryDataGridView.EndEdit()
+            Me.Lanlafen_id_countryBindingSource.EndEdit()
+            ' Validate and EndEdit first push any cell still being edited into the DataSet, so
+            ' UpdateAll also saves it.
+            Me.TableAdapterManager.UpdateAll(Me.CountryDataSet)
+        Catch ex As Exception
+            MsgBox("Records could not be saved: " & ex.Message, MsgBoxStyle.Exclamation)
+            Exit Sub
+        End Try
 
         ' ClearBeforeFill is True, so the table is emptied and reloaded from the database, picking
         ' up values the database assigned on insert.
@@ -26,7 +31,8 @@ Public Class CountryForm
         Application.DoEvents()
         If (Me.Lanlafen_id_countryBindingSource.List.Count > 0) Then
             ' The saved indices are grid positions, not record keys, so after the reload the same
-            ' position is selected, whichever row now sits there.
+            ' position is selected, whichever row now sits there, or the last row if fewer remain.
+            currRowPosition = Math.Min(currRowPosition, Me.Lanlafen_id_countryDataGridView.RowCount - 1)
             Me.Lanlafen_id_countryDataGridView.CurrentCell = Me.Lanlafen_id_countryDataGridView.Item(currColumnPosition, currRowPosition)
             Me.Lanlafen_id_countryDataGridView.FirstDisplayedCell = Me.Lanlafen_id_countryDataGridView.CurrentCell
         End If
