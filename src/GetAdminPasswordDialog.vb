@@ -7,6 +7,13 @@ Public Class GetAdminPasswordDialog
             Return
         End If
 
+        If Me.UserLookupBindingSource.Current Is Nothing Then
+            MsgBox("Incorrect Password!", MsgBoxStyle.Exclamation)
+            DialogResult = System.Windows.Forms.DialogResult.Cancel
+            Close()
+            Return
+        End If
+
         Dim usersRow As UserLookupDataSet.usersRow = _
          DirectCast(DirectCast(Me.UserLookupBindingSource.Current, _
         DataRowView).Row, UserLookupDataSet.usersRow)
