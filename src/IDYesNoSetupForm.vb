@@ -13,10 +13,15 @@ Public Class IDYesNoSetupForm
         End If
         'commit to database
         Me.Validate()
-        Me.Lanlafen_id_yesnoDataGridView.EndEdit()
-        ' Pushes the pending row edit into the DataSet so UpdateAll includes it.
-        Me.Lanlafen_id_yesnoBindingSource.EndEdit()
-        Me.TableAdapterManager.UpdateAll(Me.IDYesNoDataSet)
+        Try
+            Me.Lanlafen_id_yesnoDataGridView.EndEdit()
+            ' Pushes the pending row edit into the DataSet so UpdateAll includes it.
+            Me.Lanlafen_id_yesnoBindingSource.EndEdit()
+            Me.TableAdapterManager.UpdateAll(Me.IDYesNoDataSet)
+        Catch ex As Exception
+            MsgBox("Records could not be saved: " & ex.Message, MsgBoxStyle.Exclamation)
+            Exit Sub
+        End Try
 
         'Refill datagridview
         Me.Lanlafen_id_yesnoTableAdapter.Fill(Me.IDYesNoDataSet.lanlafen_id_yesno)
@@ -51,6 +56,7 @@ Public Class IDYesNoSetupForm
 
     Private Sub Lanlafen_id_yesnoDataGridView_DataError(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles Lanlafen_id_yesnoDataGridView.DataError
         ' Handling DataError replaces the grid's default error dialog.
+        MsgBox(e.Exception.Message, MsgBoxStyle.Exclamation)
         e.Cancel = True
     End Sub
 
