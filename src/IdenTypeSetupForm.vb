@@ -58,6 +58,7 @@ Public Class IdenTypeSetupForm
         Me.Lanlafen_id_identtypeDataGridView.Focus()
         Application.DoEvents()
         If (Me.IdenTypeDataSet.lanlafen_id_identtype.Rows.Count = 0) Then
+            Me.Lanlafen_id_identtypeBindingSource.AddNew()
             BindingNavigatorAddNewItem_Click(sender, e)
         End If
     End Sub
