@@ -33,6 +33,7 @@ Public Class LANLAFENFooterForm
         'get the provider code from the settings table
         Me.Lanlafen_settingsTableAdapter.Fill(Me.Lanlafen_settings_pcDataSet.lanlafen_settings)
         ' Reads the provider code from whichever settings row the binding source has current.
+        If Me.Lanlafen_settingsBindingSource.Current Is Nothing Then Exit Sub
         Dim r As lanlafen_settings_pcDataSet.lanlafen_settingsRow = CType(CType(Me.Lanlafen_settingsBindingSource.Current, DataRowView).Row, lanlafen_settings_pcDataSet.lanlafen_settingsRow)
         Me.ProviderCodeTextBox.Text = r.lanlafen_set_value
     End Sub
