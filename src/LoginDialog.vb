@@ -29,8 +29,6 @@ Public Class LoginDialog
 
         LoginIDTextBox.SelectionStart = 0
         LoginIDTextBox.SelectionLength = Len(LoginIDTextBox.Text)
-        LoginIDTextBox.Text = "admin"
-        PasswordTextBox.Text = ""
 
     End Sub
 
