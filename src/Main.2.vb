@@ -13,7 +13,7 @@ Partial Public Class Main
         Handles ExitToolStripMenuItem.Click
 
         Me.Close()
-        End
+        If Not mbProcessing Then End
     End Sub
 
     Private Sub ToolBarToolStripMenuItem_Click( _
