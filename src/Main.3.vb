@@ -170,6 +170,9 @@ Partial Public Class Main
 
                 End If
             Catch myerror As Exception
+                If DBConnection.State <> ConnectionState.Closed Then
+                    DBConnection.Close()
+                End If
                 Me.Cursor = Cursors.Default
                 AppStatusLabel.Text = "Login Failed..."
                 ' Bad credentials are told apart only by "Access denied" in the server's message
