@@ -22,7 +22,10 @@ Public Class NESubInfoTypeSetupForm
         Me.Lanlafen_ne_subjectinfotypeDataGridView.Refresh()
         System.Windows.Forms.Application.DoEvents()
         If Me.Lanlafen_ne_subjectinfotypeBindingSource.List.Count > 0 Then
-            ' Assumes the reloaded list still has a row at the saved index.
+            ' Falls back to the last row when the reloaded list is shorter than the saved index.
+            If row >= Me.Lanlafen_ne_subjectinfotypeDataGridView.RowCount Then
+                row = Me.Lanlafen_ne_subjectinfotypeDataGridView.RowCount - 1
+            End If
             Me.Lanlafen_ne_subjectinfotypeDataGridView.CurrentCell = Me.Lanlafen_ne_subjectinfotypeDataGridView(col, row)
             Me.Lanlafen_ne_subjectinfotypeDataGridView.FirstDisplayedCell = Me.Lanlafen_ne_subjectinfotypeDataGridView.CurrentCell
         End If
