@@ -100,6 +100,7 @@ Public Class NegativeEventsForm
         If result = Windows.Forms.DialogResult.OK Then
             msSetBranchCode = dlg.CurrentBranchCode.ToString
         End If
+        dlg.Dispose()
 
         BranchCodeLabel.Text = "Branch Code:  " & msSetBranchCode
 
