@@ -24,6 +24,7 @@ Public Class PSICSetupForm
         Application.DoEvents()
 
         If Me.Lanlafen_id_psicBindingSource.List.Count > 0 Then
+            If row_index >= Me.Lanlafen_id_psicDataGridView.RowCount Then row_index = Me.Lanlafen_id_psicDataGridView.RowCount - 1
             Me.Lanlafen_id_psicDataGridView.CurrentCell = Me.Lanlafen_id_psicDataGridView.Item(col_index, row_index)
             Me.Lanlafen_id_psicDataGridView.FirstDisplayedCell = Me.Lanlafen_id_psicDataGridView.CurrentCell
         End If
