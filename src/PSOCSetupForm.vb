@@ -23,7 +23,10 @@ Public Class PSOCSetupForm
         Application.DoEvents()
         If Lanlafen_id_psocBindingSource.List.Count > 0 Then
             ' Puts the user back on the cell, by row and column position, that was current before
-            ' the save.
+            ' the save, or on the last row if fewer rows remain.
+            If _row >= Lanlafen_id_psocDataGridView.Rows.Count Then
+                _row = Lanlafen_id_psocDataGridView.Rows.Count - 1
+            End If
             Lanlafen_id_psocDataGridView.CurrentCell = Lanlafen_id_psocDataGridView(_column, _row)
             Lanlafen_id_psocDataGridView.FirstDisplayedCell = Lanlafen_id_psocDataGridView.CurrentCell
         End If
