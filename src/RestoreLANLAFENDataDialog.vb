@@ -33,6 +33,7 @@ Public Class RestoreLANLAFENDataDialog
         Dim drSelected As UserLookupDataSet.usersRow
         Dim bProc As Process
         Dim bProcStartInfo As ProcessStartInfo
+        Dim exitCode As Integer
 
         If AdminPwdTextBox.Text.Trim = "" Then
             MsgBox("Please enter Admin Password!", MsgBoxStyle.Exclamation)
@@ -84,16 +85,28 @@ Public Class RestoreLANLAFENDataDialog
 
 
         bProc = New Process
-        bProc.StartInfo = bProcStartInfo
-        bProc.Start()
-        Using sourceStream As New IO.FileStream(sourceFilePath, IO.FileMode.Open, IO.FileAccess.Read)
-            sourceStream.CopyTo(bProc.StandardInput.BaseStream)
-        End Using
-        bProc.StandardInput.Close()
-        bProc.WaitForExit()
-        bProc.Dispose()
+        Try
+            bProc.StartInfo = bProcStartInfo
+            bProc.Start()
+            Using sourceStream As New IO.FileStream(sourceFilePath, IO.FileMode.Open, IO.FileAccess.Read)
+                sourceStream.CopyTo(bProc.StandardInput.BaseStream)
+            End Using
+            bProc.StandardInput.Close()
+            bProc.WaitForExit()
+            exitCode = bProc.ExitCode
+        Finally
+            bProc.Dispose()
+            RestoreLANLAFENButton.Enabled = True
+            CloseButton.Enabled = True
+        End Try
 
         Application.DoEvents()
+
+        If exitCode <> 0 Then
+            StatusLabel.Visible = False
+            MsgBox("Restore LANLAFEN Data failed!", MsgBoxStyle.Critical)
+            Exit Sub
+        End If
 
         MsgBox("Restore LANLAFEN Data completed successfully!", MsgBoxStyle.Information)
 
