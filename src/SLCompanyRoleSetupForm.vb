@@ -23,6 +23,7 @@ Public Class SLCompanyRoleSetupForm
 
         If Me.Lanlafen_sl_companyroleBindingSource.List.Count > 0 Then
             ' The cell is restored by row and column index, not by key.
+            If foundRow >= Me.Lanlafen_sl_companyroleDataGridView.Rows.Count Then foundRow = Me.Lanlafen_sl_companyroleDataGridView.Rows.Count - 1
             Me.Lanlafen_sl_companyroleDataGridView.CurrentCell = Me.Lanlafen_sl_companyroleDataGridView(foundCol, foundRow)
             Me.Lanlafen_sl_companyroleDataGridView.FirstDisplayedCell = Me.Lanlafen_sl_companyroleDataGridView.CurrentCell
         End If
