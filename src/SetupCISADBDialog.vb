@@ -91,15 +91,25 @@ Public Class SetupCISADBDialog
 
         proc.Start()
 
-        proc.WaitForExit()
+        Do Until proc.WaitForExit(100)
+            Application.DoEvents()
+        Loop
+
+        Dim exitcode As Integer = proc.ExitCode
 
         proc.Dispose()
 
         Application.DoEvents()
 
-        MsgBox("LANLAFEN Database Setup completed successfully!", MsgBoxStyle.Information)
+        If exitcode <> 0 Then
+            MsgBox("LANLAFEN Database Setup failed! (exit code " & exitcode & ")", MsgBoxStyle.Exclamation)
 
-        StatusLabel.Text = "Setup Done!"
+            StatusLabel.Text = "Setup Failed!"
+        Else
+            MsgBox("LANLAFEN Database Setup completed successfully!", MsgBoxStyle.Information)
+
+            StatusLabel.Text = "Setup Done!"
+        End If
 
         SetupCISADBButton.Enabled = True
         CloseButton.Enabled = True
