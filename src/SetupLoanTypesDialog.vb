@@ -53,9 +53,12 @@ Public Class SetupLoanTypesDialog
             sql = "TRUNCATE TABLE lanlafen_loantypes"
             Dim myCmd2 As New MySqlCommand(sql, myConnection)
             Try
-                ' A MySqlException here is ignored, and the insert below still runs.
+                ' A MySqlException here is reported, and the insert below is skipped.
                 myCmd2.ExecuteNonQuery()
             Catch myException As MySqlException
+                MsgBox("Could not rebuild the loan types list: " & myException.Message, MsgBoxStyle.Critical)
+                myConnection.Close()
+                Return
             End Try
 
             ' Only gl4 rows with debit and subsidiary set and account not set are copied. Their
@@ -65,6 +68,7 @@ Public Class SetupLoanTypesDialog
             Try
                 myCmd.ExecuteNonQuery()
             Catch myException As MySqlException
+                MsgBox("Could not rebuild the loan types list: " & myException.Message, MsgBoxStyle.Critical)
             End Try
             myConnection.Close()
             ' Refill so the combo column shows the rebuilt list.
@@ -120,6 +124,9 @@ Public Class SetupLoanTypesDialog
                 Try
                     myCmd2.ExecuteNonQuery()
                 Catch myException As MySqlException
+                    MsgBox("Could not rebuild the loan types list: " & myException.Message, MsgBoxStyle.Critical)
+                    myConnection.Close()
+                    Return
                 End Try
 
                 sql = "INSERT INTO lanlafen_loantypes (idgl4, glshortname) SELECT idgl4, short_name FROM gl4 WHERE debit and subsidiary and NOT account"
@@ -127,6 +134,7 @@ Public Class SetupLoanTypesDialog
                 Try
                     myCmd.ExecuteNonQuery()
                 Catch myException As MySqlException
+                    MsgBox("Could not rebuild the loan types list: " & myException.Message, MsgBoxStyle.Critical)
                 End Try
                 myConnection.Close()
                 Me.Lanlafen_loantypesTableAdapter.Fill(Me.LoanTypesLookupDataSet.lanlafen_loantypes)
