@@ -49,7 +49,7 @@ Public Class SetupLoanTypesNewDialog
         If MsgBox("This will remove all Loans records here" & vbCrLf & _
                   "and will LOAD Coop Loan Types again." & vbCrLf & vbCrLf & _
                   "Click OK to continue...", _
-                  MsgBoxStyle.OkCancel + MsgBoxStyle.Critical + MsgBoxStyle.Question) = MsgBoxResult.Cancel Then
+                  MsgBoxStyle.OkCancel + MsgBoxStyle.Critical) = MsgBoxResult.Cancel Then
             Exit Sub
         End If
 
@@ -66,6 +66,9 @@ Public Class SetupLoanTypesNewDialog
         Try
             cmd0.ExecuteNonQuery()
         Catch ex As MySql.Data.MySqlClient.MySqlException
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
+            cn0.Close()
+            Exit Sub
         End Try
 
         ' Copies only gl4 rows that are debit and subsidiary but not account; the loan type column
@@ -77,6 +80,7 @@ Public Class SetupLoanTypesNewDialog
         Try
             cmd.ExecuteNonQuery()
         Catch ex As MySql.Data.MySqlClient.MySqlException
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
 
         cn0.Close()
