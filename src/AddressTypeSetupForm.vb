@@ -11,9 +11,14 @@ Public Class AddressTypeSetupForm
         ' Validate and EndEdit first commit the cell still being edited to the DataSet, so
         ' UpdateAll sends it too.
         Me.Validate()
-        Me.Lanlafen_id_addresstypeDataGridView.EndEdit()
-        Lanlafen_id_addresstypeBindingSource.EndEdit()
-        Me.TableAdapterManager.UpdateAll(Me.IDAddressTypeDataSet)
+        Try
+            Me.Lanlafen_id_addresstypeDataGridView.EndEdit()
+            Lanlafen_id_addresstypeBindingSource.EndEdit()
+            Me.TableAdapterManager.UpdateAll(Me.IDAddressTypeDataSet)
+        Catch ex As Exception
+            MsgBox("Records could not be saved: " & ex.Message, MsgBoxStyle.Exclamation)
+            Exit Sub
+        End Try
         Me.Lanlafen_id_addresstypeTableAdapter.Fill(Me.IDAddressTypeDataSet.lanlafen_id_addresstype)
         Lanlafen_id_addresstypeDataGridView.Refresh()
         Application.DoEvents()

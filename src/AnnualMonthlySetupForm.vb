@@ -15,9 +15,14 @@ Public Class AnnualMonthlySetupForm
         ' Validate commits the cell being edited and EndEdit pushes the current row into the
         ' table, so UpdateAll also saves the last change.
         Me.Validate()
-        Me.Lanlafen_id_annualmonthlyDataGridView.EndEdit()
-        Me.Lanlafen_id_annualmonthlyBindingSource.EndEdit()
-        Me.TableAdapterManager.UpdateAll(Me.IDAnnualMonthlyDataSet)
+        Try
+            Me.Lanlafen_id_annualmonthlyDataGridView.EndEdit()
+            Me.Lanlafen_id_annualmonthlyBindingSource.EndEdit()
+            Me.TableAdapterManager.UpdateAll(Me.IDAnnualMonthlyDataSet)
+        Catch ex As Exception
+            MsgBox("Records could not be saved: " & ex.Message, MsgBoxStyle.Exclamation)
+            Exit Sub
+        End Try
 
         'Refresh the DataGridView
         Me.Lanlafen_id_annualmonthlyTableAdapter.Fill(Me.IDAnnualMonthlyDataSet.lanlafen_id_annualmonthly)

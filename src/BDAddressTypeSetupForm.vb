@@ -14,9 +14,14 @@ Public Class BDAddressTypeSetupForm
         ' Validate and EndEdit push any pending cell or row edit into the dataset, so UpdateAll
         ' also sends it.
         Me.Validate()
-        Me.Lanlafen_bd_addresstypeDataGridView.EndEdit()
-        Me.Lanlafen_bd_addresstypeBindingSource.EndEdit()
-        Me.TableAdapterManager.UpdateAll(Me.BDAddressTypeDataSet)
+        Try
+            Me.Lanlafen_bd_addresstypeDataGridView.EndEdit()
+            Me.Lanlafen_bd_addresstypeBindingSource.EndEdit()
+            Me.TableAdapterManager.UpdateAll(Me.BDAddressTypeDataSet)
+        Catch ex As Exception
+            MsgBox("Records could not be saved: " & ex.Message, MsgBoxStyle.Exclamation)
+            Exit Sub
+        End Try
 
         ' The refill clears and reloads the table, so the grid position is then restored from the
         ' row and column indexes kept before saving.

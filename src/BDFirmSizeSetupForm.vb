@@ -11,10 +11,15 @@ Public Class BDFirmSizeSetupForm
         End If
 
         Me.Validate()
-        Me.Lanlafen_bd_firmsizeDataGridView.EndEdit()
-        Me.Lanlafen_bd_firmsizeBindingSource.EndEdit()
-        ' Writes inserts, then updates, then deletes, as UpdateOrder is set in the designer.
-        Me.TableAdapterManager.UpdateAll(Me.BDFirmSizeDataSet)
+        Try
+            Me.Lanlafen_bd_firmsizeDataGridView.EndEdit()
+            Me.Lanlafen_bd_firmsizeBindingSource.EndEdit()
+            ' Writes inserts, then updates, then deletes, as UpdateOrder is set in the designer.
+            Me.TableAdapterManager.UpdateAll(Me.BDFirmSizeDataSet)
+        Catch ex As Exception
+            MsgBox("Records could not be saved: " & ex.Message, MsgBoxStyle.Exclamation)
+            Exit Sub
+        End Try
         ' ClearBeforeFill is set, so this reloads the table from the database rather than
         ' appending.
         Me.Lanlafen_bd_firmsizeTableAdapter.Fill(Me.BDFirmSizeDataSet.lanlafen_bd_firmsize)

@@ -11,13 +11,18 @@ Public Class BDLegalSetupForm
             col = Lanlafen_bd_legalformDataGridView.CurrentCell.ColumnIndex
         End If
         Me.Validate()
-        Me.Lanlafen_bd_legalformDataGridView.EndEdit()
-        ' EndEdit pushes the pending row edit into the DataTable so UpdateAll includes it.
-        Me.Lanlafen_bd_legalformBindingSource.EndEdit()
-        ' UpdateAll writes inserts, then updates, then deletes, as the manager's update order is
-        ' set. The Fill that follows clears and reloads the table, which sends the binding
-        ' position back to the first row.
-        Me.TableAdapterManager.UpdateAll(Me.BDLegalFormDataSet)
+        Try
+            Me.Lanlafen_bd_legalformDataGridView.EndEdit()
+            ' EndEdit pushes the pending row edit into the DataTable so UpdateAll includes it.
+            Me.Lanlafen_bd_legalformBindingSource.EndEdit()
+            ' UpdateAll writes inserts, then updates, then deletes, as the manager's update order is
+            ' set. The Fill that follows clears and reloads the table, which sends the binding
+            ' position back to the first row.
+            Me.TableAdapterManager.UpdateAll(Me.BDLegalFormDataSet)
+        Catch ex As Exception
+            MsgBox("Records could not be saved: " & ex.Message, MsgBoxStyle.Exclamation)
+            Exit Sub
+        End Try
         Me.Lanlafen_bd_legalformTableAdapter.Fill(Me.BDLegalFormDataSet.lanlafen_bd_legalform)
         Lanlafen_bd_legalformDataGridView.Refresh()
         Application.DoEvents()

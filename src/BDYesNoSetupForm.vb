@@ -20,10 +20,15 @@ Public Class BDYesNoSetupForm
 
         'Proceed with saving
         If Not Me.Validate() Then Return
-        Me.Lanlafen_bd_yesnoDataGridView.EndEdit()
-        ' Commits the edit still open in the grid, so UpdateAll also sends that row.
-        Me.Lanlafen_bd_yesnoBindingSource.EndEdit()
-        Me.TableAdapterManager.UpdateAll(Me.BDYesNoDataSet)
+        Try
+            Me.Lanlafen_bd_yesnoDataGridView.EndEdit()
+            ' Commits the edit still open in the grid, so UpdateAll also sends that row.
+            Me.Lanlafen_bd_yesnoBindingSource.EndEdit()
+            Me.TableAdapterManager.UpdateAll(Me.BDYesNoDataSet)
+        Catch ex As Exception
+            MsgBox("Records could not be saved: " & ex.Message, MsgBoxStyle.Exclamation)
+            Exit Sub
+        End Try
         ' ClearBeforeFill is True, so the table is emptied and reloaded; the grid then shows the
         ' rows as stored.
         Me.Lanlafen_bd_yesnoTableAdapter.Fill(Me.BDYesNoDataSet.lanlafen_bd_yesno)

@@ -12,9 +12,14 @@ Public Class CCCardPremiumSetupForm
         ' Validate and EndEdit commit the cell being edited into the DataTable; without them
         ' UpdateAll would skip the last typed value.
         Me.Validate()
-        Me.Lanlafen_cc_cardpremiumDataGridView.EndEdit()
-        Me.Lanlafen_cc_cardpremiumBindingSource.EndEdit()
-        Me.TableAdapterManager.UpdateAll(Me.CCCardPremiumDataSet)
+        Try
+            Me.Lanlafen_cc_cardpremiumDataGridView.EndEdit()
+            Me.Lanlafen_cc_cardpremiumBindingSource.EndEdit()
+            Me.TableAdapterManager.UpdateAll(Me.CCCardPremiumDataSet)
+        Catch ex As Exception
+            MsgBox("Records could not be saved: " & ex.Message, MsgBoxStyle.Exclamation)
+            Exit Sub
+        End Try
         ' Reloading after the update brings back the database's current rows, including the hidden
         ' idcardpremium values.
         Me.Lanlafen_cc_cardpremiumTableAdapter.Fill(Me.CCCardPremiumDataSet.lanlafen_cc_cardpremium)

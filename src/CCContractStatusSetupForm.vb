@@ -15,9 +15,14 @@ Public Class CCContractStatusSetupForm
         ' Validate pushes the cell being edited into its row, and EndEdit commits that row, so
         ' UpdateAll sees the change.
         Validate()
-        Me.Lanlafen_cc_contractstatusDataGridView.EndEdit()
-        Me.Lanlafen_cc_contractstatusBindingSource.EndEdit()
-        Me.TableAdapterManager.UpdateAll(Me.CCContractStatusDataSet)
+        Try
+            Me.Lanlafen_cc_contractstatusDataGridView.EndEdit()
+            Me.Lanlafen_cc_contractstatusBindingSource.EndEdit()
+            Me.TableAdapterManager.UpdateAll(Me.CCContractStatusDataSet)
+        Catch ex As Exception
+            MsgBox("Records could not be saved: " & ex.Message, MsgBoxStyle.Exclamation)
+            Exit Sub
+        End Try
         ' ClearBeforeFill is set, so this replaces the rows with what the database now holds.
         Me.Lanlafen_cc_contractstatusTableAdapter.Fill(Me.CCContractStatusDataSet.lanlafen_cc_contractstatus)
         Lanlafen_cc_contractstatusDataGridView.Refresh()

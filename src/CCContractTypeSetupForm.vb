@@ -18,10 +18,15 @@ Public Class CCContractTypeSetupForm
         ' Validate and EndEdit must come before UpdateAll, or the cell still being edited is not
         ' saved.
         Me.Validate()
-        Me.Lanlafen_cc_contracttypeDataGridView.EndEdit()
-        Me.Lanlafen_cc_contracttypeBindingSource.EndEdit()
-        ' Inserts, updates and deletes are sent in that order, as set on the manager.
-        Me.TableAdapterManager.UpdateAll(Me.CCContractTypeDataSet)
+        Try
+            Me.Lanlafen_cc_contracttypeDataGridView.EndEdit()
+            Me.Lanlafen_cc_contracttypeBindingSource.EndEdit()
+            ' Inserts, updates and deletes are sent in that order, as set on the manager.
+            Me.TableAdapterManager.UpdateAll(Me.CCContractTypeDataSet)
+        Catch ex As Exception
+            MsgBox("Records could not be saved: " & ex.Message, MsgBoxStyle.Exclamation)
+            Exit Sub
+        End Try
         ' ClearBeforeFill is True, so the reload replaces the rows and picks up database-assigned
         ' ids.
         Me.Lanlafen_cc_contracttypeTableAdapter.Fill(Me.CCContractTypeDataSet.lanlafen_cc_contracttype)

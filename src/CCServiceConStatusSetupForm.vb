@@ -14,9 +14,14 @@ Public Class CCServiceConStatusSetupForm
         ' Validate commits the cell being edited and EndEdit pushes the pending row into the
         ' table; without both, UpdateAll misses the latest edits.
         Me.Validate()
-        Me.Lanlafen_cc_svc_contractstatusDataGridView.EndEdit()
-        Me.Lanlafen_cc_svc_contractstatusBindingSource.EndEdit()
-        Me.TableAdapterManager.UpdateAll(Me.CCServicesConStatusDataSet)
+        Try
+            Me.Lanlafen_cc_svc_contractstatusDataGridView.EndEdit()
+            Me.Lanlafen_cc_svc_contractstatusBindingSource.EndEdit()
+            Me.TableAdapterManager.UpdateAll(Me.CCServicesConStatusDataSet)
+        Catch ex As Exception
+            MsgBox("Records could not be saved: " & ex.Message, MsgBoxStyle.Exclamation)
+            Exit Sub
+        End Try
         ' ClearBeforeFill is set, so this replaces the table with the stored rows and their saved
         ' keys.
         Me.Lanlafen_cc_svc_contractstatusTableAdapter.Fill(Me.CCServicesConStatusDataSet.lanlafen_cc_svc_contractstatus)

@@ -16,9 +16,14 @@ Public Class CIContractPhaseSetupForm
         End If
         ' Validate and EndEdit commit the cell still being edited, or UpdateAll would miss it.
         Me.Validate()
-        Me.Lanlafen_ci_contractphaseDataGridView.EndEdit()
-        Me.Lanlafen_ci_contractphaseBindingSource.EndEdit()
-        Me.TableAdapterManager.UpdateAll(Me.CIContractPhaseDataSet)
+        Try
+            Me.Lanlafen_ci_contractphaseDataGridView.EndEdit()
+            Me.Lanlafen_ci_contractphaseBindingSource.EndEdit()
+            Me.TableAdapterManager.UpdateAll(Me.CIContractPhaseDataSet)
+        Catch ex As Exception
+            MsgBox("Records could not be saved: " & ex.Message, MsgBoxStyle.Exclamation)
+            Exit Sub
+        End Try
         ' Reloading shows the rows as the database now holds them after the save.
         Me.Lanlafen_ci_contractphaseTableAdapter.Fill(Me.CIContractPhaseDataSet.lanlafen_ci_contractphase)
         Me.Lanlafen_ci_contractphaseDataGridView.Refresh()

@@ -14,9 +14,14 @@ Public Class CIContractStatusSetupForm
         ' Validate and EndEdit push any cell still being edited into the DataSet, so UpdateAll
         ' also writes it.
         Me.Validate()
-        Me.Lanlafen_ci_contractstatusDataGridView.EndEdit()
-        Me.Lanlafen_ci_contractstatusBindingSource.EndEdit()
-        Me.TableAdapterManager.UpdateAll(Me.CIContractStatusDataSet)
+        Try
+            Me.Lanlafen_ci_contractstatusDataGridView.EndEdit()
+            Me.Lanlafen_ci_contractstatusBindingSource.EndEdit()
+            Me.TableAdapterManager.UpdateAll(Me.CIContractStatusDataSet)
+        Catch ex As Exception
+            MsgBox("Records could not be saved: " & ex.Message, MsgBoxStyle.Exclamation)
+            Exit Sub
+        End Try
         ' Fill clears the table before reloading it, which resets the grid's current cell; that is
         ' why the position is saved first.
         Me.Lanlafen_ci_contractstatusTableAdapter.Fill(Me.CIContractStatusDataSet.lanlafen_ci_contractstatus)

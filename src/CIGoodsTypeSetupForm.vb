@@ -15,9 +15,14 @@ Public Class CIGoodsTypeSetupForm
         ' Validate commits the grid's pending cell edit and EndEdit commits the row to the table,
         ' in that order. Otherwise UpdateAll misses the last typed change.
         Me.Validate()
-        Me.Lanlafen_ci_goodtypeDataGridView.EndEdit()
-        Me.Lanlafen_ci_goodtypeBindingSource.EndEdit()
-        Me.TableAdapterManager.UpdateAll(Me.CIGoodsTypeDataSet)
+        Try
+            Me.Lanlafen_ci_goodtypeDataGridView.EndEdit()
+            Me.Lanlafen_ci_goodtypeBindingSource.EndEdit()
+            Me.TableAdapterManager.UpdateAll(Me.CIGoodsTypeDataSet)
+        Catch ex As Exception
+            MsgBox("Records could not be saved: " & ex.Message, MsgBoxStyle.Exclamation)
+            Exit Sub
+        End Try
 
         ' Reload after saving so the grid shows the rows as the database now holds them, including
         ' the read-only idgoodtype.

@@ -12,10 +12,15 @@ Public Class CIInstConTypeSetupForm
         End If
         ' Commit any cell still being edited so UpdateAll sees it.
         Me.Validate()
-        Me.Lanlafen_ci_installmentcontracttypeDataGridView.EndEdit()
-        Me.Lanlafen_ci_installmentcontracttypeBindingSource.EndEdit()
-        ' Inserts are written first, then updates, then deletes, per the manager's UpdateOrder.
-        Me.TableAdapterManager.UpdateAll(Me.CIInstConTypeDataSet)
+        Try
+            Me.Lanlafen_ci_installmentcontracttypeDataGridView.EndEdit()
+            Me.Lanlafen_ci_installmentcontracttypeBindingSource.EndEdit()
+            ' Inserts are written first, then updates, then deletes, per the manager's UpdateOrder.
+            Me.TableAdapterManager.UpdateAll(Me.CIInstConTypeDataSet)
+        Catch ex As Exception
+            MsgBox("Records could not be saved: " & ex.Message, MsgBoxStyle.Exclamation)
+            Exit Sub
+        End Try
         Me.Lanlafen_ci_installmentcontracttypeTableAdapter.Fill(Me.CIInstConTypeDataSet.lanlafen_ci_installmentcontracttype)
         Me.Lanlafen_ci_installmentcontracttypeDataGridView.Refresh()
         Application.DoEvents()

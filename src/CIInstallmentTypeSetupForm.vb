@@ -16,9 +16,14 @@ Public Class CIInstallmentTypeSetupForm
         ' Validate and EndEdit push the cell still being edited into the DataSet, or UpdateAll
         ' would miss the last typed value.
         Me.Validate()
-        Me.Lanlafen_ci_installmenttypeDataGridView.EndEdit()
-        Me.Lanlafen_ci_installmenttypeBindingSource.EndEdit()
-        Me.TableAdapterManager.UpdateAll(Me.CIInstallmentTypeDataSet)
+        Try
+            Me.Lanlafen_ci_installmenttypeDataGridView.EndEdit()
+            Me.Lanlafen_ci_installmenttypeBindingSource.EndEdit()
+            Me.TableAdapterManager.UpdateAll(Me.CIInstallmentTypeDataSet)
+        Catch ex As Exception
+            MsgBox("Records could not be saved: " & ex.Message, MsgBoxStyle.Exclamation)
+            Exit Sub
+        End Try
         ' ClearBeforeFill is True, so this reloads the whole table from the database.
         Me.Lanlafen_ci_installmenttypeTableAdapter.Fill(Me.CIInstallmentTypeDataSet.lanlafen_ci_installmenttype)
         Me.Lanlafen_ci_installmenttypeDataGridView.Refresh()

@@ -16,9 +16,14 @@ Public Class CINewUsedSetupForm
         ' Validate and EndEdit push any cell still being edited into its row, so UpdateAll sends
         ' that edit too instead of leaving it behind.
         Me.Validate()
-        Me.Lanlafen_ci_newusedDataGridView.EndEdit()
-        Me.Lanlafen_ci_newusedBindingSource.EndEdit()
-        Me.TableAdapterManager.UpdateAll(Me.CINewUsedDataSet)
+        Try
+            Me.Lanlafen_ci_newusedDataGridView.EndEdit()
+            Me.Lanlafen_ci_newusedBindingSource.EndEdit()
+            Me.TableAdapterManager.UpdateAll(Me.CINewUsedDataSet)
+        Catch ex As Exception
+            MsgBox("Records could not be saved: " & ex.Message, MsgBoxStyle.Exclamation)
+            Exit Sub
+        End Try
         ' Reloading after the save pulls back server-side values such as new idnewused keys.
         Me.Lanlafen_ci_newusedTableAdapter.Fill(Me.CINewUsedDataSet.lanlafen_ci_newused)
         Me.Lanlafen_ci_newusedDataGridView.Refresh()

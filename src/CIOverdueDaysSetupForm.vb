@@ -12,9 +12,14 @@ Public Class CIOverdueDaysSetupForm
         ' Validate and EndEdit commit the cell still being edited; without them UpdateAll would
         ' miss it.
         Me.Validate()
-        Me.Lanlafen_ci_overduedaysDataGridView.EndEdit()
-        Me.Lanlafen_ci_overduedaysBindingSource.EndEdit()
-        Me.TableAdapterManager.UpdateAll(Me.CIOverdueDaysDataSet)
+        Try
+            Me.Lanlafen_ci_overduedaysDataGridView.EndEdit()
+            Me.Lanlafen_ci_overduedaysBindingSource.EndEdit()
+            Me.TableAdapterManager.UpdateAll(Me.CIOverdueDaysDataSet)
+        Catch ex As Exception
+            MsgBox("Records could not be saved: " & ex.Message, MsgBoxStyle.Exclamation)
+            Exit Sub
+        End Try
         ' Reloading brings in values set by the database, such as the hidden id column.
         Me.Lanlafen_ci_overduedaysTableAdapter.Fill(Me.CIOverdueDaysDataSet.lanlafen_ci_overduedays)
         Me.Lanlafen_ci_overduedaysDataGridView.Refresh()

@@ -9,11 +9,16 @@ Public Class CIPaymentMethodSetupForm
             iColIndex = Me.Lanlafen_ci_paymentmethodDataGridView.CurrentCell.ColumnIndex
         End If
         If Not Me.Validate() Then Exit Sub
-        Me.Lanlafen_ci_paymentmethodDataGridView.EndEdit()
-        ' Validate and EndEdit commit the cell and row still being edited into the DataSet;
-        ' without them UpdateAll would not see that last change.
-        Me.Lanlafen_ci_paymentmethodBindingSource.EndEdit()
-        Me.TableAdapterManager.UpdateAll(Me.CIPaymentMethodDataSet)
+        Try
+            Me.Lanlafen_ci_paymentmethodDataGridView.EndEdit()
+            ' Validate and EndEdit commit the cell and row still being edited into the DataSet;
+            ' without them UpdateAll would not see that last change.
+            Me.Lanlafen_ci_paymentmethodBindingSource.EndEdit()
+            Me.TableAdapterManager.UpdateAll(Me.CIPaymentMethodDataSet)
+        Catch ex As Exception
+            MsgBox("Records could not be saved: " & ex.Message, MsgBoxStyle.Exclamation)
+            Exit Sub
+        End Try
         ' ClearBeforeFill is True, so the table is replaced with database rows, including
         ' generated ids.
         Me.Lanlafen_ci_paymentmethodTableAdapter.Fill(Me.CIPaymentMethodDataSet.lanlafen_ci_paymentmethod)

@@ -19,9 +19,14 @@ Public Class CIPaymentPeriodSetupForm
         ' Validate and EndEdit push any cell still being edited into the dataset first; without
         ' them that last edit would not reach UpdateAll.
         Me.Validate()
-        Me.Lanlafen_ci_paymentperiodicityDataGridView.EndEdit()
-        Me.Lanlafen_ci_paymentperiodicityBindingSource.EndEdit()
-        Me.TableAdapterManager.UpdateAll(CIPaymentPeriodDataSet)
+        Try
+            Me.Lanlafen_ci_paymentperiodicityDataGridView.EndEdit()
+            Me.Lanlafen_ci_paymentperiodicityBindingSource.EndEdit()
+            Me.TableAdapterManager.UpdateAll(CIPaymentPeriodDataSet)
+        Catch ex As Exception
+            MsgBox("Records could not be saved: " & ex.Message, MsgBoxStyle.Exclamation)
+            Exit Sub
+        End Try
         ' Reloading after the save shows the rows as the database now holds them.
         Me.Lanlafen_ci_paymentperiodicityTableAdapter.Fill(Me.CIPaymentPeriodDataSet.lanlafen_ci_paymentperiodicity)
 

@@ -10,9 +10,14 @@ Public Class CIReorgCreditSetupForm
         ' Validate and EndEdit push the cell and row still being edited into the dataset; without
         ' them UpdateAll would miss that edit.
         Me.Validate()
-        Me.Lanlafen_ci_reorgcreditDataGridView.EndEdit()
-        Lanlafen_ci_reorgcreditBindingSource.EndEdit()
-        Me.TableAdapterManager.UpdateAll(Me.CIReorgCreditDataSet)
+        Try
+            Me.Lanlafen_ci_reorgcreditDataGridView.EndEdit()
+            Lanlafen_ci_reorgcreditBindingSource.EndEdit()
+            Me.TableAdapterManager.UpdateAll(Me.CIReorgCreditDataSet)
+        Catch ex As Exception
+            MsgBox("Records could not be saved: " & ex.Message, MsgBoxStyle.Exclamation)
+            Exit Sub
+        End Try
         ' Reloads the table so the grid shows what the database now holds. ClearBeforeFill is on,
         ' so old rows are dropped first.
         Me.Lanlafen_ci_reorgcreditTableAdapter.Fill(Me.CIReorgCreditDataSet.lanlafen_ci_reorgcredit)

@@ -18,9 +18,14 @@ Public Class CIRoleSetupForm
 
         ' Commit any cell still being edited, or UpdateAll would not see it.
         Me.Validate()
-        Me.Lanlafen_ci_roleDataGridView.EndEdit()
-        Me.Lanlafen_ci_roleBindingSource.EndEdit()
-        Me.TableAdapterManager.UpdateAll(Me.CIRoleDataSet)
+        Try
+            Me.Lanlafen_ci_roleDataGridView.EndEdit()
+            Me.Lanlafen_ci_roleBindingSource.EndEdit()
+            Me.TableAdapterManager.UpdateAll(Me.CIRoleDataSet)
+        Catch ex As Exception
+            MsgBox("Records could not be saved: " & ex.Message, MsgBoxStyle.Exclamation)
+            Exit Sub
+        End Try
         ' ClearBeforeFill empties and reloads the table, so the grid shows the rows as stored and
         ' loses its position.
         Me.Lanlafen_ci_roleTableAdapter.Fill(Me.CIRoleDataSet.lanlafen_ci_role)

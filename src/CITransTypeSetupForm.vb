@@ -12,9 +12,14 @@ Public Class CITransTypeSetupForm
         ' Commit any cell still being edited so UpdateAll sends it. Without EndEdit the pending
         ' change is not yet in the DataSet.
         Me.Validate()
-        Me.Lanlafen_ci_transactiontypeDataGridView.EndEdit()
-        Me.Lanlafen_ci_transactiontypeBindingSource.EndEdit()
-        Me.TableAdapterManager.UpdateAll(Me.CITransTypeDataSet)
+        Try
+            Me.Lanlafen_ci_transactiontypeDataGridView.EndEdit()
+            Me.Lanlafen_ci_transactiontypeBindingSource.EndEdit()
+            Me.TableAdapterManager.UpdateAll(Me.CITransTypeDataSet)
+        Catch ex As Exception
+            MsgBox("Records could not be saved: " & ex.Message, MsgBoxStyle.Exclamation)
+            Exit Sub
+        End Try
         Me.Lanlafen_ci_transactiontypeTableAdapter.Fill(Me.CITransTypeDataSet.lanlafen_ci_transactiontype)
         Lanlafen_ci_transactiontypeDataGridView.Refresh()
         Application.DoEvents()

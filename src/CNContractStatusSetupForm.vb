@@ -11,11 +11,16 @@ Public Class CNContractStatusSetupForm
         ' Validate commits the cell being edited and EndEdit pushes the pending row into the
         ' table; without them the last edit would not be sent.
         Me.Validate()
-        Me.Lanlafen_cn_contractstatusDataGridView.EndEdit()
-        Me.Lanlafen_cn_contractstatusBindingSource.EndEdit()
-        ' Changes are written as inserts, then updates, then deletes, per UpdateOrder; the refill
-        ' then replaces the table, since ClearBeforeFill is set.
-        Me.TableAdapterManager.UpdateAll(Me.CNContractStatusDataSet)
+        Try
+            Me.Lanlafen_cn_contractstatusDataGridView.EndEdit()
+            Me.Lanlafen_cn_contractstatusBindingSource.EndEdit()
+            ' Changes are written as inserts, then updates, then deletes, per UpdateOrder; the refill
+            ' then replaces the table, since ClearBeforeFill is set.
+            Me.TableAdapterManager.UpdateAll(Me.CNContractStatusDataSet)
+        Catch ex As Exception
+            MsgBox("Records could not be saved: " & ex.Message, MsgBoxStyle.Exclamation)
+            Exit Sub
+        End Try
         Me.Lanlafen_cn_contractstatusTableAdapter.Fill(Me.CNContractStatusDataSet.lanlafen_cn_contractstatus)
 
         Me.Lanlafen_cn_contractstatusDataGridView.Refresh()

@@ -11,11 +11,16 @@ Public Class CNContractTypeSetupForm
         ' Validate and EndEdit push the cell being edited into its row, otherwise UpdateAll would
         ' not see it.
         Me.Validate()
-        Me.Lanlafen_cn_contracttypeDataGridView.EndEdit()
-        Me.Lanlafen_cn_contracttypeBindingSource.EndEdit()
-        ' Writes inserts, then updates, then deletes. An exception here skips the reload and the
-        ' success message.
-        Me.TableAdapterManager.UpdateAll(Me.CNContractTypeDataSet)
+        Try
+            Me.Lanlafen_cn_contracttypeDataGridView.EndEdit()
+            Me.Lanlafen_cn_contracttypeBindingSource.EndEdit()
+            ' Writes inserts, then updates, then deletes. An exception here skips the reload and the
+            ' success message.
+            Me.TableAdapterManager.UpdateAll(Me.CNContractTypeDataSet)
+        Catch ex As Exception
+            MsgBox("Records could not be saved: " & ex.Message, MsgBoxStyle.Exclamation)
+            Exit Sub
+        End Try
         Me.Lanlafen_cn_contracttypeTableAdapter.Fill(Me.CNContractTypeDataSet.lanlafen_cn_contracttype)
         Lanlafen_cn_contracttypeDataGridView.Refresh()
         Application.DoEvents()

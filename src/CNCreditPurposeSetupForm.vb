@@ -11,9 +11,14 @@ Public Class CNCreditPurposeSetupForm
         ' Validate and EndEdit push an in-progress cell edit into the DataTable, so UpdateAll sees
         ' it. Without them the last typed value would not be saved.
         Me.Validate()
-        Me.Lanlafen_cn_creditpurposeDataGridView.EndEdit()
-        Me.Lanlafen_cn_creditpurposeBindingSource.EndEdit()
-        Me.TableAdapterManager.UpdateAll(Me.CNCreditPurposeDataSet)
+        Try
+            Me.Lanlafen_cn_creditpurposeDataGridView.EndEdit()
+            Me.Lanlafen_cn_creditpurposeBindingSource.EndEdit()
+            Me.TableAdapterManager.UpdateAll(Me.CNCreditPurposeDataSet)
+        Catch ex As Exception
+            MsgBox("Records could not be saved: " & ex.Message, MsgBoxStyle.Exclamation)
+            Exit Sub
+        End Try
         ' Reload so the grid shows the rows as the database now holds them.
         Me.Lanlafen_cn_creditpurposeTableAdapter.Fill(Me.CNCreditPurposeDataSet.lanlafen_cn_creditpurpose)
         Me.Lanlafen_cn_creditpurposeDataGridView.Refresh()

@@ -15,9 +15,14 @@ Public Class CNGuaranteesSetupForm
         End If
         ' Validate and EndEdit push an unfinished cell edit into the row so UpdateAll sends it.
         Me.Validate()
-        Me.Lanlafen_cn_guaranteesDataGridView.EndEdit()
-        Me.Lanlafen_cn_guaranteesBindingSource.EndEdit()
-        Me.TableAdapterManager.UpdateAll(Me.CNGuaranteesDataSet)
+        Try
+            Me.Lanlafen_cn_guaranteesDataGridView.EndEdit()
+            Me.Lanlafen_cn_guaranteesBindingSource.EndEdit()
+            Me.TableAdapterManager.UpdateAll(Me.CNGuaranteesDataSet)
+        Catch ex As Exception
+            MsgBox("Records could not be saved: " & ex.Message, MsgBoxStyle.Exclamation)
+            Exit Sub
+        End Try
         ' The reload picks up values the database set, such as idguarantees on new rows.
         ' ClearBeforeFill empties the table first.
         Me.Lanlafen_cn_guaranteesTableAdapter.Fill(Me.CNGuaranteesDataSet.lanlafen_cn_guarantees)

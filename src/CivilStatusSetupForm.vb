@@ -17,9 +17,14 @@ Public Class CivilStatusSetupForm
         ' Validate and EndEdit push the cell still being edited into the DataSet; without them
         ' UpdateAll would miss the last edit.
         Me.Validate()
-        Me.Lanlafen_id_civilstatusDataGridView.EndEdit()
-        Me.Lanlafen_id_civilstatusBindingSource.EndEdit()
-        Me.TableAdapterManager.UpdateAll(Me.CivilStatusDataSet)
+        Try
+            Me.Lanlafen_id_civilstatusDataGridView.EndEdit()
+            Me.Lanlafen_id_civilstatusBindingSource.EndEdit()
+            Me.TableAdapterManager.UpdateAll(Me.CivilStatusDataSet)
+        Catch ex As Exception
+            MsgBox("Records could not be saved: " & ex.Message, MsgBoxStyle.Exclamation)
+            Exit Sub
+        End Try
         Lanlafen_id_civilstatusTableAdapter.Fill(CivilStatusDataSet.lanlafen_id_civilstatus)
         Lanlafen_id_civilstatusDataGridView.Refresh()
         Application.DoEvents()

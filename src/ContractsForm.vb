@@ -18,10 +18,15 @@ Partial Public Class ContractsForm
         ' under Mono), and the binding source's EndEdit pushes the current row into the DataTable.
         ' Without them, the last edit would be missed by UpdateAll.
         Me.Validate()
-        Me.Lanlafen_inscontractDataGridView.EndEdit()
+        Try
+            Me.Lanlafen_inscontractDataGridView.EndEdit()
 
-        Me.Lanlafen_inscontractBindingSource.EndEdit()
-        Me.TableAdapterManager.UpdateAll(Me.InsContractsDataSet)
+            Me.Lanlafen_inscontractBindingSource.EndEdit()
+            Me.TableAdapterManager.UpdateAll(Me.InsContractsDataSet)
+        Catch ex As Exception
+            MsgBox("Records could not be saved: " & ex.Message, MsgBoxStyle.Exclamation)
+            Exit Sub
+        End Try
         MsgBox("Records saved successfully!", MsgBoxStyle.Information)
 
     End Sub

@@ -10,9 +10,14 @@ Public Class CurrencySetupForm
         ' Validate and EndEdit push the cell still being edited into the DataSet; without them
         ' UpdateAll misses the last edit.
         Me.Validate()
-        Me.Lanlafen_id_currencyDataGridView.EndEdit()
-        Me.Lanlafen_id_currencyBindingSource.EndEdit()
-        Me.TableAdapterManager.UpdateAll(Me.CurrencyDataSet)
+        Try
+            Me.Lanlafen_id_currencyDataGridView.EndEdit()
+            Me.Lanlafen_id_currencyBindingSource.EndEdit()
+            Me.TableAdapterManager.UpdateAll(Me.CurrencyDataSet)
+        Catch ex As Exception
+            MsgBox("Records could not be saved: " & ex.Message, MsgBoxStyle.Exclamation)
+            Exit Sub
+        End Try
         ' ClearBeforeFill is True, so the table is emptied and reloaded from the database.
         Me.Lanlafen_id_currencyTableAdapter.Fill(Me.CurrencyDataSet.lanlafen_id_currency)
         Lanlafen_id_currencyDataGridView.Refresh()

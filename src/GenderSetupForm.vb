@@ -15,9 +15,14 @@ Public Class GenderSetupForm
         End If
         ' Commits the cell being edited into the DataSet; otherwise UpdateAll would miss it.
         Me.Validate()
-        Me.Lanlafen_id_genderDataGridView.EndEdit()
-        Me.Lanlafen_id_genderBindingSource.EndEdit()
-        Me.TableAdapterManager.UpdateAll(Me.GenderDataSet)
+        Try
+            Me.Lanlafen_id_genderDataGridView.EndEdit()
+            Me.Lanlafen_id_genderBindingSource.EndEdit()
+            Me.TableAdapterManager.UpdateAll(Me.GenderDataSet)
+        Catch ex As Exception
+            MsgBox("Records could not be saved: " & ex.Message, MsgBoxStyle.Exclamation)
+            Exit Sub
+        End Try
         Me.Lanlafen_id_genderTableAdapter.Fill(Me.GenderDataSet.lanlafen_id_gender)
         Me.Lanlafen_id_genderDataGridView.Refresh()
         Application.DoEvents()

@@ -15,9 +15,14 @@ Public Class HOLTypeSetupForm
         ' Commit the cell still being edited into the dataset, or that edit would not reach
         ' UpdateAll.
         Me.Validate()
-        Me.Lanlafen_id_holtypeDataGridView.EndEdit()
-        Me.Lanlafen_id_holtypeBindingSource.EndEdit()
-        Me.TableAdapterManager.UpdateAll(Me.HOLTypeDataSet)
+        Try
+            Me.Lanlafen_id_holtypeDataGridView.EndEdit()
+            Me.Lanlafen_id_holtypeBindingSource.EndEdit()
+            Me.TableAdapterManager.UpdateAll(Me.HOLTypeDataSet)
+        Catch ex As Exception
+            MsgBox("Records could not be saved: " & ex.Message, MsgBoxStyle.Exclamation)
+            Exit Sub
+        End Try
         Me.Lanlafen_id_holtypeTableAdapter.Fill(Me.HOLTypeDataSet.lanlafen_id_holtype)
         Me.Lanlafen_id_holtypeDataGridView.Refresh()
         Application.DoEvents()

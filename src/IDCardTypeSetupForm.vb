@@ -10,9 +10,14 @@ Public Class IDCardTypeSetupForm
         ' Validate and EndEdit commit the cell still being edited; without them UpdateAll would
         ' miss that edit.
         Me.Validate()
-        Me.Lanlafen_id_idtypeDataGridView.EndEdit()
-        Me.Lanlafen_id_idtypeBindingSource.EndEdit()
-        Me.TableAdapterManager.UpdateAll(Me.IDCardTypeDataSet)
+        Try
+            Me.Lanlafen_id_idtypeDataGridView.EndEdit()
+            Me.Lanlafen_id_idtypeBindingSource.EndEdit()
+            Me.TableAdapterManager.UpdateAll(Me.IDCardTypeDataSet)
+        Catch ex As Exception
+            MsgBox("Records could not be saved: " & ex.Message, MsgBoxStyle.Exclamation)
+            Exit Sub
+        End Try
         ' Reload so the grid shows the rows as stored, including the hidden ididtype column.
         Me.Lanlafen_id_idtypeTableAdapter.Fill(Me.IDCardTypeDataSet.lanlafen_id_idtype)
         Me.Lanlafen_id_idtypeDataGridView.Refresh()

@@ -13,9 +13,14 @@ Public Class IDContactTypeSetupForm
         ' Validate and EndEdit push the cell being edited into the DataSet; without them that edit
         ' is left out of the save.
         Me.Validate()
-        Me.Lanlafen_id_contacttypeDataGridView.EndEdit()
-        Me.Lanlafen_id_contacttypeBindingSource.EndEdit()
-        Me.TableAdapterManager.UpdateAll(Me.IDContactTypeDataSet)
+        Try
+            Me.Lanlafen_id_contacttypeDataGridView.EndEdit()
+            Me.Lanlafen_id_contacttypeBindingSource.EndEdit()
+            Me.TableAdapterManager.UpdateAll(Me.IDContactTypeDataSet)
+        Catch ex As Exception
+            MsgBox("Records could not be saved: " & ex.Message, MsgBoxStyle.Exclamation)
+            Exit Sub
+        End Try
         ' Reload so the grid shows what the database now holds, including the hidden read-only ID.
         Me.Lanlafen_id_contacttypeTableAdapter.Fill(Me.IDContactTypeDataSet.lanlafen_id_contacttype)
         Lanlafen_id_contacttypeDataGridView.Refresh()

@@ -13,9 +13,14 @@ Public Class IdenTypeSetupForm
         ' Validate commits the cell still being edited, and EndEdit pushes the pending row into
         ' the DataSet. Without both, UpdateAll would not send the last edit to the database.
         Me.Validate()
-        Me.Lanlafen_id_identtypeDataGridView.EndEdit()
-        Me.Lanlafen_id_identtypeBindingSource.EndEdit()
-        Me.TableAdapterManager.UpdateAll(Me.IdenTypeDataSet)
+        Try
+            Me.Lanlafen_id_identtypeDataGridView.EndEdit()
+            Me.Lanlafen_id_identtypeBindingSource.EndEdit()
+            Me.TableAdapterManager.UpdateAll(Me.IdenTypeDataSet)
+        Catch ex As Exception
+            MsgBox("Records could not be saved: " & ex.Message, MsgBoxStyle.Exclamation)
+            Exit Sub
+        End Try
 
         ' refresh the table and set the focus on the same record or on the first record
         Me.Lanlafen_id_identtypeTableAdapter.Fill(Me.IdenTypeDataSet.lanlafen_id_identtype)

@@ -5,9 +5,14 @@ Public Class IndividualForm
 
     Private Sub Lanlafen_individualBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Lanlafen_individualBindingNavigatorSaveItem.Click
         Me.Validate()
-        Me.Lanlafen_individualDataGridView.EndEdit()
-        Me.Lanlafen_individualBindingSource.EndEdit()
-        Me.TableAdapterManager.UpdateAll(Me.IndividualDataSet)
+        Try
+            Me.Lanlafen_individualDataGridView.EndEdit()
+            Me.Lanlafen_individualBindingSource.EndEdit()
+            Me.TableAdapterManager.UpdateAll(Me.IndividualDataSet)
+        Catch ex As Exception
+            MsgBox("Records could not be saved: " & ex.Message, MsgBoxStyle.Exclamation)
+            Exit Sub
+        End Try
         MsgBox("Records saved successfully!", MsgBoxStyle.Information)
 
     End Sub

@@ -14,10 +14,15 @@ Public Class LANLAFENFooterForm
         End If
 
         Me.ValidateChildren()
-        ' Commits pending edits, including a provider code set by the button, to the row before
-        ' UpdateAll writes it.
-        Me.Lanlafen_footerBindingSource.EndEdit()
-        Me.TableAdapterManager.UpdateAll(Me.Lanlafen_footerDataSet)
+        Try
+            ' Commits pending edits, including a provider code set by the button, to the row before
+            ' UpdateAll writes it.
+            Me.Lanlafen_footerBindingSource.EndEdit()
+            Me.TableAdapterManager.UpdateAll(Me.Lanlafen_footerDataSet)
+        Catch ex As Exception
+            MsgBox("Records could not be saved: " & ex.Message, MsgBoxStyle.Exclamation)
+            Exit Sub
+        End Try
         MsgBox("Changes saved successfully!", MsgBoxStyle.OkOnly + MsgBoxStyle.Information)
     End Sub
 

@@ -4,8 +4,13 @@ Public Class LANLAFENHeaderForm
         ' ValidateChildren (Mono's Validate does nothing) and EndEdit commit pending edits, typed or
         ' set by code, to the row. Without them, UpdateAll misses the last change.
         Me.ValidateChildren()
-        Me.Lanlafen_headerBindingSource.EndEdit()
-        Me.TableAdapterManager.UpdateAll(Me.Lanlafen_headerDataSet)
+        Try
+            Me.Lanlafen_headerBindingSource.EndEdit()
+            Me.TableAdapterManager.UpdateAll(Me.Lanlafen_headerDataSet)
+        Catch ex As Exception
+            MsgBox("Records could not be saved: " & ex.Message, MsgBoxStyle.Exclamation)
+            Exit Sub
+        End Try
         MsgBox("Changes saved successfully!", MsgBoxStyle.OkOnly + MsgBoxStyle.Information)
     End Sub
 

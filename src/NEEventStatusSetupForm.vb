@@ -11,9 +11,14 @@ Public Class NEEventStatusSetupForm
         End If
         ' Validate and EndEdit commit any cell still being edited, so UpdateAll sends it too.
         Me.Validate()
-        Me.Lanlafen_ne_eventstatusDataGridView.EndEdit()
-        Me.Lanlafen_ne_eventstatusBindingSource.EndEdit()
-        Me.TableAdapterManager.UpdateAll(Me.NEEventStatusDataSet)
+        Try
+            Me.Lanlafen_ne_eventstatusDataGridView.EndEdit()
+            Me.Lanlafen_ne_eventstatusBindingSource.EndEdit()
+            Me.TableAdapterManager.UpdateAll(Me.NEEventStatusDataSet)
+        Catch ex As Exception
+            MsgBox("Records could not be saved: " & ex.Message, MsgBoxStyle.Exclamation)
+            Exit Sub
+        End Try
         ' ClearBeforeFill is set, so this reload replaces every row with what the database now
         ' holds.
         Me.Lanlafen_ne_eventstatusTableAdapter.Fill(Me.NEEventStatusDataSet.lanlafen_ne_eventstatus)

@@ -14,9 +14,14 @@ Public Class NESubInfoTypeSetupForm
         ' Validate commits the grid's pending cell edit and EndEdit pushes it into the DataSet, so
         ' UpdateAll must come after both or the last typed value is not saved.
         Me.Validate()
-        Me.Lanlafen_ne_subjectinfotypeDataGridView.EndEdit()
-        Me.Lanlafen_ne_subjectinfotypeBindingSource.EndEdit()
-        Me.TableAdapterManager.UpdateAll(Me.NESubInfoTypeDataSet)
+        Try
+            Me.Lanlafen_ne_subjectinfotypeDataGridView.EndEdit()
+            Me.Lanlafen_ne_subjectinfotypeBindingSource.EndEdit()
+            Me.TableAdapterManager.UpdateAll(Me.NESubInfoTypeDataSet)
+        Catch ex As Exception
+            MsgBox("Records could not be saved: " & ex.Message, MsgBoxStyle.Exclamation)
+            Exit Sub
+        End Try
 
         Me.Lanlafen_ne_subjectinfotypeTableAdapter.Fill(Me.NESubInfoTypeDataSet.lanlafen_ne_subjectinfotype)
         Me.Lanlafen_ne_subjectinfotypeDataGridView.Refresh()

@@ -7,9 +7,14 @@ Public Class NegativeEventsForm
         ' Validate and EndEdit push the cell being edited into the dataset first; without them the
         ' last edit would not be saved.
         Me.Validate()
-        Me.Lanlafen_negaeventsDataGridView.EndEdit()
-        Me.Lanlafen_negaeventsBindingSource.EndEdit()
-        Me.TableAdapterManager.UpdateAll(Me.NegativeEventsDataSet)
+        Try
+            Me.Lanlafen_negaeventsDataGridView.EndEdit()
+            Me.Lanlafen_negaeventsBindingSource.EndEdit()
+            Me.TableAdapterManager.UpdateAll(Me.NegativeEventsDataSet)
+        Catch ex As Exception
+            MsgBox("Records could not be saved: " & ex.Message, MsgBoxStyle.Exclamation)
+            Exit Sub
+        End Try
         MsgBox("Records saved successfully!", MsgBoxStyle.Information)
 
     End Sub

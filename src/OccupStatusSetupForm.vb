@@ -16,10 +16,15 @@ Public Class OccupStatusSetupForm
 
         ' Update record & refresh data grid view
         Me.Validate()
-        Me.Lanlafen_id_occupstatusDataGridView.EndEdit()
-        ' EndEdit pushes the row still being edited into the DataSet, so UpdateAll includes it.
-        Me.Lanlafen_id_occupstatusBindingSource.EndEdit()
-        Me.TableAdapterManager.UpdateAll(Me.OccupStatusDataSet)
+        Try
+            Me.Lanlafen_id_occupstatusDataGridView.EndEdit()
+            ' EndEdit pushes the row still being edited into the DataSet, so UpdateAll includes it.
+            Me.Lanlafen_id_occupstatusBindingSource.EndEdit()
+            Me.TableAdapterManager.UpdateAll(Me.OccupStatusDataSet)
+        Catch ex As Exception
+            MsgBox("Records could not be saved: " & ex.Message, MsgBoxStyle.Exclamation)
+            Exit Sub
+        End Try
         ' ClearBeforeFill is set in the designer, so the reload replaces the rows rather than
         ' appending to them.
         Lanlafen_id_occupstatusTableAdapter.Fill(OccupStatusDataSet.lanlafen_id_occupstatus)

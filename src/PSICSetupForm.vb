@@ -14,9 +14,14 @@ Public Class PSICSetupForm
 
         ' Commits any cell still being edited, otherwise UpdateAll would not see it.
         Me.Validate()
-        Me.Lanlafen_id_psicDataGridView.EndEdit()
-        Me.Lanlafen_id_psicBindingSource.EndEdit()
-        Me.TableAdapterManager.UpdateAll(Me.PSICDataSet)
+        Try
+            Me.Lanlafen_id_psicDataGridView.EndEdit()
+            Me.Lanlafen_id_psicBindingSource.EndEdit()
+            Me.TableAdapterManager.UpdateAll(Me.PSICDataSet)
+        Catch ex As Exception
+            MsgBox("Records could not be saved: " & ex.Message, MsgBoxStyle.Exclamation)
+            Exit Sub
+        End Try
         ' ClearBeforeFill replaces every row, so the selection is restored by index, not by
         ' record.
         Me.Lanlafen_id_psicTableAdapter.Fill(Me.PSICDataSet.lanlafen_id_psic)

@@ -11,11 +11,16 @@ Public Class PSOCSetupForm
 
         ' Refresh DataGrid
         Me.Validate()
-        Me.Lanlafen_id_psocDataGridView.EndEdit()
-        ' Validate pushes the cell being edited into its row and EndEdit commits that row, so both
-        ' must run before UpdateAll or the last edit is not saved.
-        Me.Lanlafen_id_psocBindingSource.EndEdit()
-        Me.TableAdapterManager.UpdateAll(Me.PSOCDataSet)
+        Try
+            Me.Lanlafen_id_psocDataGridView.EndEdit()
+            ' Validate pushes the cell being edited into its row and EndEdit commits that row, so both
+            ' must run before UpdateAll or the last edit is not saved.
+            Me.Lanlafen_id_psocBindingSource.EndEdit()
+            Me.TableAdapterManager.UpdateAll(Me.PSOCDataSet)
+        Catch ex As Exception
+            MsgBox("Records could not be saved: " & ex.Message, MsgBoxStyle.Exclamation)
+            Exit Sub
+        End Try
         ' ClearBeforeFill is set in the designer, so the table is emptied and reloaded from the
         ' database rather than merged.
         Me.Lanlafen_id_psocTableAdapter.Fill(Me.PSOCDataSet.lanlafen_id_psoc)

@@ -32,10 +32,15 @@ Public Class ProviderCodeForm
 
 
         Me.Validate()
-        ' EndEdit commits the bound text to the data row; otherwise UpdateAll misses the typed
-        ' code.
-        Lanlafen_settingsBindingSource.EndEdit()
-        TableAdapterManager.UpdateAll(Lanlafen_settings_pcDataSet)
+        Try
+            ' EndEdit commits the bound text to the data row; otherwise UpdateAll misses the typed
+            ' code.
+            Lanlafen_settingsBindingSource.EndEdit()
+            TableAdapterManager.UpdateAll(Lanlafen_settings_pcDataSet)
+        Catch ex As Exception
+            MsgBox("Records could not be saved: " & ex.Message, MsgBoxStyle.Exclamation)
+            Exit Sub
+        End Try
 
         MsgBox("Record saved successfully!", MsgBoxStyle.Information)
 

@@ -13,9 +13,14 @@ Public Class SLCompanyRoleSetupForm
         ' Validate commits the cell being edited, and EndEdit commits the pending row; without
         ' both, the last edit is not saved.
         Me.Validate()
-        Me.Lanlafen_sl_companyroleDataGridView.EndEdit()
-        Me.Lanlafen_sl_companyroleBindingSource.EndEdit()
-        Me.TableAdapterManager.UpdateAll(Me.SLCompanyRoleDataSet)
+        Try
+            Me.Lanlafen_sl_companyroleDataGridView.EndEdit()
+            Me.Lanlafen_sl_companyroleBindingSource.EndEdit()
+            Me.TableAdapterManager.UpdateAll(Me.SLCompanyRoleDataSet)
+        Catch ex As Exception
+            MsgBox("Records could not be saved: " & ex.Message, MsgBoxStyle.Exclamation)
+            Exit Sub
+        End Try
         ' Reloading shows the rows as stored in the database after the save.
         Me.Lanlafen_sl_companyroleTableAdapter.Fill(Me.SLCompanyRoleDataSet.lanlafen_sl_companyrole)
         Me.Lanlafen_sl_companyroleDataGridView.Refresh()

@@ -22,11 +22,16 @@ Public Class SetupLoanTypesDialog
         ' Validate pushes the grid's current cell value into its bound row, and EndEdit then
         ' commits that row, so an edit still in progress is included in the save.
         Me.Validate()
-        Me.Lanlafen_ci_installmentcontracttypeDataGridView.EndEdit()
-        Me.Lanlafen_ci_installmentcontracttypeBindingSource.EndEdit()
-        ' Only the installment contract type table is written here. The rebuilt loan account
-        ' lookup is not part of this DataSet.
-        Me.TableAdapterManager.UpdateAll(Me.SetupLoanTypesDataSet)
+        Try
+            Me.Lanlafen_ci_installmentcontracttypeDataGridView.EndEdit()
+            Me.Lanlafen_ci_installmentcontracttypeBindingSource.EndEdit()
+            ' Only the installment contract type table is written here. The rebuilt loan account
+            ' lookup is not part of this DataSet.
+            Me.TableAdapterManager.UpdateAll(Me.SetupLoanTypesDataSet)
+        Catch ex As Exception
+            MsgBox("Records could not be saved: " & ex.Message, MsgBoxStyle.Exclamation)
+            Exit Sub
+        End Try
         MsgBox("Records saved successfully!", MsgBoxStyle.Information)
     End Sub
 

@@ -14,9 +14,14 @@ Public Class SetupLoanTypesNewDialog
         ' Commits the cell still being edited into the dataset; otherwise the last type picked
         ' could be missed by UpdateAll.
         Me.Validate()
-        Me.Lanlafen_loantypesDataGridView.EndEdit()
-        Me.Lanlafen_loantypesBindingSource.EndEdit()
-        Me.TableAdapterManager.UpdateAll(Me.SetupLoanTypesNewDataSet)
+        Try
+            Me.Lanlafen_loantypesDataGridView.EndEdit()
+            Me.Lanlafen_loantypesBindingSource.EndEdit()
+            Me.TableAdapterManager.UpdateAll(Me.SetupLoanTypesNewDataSet)
+        Catch ex As Exception
+            MsgBox("Records could not be saved: " & ex.Message, MsgBoxStyle.Exclamation)
+            Exit Sub
+        End Try
         ' Only reached if UpdateAll did not throw.
         MsgBox("Records saved successfully!", MsgBoxStyle.Information)
     End Sub

@@ -11,9 +11,14 @@ Public Class IDTitleForm
         ' Validate and EndEdit push a cell still being edited into its row first, so UpdateAll
         ' writes it too.
         Me.Validate()
-        Me.Lanlafen_id_titleDataGridView.EndEdit()
-        Me.Lanlafen_id_titleBindingSource.EndEdit()
-        Me.TableAdapterManager.UpdateAll(Me.Lanlafen_id_titleDataSet)
+        Try
+            Me.Lanlafen_id_titleDataGridView.EndEdit()
+            Me.Lanlafen_id_titleBindingSource.EndEdit()
+            Me.TableAdapterManager.UpdateAll(Me.Lanlafen_id_titleDataSet)
+        Catch ex As Exception
+            MsgBox("Records could not be saved: " & ex.Message, MsgBoxStyle.Exclamation)
+            Exit Sub
+        End Try
 
         ' refresh values
         Lanlafen_id_titleTableAdapter.Fill(Lanlafen_id_titleDataSet.lanlafen_id_title)
