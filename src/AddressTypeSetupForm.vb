@@ -25,6 +25,7 @@ Public Class AddressTypeSetupForm
         If Lanlafen_id_addresstypeBindingSource.List.Count > 0 Then
             ' If the list was empty before saving, Row and Column stay 0, which selects the first
             ' cell.
+            If Row >= Lanlafen_id_addresstypeDataGridView.RowCount Then Row = Lanlafen_id_addresstypeDataGridView.RowCount - 1
             Lanlafen_id_addresstypeDataGridView.CurrentCell = Lanlafen_id_addresstypeDataGridView(Column, Row)
             Lanlafen_id_addresstypeDataGridView.FirstDisplayedCell = Lanlafen_id_addresstypeDataGridView.CurrentCell
         End If

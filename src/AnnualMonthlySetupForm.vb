@@ -31,6 +31,7 @@ Public Class AnnualMonthlySetupForm
 
         If Lanlafen_id_annualmonthlyBindingSource.List.Count > 0 Then
             ' The grid indexer takes the column first, then the row.
+            If iRow >= Lanlafen_id_annualmonthlyDataGridView.RowCount Then iRow = Lanlafen_id_annualmonthlyDataGridView.RowCount - 1
             Lanlafen_id_annualmonthlyDataGridView.CurrentCell = Lanlafen_id_annualmonthlyDataGridView(iCol, iRow)
             Lanlafen_id_annualmonthlyDataGridView.FirstDisplayedCell = Lanlafen_id_annualmonthlyDataGridView.CurrentCell
         End If

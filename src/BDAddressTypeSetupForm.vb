@@ -30,6 +30,7 @@ Public Class BDAddressTypeSetupForm
         Application.DoEvents()
 
         If Lanlafen_bd_addresstypeBindingSource.List.Count > 0 Then
+            If Idx >= Lanlafen_bd_addresstypeDataGridView.RowCount Then Idx = Lanlafen_bd_addresstypeDataGridView.RowCount - 1
             Lanlafen_bd_addresstypeDataGridView.CurrentCell = Lanlafen_bd_addresstypeDataGridView(Col, Idx)
             Lanlafen_bd_addresstypeDataGridView.FirstDisplayedCell = Lanlafen_bd_addresstypeDataGridView.CurrentCell
         End If

@@ -29,6 +29,7 @@ Public Class BDFirmSizeSetupForm
         If Lanlafen_bd_firmsizeBindingSource.List.Count > 0 Then
             ' The reload moves the current cell, so the remembered cell is selected again and
             ' scrolled into view.
+            If rowIndex >= Lanlafen_bd_firmsizeDataGridView.RowCount Then rowIndex = Lanlafen_bd_firmsizeDataGridView.RowCount - 1
             Lanlafen_bd_firmsizeDataGridView.CurrentCell = Lanlafen_bd_firmsizeDataGridView.Item(columnIndex, rowIndex)
             Lanlafen_bd_firmsizeDataGridView.FirstDisplayedCell = Lanlafen_bd_firmsizeDataGridView.CurrentCell
         End If

@@ -39,6 +39,7 @@ Public Class BDYesNoSetupForm
         If Lanlafen_bd_yesnoBindingSource.List.Count > 0 Then
             ' Row and column are plain positions, not keys, so this selects whatever row sits at
             ' that index after the reload.
+            If rowIndex >= Me.Lanlafen_bd_yesnoDataGridView.RowCount Then rowIndex = Me.Lanlafen_bd_yesnoDataGridView.RowCount - 1
             Me.Lanlafen_bd_yesnoDataGridView.CurrentCell = Me.Lanlafen_bd_yesnoDataGridView.Item(colIndex, rowIndex)
             Me.Lanlafen_bd_yesnoDataGridView.FirstDisplayedCell = Me.Lanlafen_bd_yesnoDataGridView.CurrentCell
         End If

@@ -25,6 +25,7 @@ Public Class BranchCodesForm
         Me.Lanlafen_branch_codesDataGridView.Refresh()
         Application.DoEvents()
         If Lanlafen_branch_codesBindingSource.List.Count > 0 Then
+            If rowIndex >= Me.Lanlafen_branch_codesDataGridView.RowCount Then rowIndex = Me.Lanlafen_branch_codesDataGridView.RowCount - 1
             Me.Lanlafen_branch_codesDataGridView.CurrentCell = Me.Lanlafen_branch_codesDataGridView.Item(colIndex, rowIndex)
             Me.Lanlafen_branch_codesDataGridView.FirstDisplayedCell = Me.Lanlafen_branch_codesDataGridView.CurrentCell
         End If

@@ -28,6 +28,7 @@ Public Class CCContractStatusSetupForm
         Lanlafen_cc_contractstatusDataGridView.Refresh()
         Application.DoEvents()
         If Lanlafen_cc_contractstatusBindingSource.List.Count > 0 Then
+            If row >= Lanlafen_cc_contractstatusDataGridView.RowCount Then row = Lanlafen_cc_contractstatusDataGridView.RowCount - 1
             Lanlafen_cc_contractstatusDataGridView.CurrentCell = Lanlafen_cc_contractstatusDataGridView(col, row)
             Lanlafen_cc_contractstatusDataGridView.FirstDisplayedCell = Lanlafen_cc_contractstatusDataGridView.CurrentCell
         End If

@@ -34,6 +34,7 @@ Public Class CCContractTypeSetupForm
         Application.DoEvents()
         If (Me.Lanlafen_cc_contracttypeBindingSource.List.Count > 0) Then
             ' Set the current cell to the original row/column indexes 
+            If iRow >= Me.Lanlafen_cc_contracttypeDataGridView.RowCount Then iRow = Me.Lanlafen_cc_contracttypeDataGridView.RowCount - 1
             Me.Lanlafen_cc_contracttypeDataGridView.CurrentCell = Me.Lanlafen_cc_contracttypeDataGridView(iCol, iRow)
             ' The following line of code will set the first displayed cell 
             ' as the current cell. This isn't mandatory.

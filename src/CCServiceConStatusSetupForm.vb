@@ -30,6 +30,7 @@ Public Class CCServiceConStatusSetupForm
         If (Lanlafen_cc_svc_contractstatusBindingSource.List.Count > 0) Then
             ' The cell is restored by row and column index, not by record key, so after the reload
             ' it lands on whatever row now sits at that index.
+            If curr_row >= Me.Lanlafen_cc_svc_contractstatusDataGridView.RowCount Then curr_row = Me.Lanlafen_cc_svc_contractstatusDataGridView.RowCount - 1
             Me.Lanlafen_cc_svc_contractstatusDataGridView.CurrentCell = Me.Lanlafen_cc_svc_contractstatusDataGridView(curr_col, curr_row)
             Me.Lanlafen_cc_svc_contractstatusDataGridView.FirstDisplayedCell = Me.Lanlafen_cc_svc_contractstatusDataGridView.CurrentCell
         End If

@@ -29,6 +29,7 @@ Public Class CIContractPhaseSetupForm
         Me.Lanlafen_ci_contractphaseDataGridView.Refresh()
         Application.DoEvents()
         If Lanlafen_ci_contractphaseBindingSource.List.Count > 0 Then
+            If row >= Me.Lanlafen_ci_contractphaseDataGridView.RowCount Then row = Me.Lanlafen_ci_contractphaseDataGridView.RowCount - 1
             Me.Lanlafen_ci_contractphaseDataGridView.CurrentCell = Me.Lanlafen_ci_contractphaseDataGridView.Item(col, row)
             Me.Lanlafen_ci_contractphaseDataGridView.FirstDisplayedCell = Me.Lanlafen_ci_contractphaseDataGridView.CurrentCell
         End If

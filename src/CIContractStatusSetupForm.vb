@@ -32,6 +32,7 @@ Public Class CIContractStatusSetupForm
         If Lanlafen_ci_contractstatusBindingSource.List.Count > 0 Then
             ' The position comes back by row and column index, not by record, so a reordered
             ' reload selects whatever row now sits there.
+            If intSavedRowIndex >= Lanlafen_ci_contractstatusDataGridView.RowCount Then intSavedRowIndex = Lanlafen_ci_contractstatusDataGridView.RowCount - 1
             Lanlafen_ci_contractstatusDataGridView.CurrentCell = Lanlafen_ci_contractstatusDataGridView(intSavedColumnIndex, intSavedRowIndex)
             Lanlafen_ci_contractstatusDataGridView.FirstDisplayedCell = Lanlafen_ci_contractstatusDataGridView.CurrentCell
         End If

@@ -30,6 +30,7 @@ Public Class CIGoodsTypeSetupForm
         Me.Lanlafen_ci_goodtypeDataGridView.Refresh()
         Application.DoEvents()
         If Lanlafen_ci_goodtypeBindingSource.List.Count > 0 Then
+            If CurrentRow >= Lanlafen_ci_goodtypeDataGridView.RowCount Then CurrentRow = Lanlafen_ci_goodtypeDataGridView.RowCount - 1
             Lanlafen_ci_goodtypeDataGridView.CurrentCell = Lanlafen_ci_goodtypeDataGridView.Item(CurrentColumn, CurrentRow)
             Lanlafen_ci_goodtypeDataGridView.FirstDisplayedCell = Lanlafen_ci_goodtypeDataGridView.CurrentCell
         End If

@@ -27,6 +27,7 @@ Public Class CIOverdueDaysSetupForm
 
         If Me.Lanlafen_ci_overduedaysBindingSource.List.Count > 0 Then
             ' Restored by index, so this is the same position, not necessarily the same record.
+            If row >= Me.Lanlafen_ci_overduedaysDataGridView.RowCount Then row = Me.Lanlafen_ci_overduedaysDataGridView.RowCount - 1
             Me.Lanlafen_ci_overduedaysDataGridView.CurrentCell = Me.Lanlafen_ci_overduedaysDataGridView(col, row)
             Me.Lanlafen_ci_overduedaysDataGridView.FirstDisplayedCell = Me.Lanlafen_ci_overduedaysDataGridView.CurrentCell
         End If

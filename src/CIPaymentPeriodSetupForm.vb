@@ -37,6 +37,7 @@ Public Class CIPaymentPeriodSetupForm
         If Me.Lanlafen_ci_paymentperiodicityBindingSource.List.Count > 0 Then
 
             ' The cell is restored by row and column index, not by record.
+            If _intCurrentrow >= Me.Lanlafen_ci_paymentperiodicityDataGridView.RowCount Then _intCurrentrow = Me.Lanlafen_ci_paymentperiodicityDataGridView.RowCount - 1
             Me.Lanlafen_ci_paymentperiodicityDataGridView.CurrentCell = Me.Lanlafen_ci_paymentperiodicityDataGridView(_intCurrentcol, _intCurrentrow)
             Me.Lanlafen_ci_paymentperiodicityDataGridView.FirstDisplayedCell = Me.Lanlafen_ci_paymentperiodicityDataGridView.CurrentCell
         End If

@@ -27,6 +27,7 @@ Public Class CIReorgCreditSetupForm
         If (Lanlafen_ci_reorgcreditBindingSource.List.Count > 0) Then 'ok restore
             ' Restores by grid position, not by record: after the refill the same row and column
             ' index is selected, whichever record now sits there.
+            If rowIndex >= Lanlafen_ci_reorgcreditDataGridView.RowCount Then rowIndex = Lanlafen_ci_reorgcreditDataGridView.RowCount - 1
             Lanlafen_ci_reorgcreditDataGridView.CurrentCell = Lanlafen_ci_reorgcreditDataGridView(colIndex, rowIndex)
             Lanlafen_ci_reorgcreditDataGridView.FirstDisplayedCell = Lanlafen_ci_reorgcreditDataGridView.CurrentCell
         End If

@@ -33,6 +33,7 @@ Public Class CIRoleSetupForm
         Application.DoEvents()
 
         If Lanlafen_ci_roleBindingSource.List.Count > 0 Then
+            If rowindex >= Lanlafen_ci_roleDataGridView.RowCount Then rowindex = Lanlafen_ci_roleDataGridView.RowCount - 1
             Lanlafen_ci_roleDataGridView.CurrentCell = Lanlafen_ci_roleDataGridView.Item(colIndex, rowindex)
             Lanlafen_ci_roleDataGridView.FirstDisplayedCell = Lanlafen_ci_roleDataGridView.CurrentCell
         End If

@@ -25,6 +25,7 @@ Public Class CITransTypeSetupForm
         Application.DoEvents()
         ' If the list was empty before saving, both indexes stay 0 and the first cell is selected.
         If Lanlafen_ci_transactiontypeBindingSource.List.Count > 0 Then
+            If rowIndex >= Lanlafen_ci_transactiontypeDataGridView.RowCount Then rowIndex = Lanlafen_ci_transactiontypeDataGridView.RowCount - 1
             Lanlafen_ci_transactiontypeDataGridView.CurrentCell = Lanlafen_ci_transactiontypeDataGridView(colIndex, rowIndex)
             Lanlafen_ci_transactiontypeDataGridView.FirstDisplayedCell = Lanlafen_ci_transactiontypeDataGridView.CurrentCell
         End If

@@ -29,6 +29,7 @@ Public Class CNContractStatusSetupForm
         If Lanlafen_cn_contractstatusBindingSource.List.Count > 0 Then
             ' The grid indexer takes the column first, then the row. If the list was empty before
             ' saving, both indexes stay 0, so the first cell is selected.
+            If rowIndex >= Lanlafen_cn_contractstatusDataGridView.RowCount Then rowIndex = Lanlafen_cn_contractstatusDataGridView.RowCount - 1
             Lanlafen_cn_contractstatusDataGridView.CurrentCell = Lanlafen_cn_contractstatusDataGridView(colIndex, rowIndex)
             Lanlafen_cn_contractstatusDataGridView.FirstDisplayedCell = Lanlafen_cn_contractstatusDataGridView.CurrentCell
         End If

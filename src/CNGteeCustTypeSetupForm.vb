@@ -30,6 +30,7 @@ Public Class CNGteeCustTypeSetupForm
 
         If Lanlafen_cn_guaranteecustomertypeBindingSource.List.Count > 0 Then
             ' This restores the same row and column index, not the same record.
+            If ri >= Me.Lanlafen_cn_guaranteecustomertypeDataGridView.RowCount Then ri = Me.Lanlafen_cn_guaranteecustomertypeDataGridView.RowCount - 1
             Me.Lanlafen_cn_guaranteecustomertypeDataGridView.CurrentCell = Lanlafen_cn_guaranteecustomertypeDataGridView(ci, ri)
             Me.Lanlafen_cn_guaranteecustomertypeDataGridView.FirstDisplayedCell = Me.Lanlafen_cn_guaranteecustomertypeDataGridView.CurrentCell
         End If

@@ -30,6 +30,7 @@ Public Class CNGuaranteesSetupForm
         Application.DoEvents()
         'Restore the current cell after reloading the data
         If Lanlafen_cn_guaranteesBindingSource.List.Count > 0 Then
+            If r >= Lanlafen_cn_guaranteesDataGridView.RowCount Then r = Lanlafen_cn_guaranteesDataGridView.RowCount - 1
             Lanlafen_cn_guaranteesDataGridView.CurrentCell = Lanlafen_cn_guaranteesDataGridView(c, r)
             Lanlafen_cn_guaranteesDataGridView.FirstDisplayedCell = Lanlafen_cn_guaranteesDataGridView.CurrentCell
         End If

@@ -32,6 +32,7 @@ Public Class CivilStatusSetupForm
         If Lanlafen_id_civilstatusBindingSource.List.Count > 0 Then
             ' Restores by index, not by key, so it lands on whatever row now sits at that
             ' position.
+            If selected_row >= Lanlafen_id_civilstatusDataGridView.RowCount Then selected_row = Lanlafen_id_civilstatusDataGridView.RowCount - 1
             Lanlafen_id_civilstatusDataGridView.CurrentCell = Lanlafen_id_civilstatusDataGridView(selected_col, selected_row)
             Lanlafen_id_civilstatusDataGridView.FirstDisplayedCell = Lanlafen_id_civilstatusDataGridView.CurrentCell
         End If

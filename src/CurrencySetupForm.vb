@@ -23,6 +23,7 @@ Public Class CurrencySetupForm
         Lanlafen_id_currencyDataGridView.Refresh()
         Application.DoEvents()
         If Lanlafen_id_currencyBindingSource.List.Count > 0 Then 'make sure that our DataGridView is not empty
+            If ri >= Lanlafen_id_currencyDataGridView.RowCount Then ri = Lanlafen_id_currencyDataGridView.RowCount - 1
             Lanlafen_id_currencyDataGridView.CurrentCell = Lanlafen_id_currencyDataGridView.Item(ci, ri)
             Lanlafen_id_currencyDataGridView.FirstDisplayedCell = Lanlafen_id_currencyDataGridView.CurrentCell
         End If

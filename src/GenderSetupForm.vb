@@ -28,6 +28,7 @@ Public Class GenderSetupForm
         Application.DoEvents()
         If Me.Lanlafen_id_genderBindingSource.List.Count > 0 Then
             ' Restores by grid position, not by record.
+            If index_row >= Me.Lanlafen_id_genderDataGridView.RowCount Then index_row = Me.Lanlafen_id_genderDataGridView.RowCount - 1
             Me.Lanlafen_id_genderDataGridView.CurrentCell = Me.Lanlafen_id_genderDataGridView(index_col, index_row)
             Me.Lanlafen_id_genderDataGridView.FirstDisplayedCell = Me.Lanlafen_id_genderDataGridView.CurrentCell
         End If

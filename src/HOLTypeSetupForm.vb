@@ -27,6 +27,7 @@ Public Class HOLTypeSetupForm
         Me.Lanlafen_id_holtypeDataGridView.Refresh()
         Application.DoEvents()
         If Lanlafen_id_holtypeBindingSource.List.Count > 0 Then
+            If RowInd >= Me.Lanlafen_id_holtypeDataGridView.RowCount Then RowInd = Me.Lanlafen_id_holtypeDataGridView.RowCount - 1
             Me.Lanlafen_id_holtypeDataGridView.CurrentCell = Lanlafen_id_holtypeDataGridView(ColInd, RowInd)
             Me.Lanlafen_id_holtypeDataGridView.FirstDisplayedCell = Lanlafen_id_holtypeDataGridView.CurrentCell
         End If

@@ -24,6 +24,7 @@ Public Class IDCardTypeSetupForm
         Application.DoEvents()
         If Lanlafen_id_idtypeBindingSource.List.Count > 0 Then
             ' The selection is restored by row and column index, not by key.
+            If irow >= Lanlafen_id_idtypeDataGridView.RowCount Then irow = Lanlafen_id_idtypeDataGridView.RowCount - 1
             Lanlafen_id_idtypeDataGridView.CurrentCell = Lanlafen_id_idtypeDataGridView(icol, irow)
             Lanlafen_id_idtypeDataGridView.FirstDisplayedCell = Lanlafen_id_idtypeDataGridView.CurrentCell
         End If

@@ -30,6 +30,7 @@ Public Class IDContactTypeSetupForm
         ' position, so the cell remembered before saving is selected again.
         If Lanlafen_id_contacttypeBindingSource.List.Count > 0 Then
             ' reselect the previous cell (can't select the entire row in the data grid since we need to allow editing)
+            If row >= Lanlafen_id_contacttypeDataGridView.RowCount Then row = Lanlafen_id_contacttypeDataGridView.RowCount - 1
             Lanlafen_id_contacttypeDataGridView.CurrentCell = Lanlafen_id_contacttypeDataGridView(col, row)
             ' Scroll so the restored cell is shown first.
             Lanlafen_id_contacttypeDataGridView.FirstDisplayedCell = Lanlafen_id_contacttypeDataGridView.CurrentCell

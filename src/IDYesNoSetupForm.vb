@@ -31,6 +31,7 @@ Public Class IDYesNoSetupForm
         If Lanlafen_id_yesnoBindingSource.List.Count > 0 Then
             ' The grid indexer takes column first, then row. Fill emptied the table first because
             ' ClearBeforeFill is set, so the position saved before the save is used here.
+            If r >= Me.Lanlafen_id_yesnoDataGridView.RowCount Then r = Me.Lanlafen_id_yesnoDataGridView.RowCount - 1
             Me.Lanlafen_id_yesnoDataGridView.CurrentCell = Lanlafen_id_yesnoDataGridView(c, r)
             Me.Lanlafen_id_yesnoDataGridView.FirstDisplayedCell = Lanlafen_id_yesnoDataGridView.CurrentCell
         End If

@@ -30,6 +30,7 @@ Public Class IdenTypeSetupForm
         If (Lanlafen_id_identtypeBindingSource.List.Count > 0) Then
             ' The grid position is restored by row and column index, not by key, so after the
             ' reload it points at whatever record now sits there.
+            If row >= Me.Lanlafen_id_identtypeDataGridView.RowCount Then row = Me.Lanlafen_id_identtypeDataGridView.RowCount - 1
             Me.Lanlafen_id_identtypeDataGridView.CurrentCell = Me.Lanlafen_id_identtypeDataGridView(col, row)
             Me.Lanlafen_id_identtypeDataGridView.FirstDisplayedCell = Me.Lanlafen_id_identtypeDataGridView.CurrentCell
         End If

@@ -27,6 +27,7 @@ Public Class NEEventStatusSetupForm
         If Lanlafen_ne_eventstatusBindingSource.List.Count > 0 Then
             ' The cell is restored by row and column position, not by key, so it lands on
             ' whichever row the reload puts at that index.
+            If rwIdx >= Lanlafen_ne_eventstatusDataGridView.RowCount Then rwIdx = Lanlafen_ne_eventstatusDataGridView.RowCount - 1
             Lanlafen_ne_eventstatusDataGridView.CurrentCell = Lanlafen_ne_eventstatusDataGridView(colIdx, rwIdx)
             Lanlafen_ne_eventstatusDataGridView.FirstDisplayedCell = Lanlafen_ne_eventstatusDataGridView.CurrentCell
         End If

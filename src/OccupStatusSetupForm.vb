@@ -34,6 +34,7 @@ Public Class OccupStatusSetupForm
         ' Responds to MDI Forms re-render in Windows 7 - Aero 
         System.Windows.Forms.Application.DoEvents()
         If Lanlafen_id_occupstatusBindingSource.List.Count > 0 Then
+            If selected_row >= Me.Lanlafen_id_occupstatusDataGridView.RowCount Then selected_row = Me.Lanlafen_id_occupstatusDataGridView.RowCount - 1
             Me.Lanlafen_id_occupstatusDataGridView.CurrentCell = Lanlafen_id_occupstatusDataGridView(selected_column, selected_row)
             Me.Lanlafen_id_occupstatusDataGridView.FirstDisplayedCell = Me.Lanlafen_id_occupstatusDataGridView.CurrentCell
         End If

@@ -25,6 +25,7 @@ Public Class IDTitleForm
         Lanlafen_id_titleDataGridView.Refresh()
         Application.DoEvents()
         If Lanlafen_id_titleBindingSource.List.Count > 0 Then
+            If current_row_idx >= Lanlafen_id_titleDataGridView.RowCount Then current_row_idx = Lanlafen_id_titleDataGridView.RowCount - 1
             Lanlafen_id_titleDataGridView.CurrentCell = Lanlafen_id_titleDataGridView.Item(current_col_idx, current_row_idx)
             Lanlafen_id_titleDataGridView.FirstDisplayedCell = Lanlafen_id_titleDataGridView.CurrentCell
         End If
