@@ -10,7 +10,7 @@ Public Class AddressTypeSetupForm
         End If
         ' Validate and EndEdit first commit the cell still being edited to the DataSet, so
         ' UpdateAll sends it too.
-        Me.Validate()
+        If Not Me.Validate() Then Exit Sub
         Try
             Me.Lanlafen_id_addresstypeDataGridView.EndEdit()
             Lanlafen_id_addresstypeBindingSource.EndEdit()
@@ -52,6 +52,7 @@ Public Class AddressTypeSetupForm
     ''' </summary>
     Private Sub Lanlafen_id_addresstypeDataGridView_DataError(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles Lanlafen_id_addresstypeDataGridView.DataError
             e.Cancel = True
+            MsgBox(e.Exception.Message, MsgBoxStyle.Exclamation)
     End Sub
 
     Private Sub BindingNavigatorAddNewItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BindingNavigatorAddNewItem.Click

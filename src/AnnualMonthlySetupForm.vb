@@ -14,7 +14,7 @@ Public Class AnnualMonthlySetupForm
 
         ' Validate commits the cell being edited and EndEdit pushes the current row into the
         ' table, so UpdateAll also saves the last change.
-        Me.Validate()
+        If Not Me.Validate() Then Exit Sub
         Try
             Me.Lanlafen_id_annualmonthlyDataGridView.EndEdit()
             Me.Lanlafen_id_annualmonthlyBindingSource.EndEdit()
@@ -67,5 +67,6 @@ Public Class AnnualMonthlySetupForm
         ' Cancelling keeps the grid from showing its default error dialog for a value the column
         ' cannot take.
         e.Cancel = True
+        MsgBox(e.Exception.Message, MsgBoxStyle.Exclamation)
     End Sub
 End Class

@@ -13,7 +13,7 @@ Public Class BDAddressTypeSetupForm
 
         ' Validate and EndEdit push any pending cell or row edit into the dataset, so UpdateAll
         ' also sends it.
-        Me.Validate()
+        If Not Me.Validate() Then Exit Sub
         Try
             Me.Lanlafen_bd_addresstypeDataGridView.EndEdit()
             Me.Lanlafen_bd_addresstypeBindingSource.EndEdit()
@@ -55,6 +55,7 @@ Public Class BDAddressTypeSetupForm
         ' Handling this event replaces the grid's default error dialog for values the bound column
         ' rejects.
         e.Cancel = True
+        MsgBox(e.Exception.Message, MsgBoxStyle.Exclamation)
     End Sub
 
     Private Sub BDAddressTypeSetupForm_Shown(sender As Object, e As EventArgs) Handles Me.Shown

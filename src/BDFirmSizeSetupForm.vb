@@ -10,7 +10,7 @@ Public Class BDFirmSizeSetupForm
             columnIndex = Lanlafen_bd_firmsizeDataGridView.CurrentCell.ColumnIndex
         End If
 
-        Me.Validate()
+        If Not Me.Validate() Then Exit Sub
         Try
             Me.Lanlafen_bd_firmsizeDataGridView.EndEdit()
             Me.Lanlafen_bd_firmsizeBindingSource.EndEdit()
@@ -50,6 +50,7 @@ Public Class BDFirmSizeSetupForm
     Private Sub Lanlafen_bd_firmsizeDataGridView_DataError(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles Lanlafen_bd_firmsizeDataGridView.DataError
         ' Handling this event keeps the grid from showing its default error dialog.
         e.Cancel = True
+        MsgBox(e.Exception.Message, MsgBoxStyle.Exclamation)
     End Sub
 
     Private Sub CloseToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloseToolStripButton.Click

@@ -10,7 +10,7 @@ Public Class BDLegalSetupForm
             row = Lanlafen_bd_legalformDataGridView.CurrentCell.RowIndex
             col = Lanlafen_bd_legalformDataGridView.CurrentCell.ColumnIndex
         End If
-        Me.Validate()
+        If Not Me.Validate() Then Exit Sub
         Try
             Me.Lanlafen_bd_legalformDataGridView.EndEdit()
             ' EndEdit pushes the pending row edit into the DataTable so UpdateAll includes it.

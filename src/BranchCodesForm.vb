@@ -11,7 +11,7 @@ Public Class BranchCodesForm
             colIndex = Me.Lanlafen_branch_codesDataGridView.CurrentCell.ColumnIndex
         End If
         ' Validate and EndEdit commit any cell or row still being edited, so UpdateAll sees it.
-        Me.Validate()
+        If Not Me.Validate() Then Exit Sub
         Try
             Me.Lanlafen_branch_codesDataGridView.EndEdit()
             Me.Lanlafen_branch_codesBindingSource.EndEdit()
@@ -53,6 +53,7 @@ Public Class BranchCodesForm
         ' Handling this event stops the grid's default error dialog, and cancelling keeps the
         ' value that failed from being committed.
         e.Cancel = True
+        MsgBox(e.Exception.Message, MsgBoxStyle.Exclamation)
     End Sub
 
     Private Sub BindingNavigatorAddNewItem_Click(sender As Object, e As EventArgs) Handles BindingNavigatorAddNewItem.Click

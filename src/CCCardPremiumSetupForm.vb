@@ -11,7 +11,7 @@ Public Class CCCardPremiumSetupForm
         End If
         ' Validate and EndEdit commit the cell being edited into the DataTable; without them
         ' UpdateAll would skip the last typed value.
-        Me.Validate()
+        If Not Me.Validate() Then Exit Sub
         Try
             Me.Lanlafen_cc_cardpremiumDataGridView.EndEdit()
             Me.Lanlafen_cc_cardpremiumBindingSource.EndEdit()
@@ -64,5 +64,6 @@ Public Class CCCardPremiumSetupForm
         ' Cancelling suppresses the grid's default error dialog, so bad input is never reported to
         ' the user.
         e.Cancel = True
+        MsgBox(e.Exception.Message, MsgBoxStyle.Exclamation)
     End Sub
 End Class

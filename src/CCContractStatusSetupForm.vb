@@ -14,7 +14,7 @@ Public Class CCContractStatusSetupForm
         End If
         ' Validate pushes the cell being edited into its row, and EndEdit commits that row, so
         ' UpdateAll sees the change.
-        Validate()
+        If Not Validate() Then Exit Sub
         Try
             Me.Lanlafen_cc_contractstatusDataGridView.EndEdit()
             Me.Lanlafen_cc_contractstatusBindingSource.EndEdit()
@@ -60,6 +60,7 @@ Public Class CCContractStatusSetupForm
     Private Sub Lanlafen_cc_contractstatusDataGridView_DataError(sender As Object, e As DataGridViewDataErrorEventArgs) Handles Lanlafen_cc_contractstatusDataGridView.DataError
         ' Handling this event keeps the grid from showing its default error dialog.
         e.Cancel = True
+        MsgBox(e.Exception.Message, MsgBoxStyle.Exclamation)
     End Sub
 
     Private Sub BindingNavigatorAddNewItem_Click(sender As Object, e As EventArgs) Handles BindingNavigatorAddNewItem.Click

@@ -17,7 +17,7 @@ Public Class CCContractTypeSetupForm
 
         ' Validate and EndEdit must come before UpdateAll, or the cell still being edited is not
         ' saved.
-        Me.Validate()
+        If Not Me.Validate() Then Exit Sub
         Try
             Me.Lanlafen_cc_contracttypeDataGridView.EndEdit()
             Me.Lanlafen_cc_contracttypeBindingSource.EndEdit()
@@ -75,5 +75,6 @@ Public Class CCContractTypeSetupForm
     ''' </summary>
     Private Sub Lanlafen_cc_contracttypeDataGridView_DataError(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles Lanlafen_cc_contracttypeDataGridView.DataError
         e.Cancel = True
+        MsgBox(e.Exception.Message, MsgBoxStyle.Exclamation)
     End Sub
 End Class

@@ -13,7 +13,7 @@ Public Class CCServiceConStatusSetupForm
 
         ' Validate commits the cell being edited and EndEdit pushes the pending row into the
         ' table; without both, UpdateAll misses the latest edits.
-        Me.Validate()
+        If Not Me.Validate() Then Exit Sub
         Try
             Me.Lanlafen_cc_svc_contractstatusDataGridView.EndEdit()
             Me.Lanlafen_cc_svc_contractstatusBindingSource.EndEdit()
@@ -48,6 +48,7 @@ Public Class CCServiceConStatusSetupForm
 
     Private Sub Lanlafen_cc_svc_contractstatusDataGridView_DataError(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles Lanlafen_cc_svc_contractstatusDataGridView.DataError
         e.Cancel = True
+        MsgBox(e.Exception.Message, MsgBoxStyle.Exclamation)
     End Sub
 
     Private Sub CCServiceConStatusSetupForm_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown

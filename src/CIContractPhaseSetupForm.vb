@@ -15,7 +15,7 @@ Public Class CIContractPhaseSetupForm
             col = Lanlafen_ci_contractphaseDataGridView.CurrentCell.ColumnIndex
         End If
         ' Validate and EndEdit commit the cell still being edited, or UpdateAll would miss it.
-        Me.Validate()
+        If Not Me.Validate() Then Exit Sub
         Try
             Me.Lanlafen_ci_contractphaseDataGridView.EndEdit()
             Me.Lanlafen_ci_contractphaseBindingSource.EndEdit()

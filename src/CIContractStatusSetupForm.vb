@@ -13,7 +13,7 @@ Public Class CIContractStatusSetupForm
 
         ' Validate and EndEdit push any cell still being edited into the DataSet, so UpdateAll
         ' also writes it.
-        Me.Validate()
+        If Not Me.Validate() Then Exit Sub
         Try
             Me.Lanlafen_ci_contractstatusDataGridView.EndEdit()
             Me.Lanlafen_ci_contractstatusBindingSource.EndEdit()
@@ -69,6 +69,7 @@ Public Class CIContractStatusSetupForm
     Private Sub Lanlafen_ci_contractstatusDataGridView_DataError(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles Lanlafen_ci_contractstatusDataGridView.DataError
         ' Handling this event keeps the grid from showing its default error dialog.
         e.Cancel = True
+        MsgBox(e.Exception.Message, MsgBoxStyle.Exclamation)
     End Sub
 
     Private Sub BindingNavigatorAddNewItem_Click(sender As System.Object, e As System.EventArgs) Handles BindingNavigatorAddNewItem.Click

@@ -14,7 +14,7 @@ Public Class CIGoodsTypeSetupForm
 
         ' Validate commits the grid's pending cell edit and EndEdit commits the row to the table,
         ' in that order. Otherwise UpdateAll misses the last typed change.
-        Me.Validate()
+        If Not Me.Validate() Then Exit Sub
         Try
             Me.Lanlafen_ci_goodtypeDataGridView.EndEdit()
             Me.Lanlafen_ci_goodtypeBindingSource.EndEdit()
@@ -69,5 +69,6 @@ Public Class CIGoodsTypeSetupForm
         ' Handling this event stops the grid's default error dialog from appearing for a bad cell
         ' value.
         e.Cancel = True
+        MsgBox(e.Exception.Message, MsgBoxStyle.Exclamation)
     End Sub
 End Class

@@ -11,7 +11,7 @@ Public Class CIInstConTypeSetupForm
             i = Lanlafen_ci_installmentcontracttypeDataGridView.CurrentCell.ColumnIndex
         End If
         ' Commit any cell still being edited so UpdateAll sees it.
-        Me.Validate()
+        If Not Me.Validate() Then Exit Sub
         Try
             Me.Lanlafen_ci_installmentcontracttypeDataGridView.EndEdit()
             Me.Lanlafen_ci_installmentcontracttypeBindingSource.EndEdit()
@@ -66,6 +66,7 @@ Public Class CIInstConTypeSetupForm
     Private Sub Lanlafen_ci_installmentcontracttypeDataGridView_DataError(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles Lanlafen_ci_installmentcontracttypeDataGridView.DataError
         ' Handling this event stops the grid's default error dialog.
         e.Cancel = True
+        MsgBox(e.Exception.Message, MsgBoxStyle.Exclamation)
     End Sub
 
 

@@ -15,7 +15,7 @@ Public Class CIInstallmentTypeSetupForm
 
         ' Validate and EndEdit push the cell still being edited into the DataSet, or UpdateAll
         ' would miss the last typed value.
-        Me.Validate()
+        If Not Me.Validate() Then Exit Sub
         Try
             Me.Lanlafen_ci_installmenttypeDataGridView.EndEdit()
             Me.Lanlafen_ci_installmenttypeBindingSource.EndEdit()

@@ -15,7 +15,7 @@ Public Class CINewUsedSetupForm
 
         ' Validate and EndEdit push any cell still being edited into its row, so UpdateAll sends
         ' that edit too instead of leaving it behind.
-        Me.Validate()
+        If Not Me.Validate() Then Exit Sub
         Try
             Me.Lanlafen_ci_newusedDataGridView.EndEdit()
             Me.Lanlafen_ci_newusedBindingSource.EndEdit()
@@ -64,6 +64,7 @@ Public Class CINewUsedSetupForm
         ' Handling this event stops the grid from showing its default error dialog for bad cell
         ' values.
         e.Cancel = True
+        MsgBox(e.Exception.Message, MsgBoxStyle.Exclamation)
     End Sub
 
     Private Sub BindingNavigatorAddNewItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BindingNavigatorAddNewItem.Click

@@ -11,7 +11,7 @@ Public Class CIOverdueDaysSetupForm
 
         ' Validate and EndEdit commit the cell still being edited; without them UpdateAll would
         ' miss it.
-        Me.Validate()
+        If Not Me.Validate() Then Exit Sub
         Try
             Me.Lanlafen_ci_overduedaysDataGridView.EndEdit()
             Me.Lanlafen_ci_overduedaysBindingSource.EndEdit()
@@ -67,5 +67,6 @@ Public Class CIOverdueDaysSetupForm
     ''' </summary>
     Private Sub Lanlafen_ci_overduedaysDataGridView_DataError(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles Lanlafen_ci_overduedaysDataGridView.DataError
         e.Cancel = True
+        MsgBox(e.Exception.Message, MsgBoxStyle.Exclamation)
     End Sub
 End Class

@@ -62,6 +62,7 @@ Public Class CIPaymentMethodSetupForm
         ' Cancelling stops the grid's default error dialog for values that fail to convert or
         ' commit.
         e.Cancel = True
+        MsgBox(e.Exception.Message, MsgBoxStyle.Exclamation)
     End Sub
 
 End Class

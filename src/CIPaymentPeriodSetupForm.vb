@@ -18,7 +18,7 @@ Public Class CIPaymentPeriodSetupForm
 
         ' Validate and EndEdit push any cell still being edited into the dataset first; without
         ' them that last edit would not reach UpdateAll.
-        Me.Validate()
+        If Not Me.Validate() Then Exit Sub
         Try
             Me.Lanlafen_ci_paymentperiodicityDataGridView.EndEdit()
             Me.Lanlafen_ci_paymentperiodicityBindingSource.EndEdit()
@@ -79,6 +79,7 @@ Public Class CIPaymentPeriodSetupForm
         ' Handling this event replaces the grid's default error dialog for a value it cannot
         ' store, and cancelling leaves the cell for the user to correct.
         e.Cancel = True
+        MsgBox(e.Exception.Message, MsgBoxStyle.Exclamation)
     End Sub
 
     Private Sub BindingNavigatorAddNewItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BindingNavigatorAddNewItem.Click

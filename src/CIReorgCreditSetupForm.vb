@@ -9,7 +9,7 @@ Public Class CIReorgCreditSetupForm
 
         ' Validate and EndEdit push the cell and row still being edited into the dataset; without
         ' them UpdateAll would miss that edit.
-        Me.Validate()
+        If Not Me.Validate() Then Exit Sub
         Try
             Me.Lanlafen_ci_reorgcreditDataGridView.EndEdit()
             Lanlafen_ci_reorgcreditBindingSource.EndEdit()
@@ -64,6 +64,7 @@ Public Class CIReorgCreditSetupForm
         ' Handling this event stops the grid's default error dialog for values that fail to
         ' convert or commit.
         e.Cancel = True
+        MsgBox(e.Exception.Message, MsgBoxStyle.Exclamation)
     End Sub
 
 End Class

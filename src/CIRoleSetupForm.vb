@@ -17,7 +17,7 @@ Public Class CIRoleSetupForm
 
 
         ' Commit any cell still being edited, or UpdateAll would not see it.
-        Me.Validate()
+        If Not Me.Validate() Then Exit Sub
         Try
             Me.Lanlafen_ci_roleDataGridView.EndEdit()
             Me.Lanlafen_ci_roleBindingSource.EndEdit()
@@ -60,6 +60,7 @@ Public Class CIRoleSetupForm
         ' Handling this event suppresses the grid's default error dialog for values the column
         ' cannot accept.
         e.Cancel = True
+        MsgBox(e.Exception.Message, MsgBoxStyle.Exclamation)
     End Sub
 
     Private Sub CIRoleSetupForm_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Shown

@@ -11,7 +11,7 @@ Public Class CITransTypeSetupForm
         End If
         ' Commit any cell still being edited so UpdateAll sends it. Without EndEdit the pending
         ' change is not yet in the DataSet.
-        Me.Validate()
+        If Not Me.Validate() Then Exit Sub
         Try
             Me.Lanlafen_ci_transactiontypeDataGridView.EndEdit()
             Me.Lanlafen_ci_transactiontypeBindingSource.EndEdit()

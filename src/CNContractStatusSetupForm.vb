@@ -10,7 +10,7 @@ Public Class CNContractStatusSetupForm
         End If
         ' Validate commits the cell being edited and EndEdit pushes the pending row into the
         ' table; without them the last edit would not be sent.
-        Me.Validate()
+        If Not Me.Validate() Then Exit Sub
         Try
             Me.Lanlafen_cn_contractstatusDataGridView.EndEdit()
             Me.Lanlafen_cn_contractstatusBindingSource.EndEdit()
@@ -60,6 +60,7 @@ Public Class CNContractStatusSetupForm
     Private Sub Lanlafen_cn_contractstatusDataGridView_DataError(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles Lanlafen_cn_contractstatusDataGridView.DataError
         ' Cancelling suppresses the grid's default error dialog for input the column cannot store.
         e.Cancel = True
+        MsgBox(e.Exception.Message, MsgBoxStyle.Exclamation)
     End Sub
 
     Private Sub BindingNavigatorAddNewItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BindingNavigatorAddNewItem.Click

@@ -10,7 +10,7 @@ Public Class CNContractTypeSetupForm
         End If
         ' Validate and EndEdit push the cell being edited into its row, otherwise UpdateAll would
         ' not see it.
-        Me.Validate()
+        If Not Me.Validate() Then Exit Sub
         Try
             Me.Lanlafen_cn_contracttypeDataGridView.EndEdit()
             Me.Lanlafen_cn_contracttypeBindingSource.EndEdit()
@@ -65,5 +65,6 @@ Public Class CNContractTypeSetupForm
     Private Sub Lanlafen_cn_contracttypeDataGridView_DataError(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles Lanlafen_cn_contracttypeDataGridView.DataError
         ' Suppress error because we dont handle error for example of value more than 2 digit when input field max length is 2
         e.Cancel = True
+        MsgBox(e.Exception.Message, MsgBoxStyle.Exclamation)
     End Sub
 End Class

@@ -10,7 +10,7 @@ Public Class CNCreditPurposeSetupForm
         End If
         ' Validate and EndEdit push an in-progress cell edit into the DataTable, so UpdateAll sees
         ' it. Without them the last typed value would not be saved.
-        Me.Validate()
+        If Not Me.Validate() Then Exit Sub
         Try
             Me.Lanlafen_cn_creditpurposeDataGridView.EndEdit()
             Me.Lanlafen_cn_creditpurposeBindingSource.EndEdit()
@@ -61,5 +61,6 @@ Public Class CNCreditPurposeSetupForm
     Private Sub Lanlafen_cn_creditpurposeDataGridView_DataError(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles Lanlafen_cn_creditpurposeDataGridView.DataError
         ' Handling this event stops the grid from showing its default error dialog.
         e.Cancel = True
+        MsgBox(e.Exception.Message, MsgBoxStyle.Exclamation)
     End Sub
 End Class

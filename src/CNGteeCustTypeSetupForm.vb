@@ -12,7 +12,7 @@ Public Class CNGteeCustTypeSetupForm
 
         ' Validate and EndEdit push any pending cell edit into the DataSet, or UpdateAll would not
         ' see it.
-        Me.Validate()
+        If Not Me.Validate() Then Exit Sub
         Try
             Me.Lanlafen_cn_guaranteecustomertypeDataGridView.EndEdit()
             Me.Lanlafen_cn_guaranteecustomertypeBindingSource.EndEdit()
@@ -61,6 +61,7 @@ Public Class CNGteeCustTypeSetupForm
     Private Sub Lanlafen_cn_guaranteecustomertypeDataGridView_DataError(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles Lanlafen_cn_guaranteecustomertypeDataGridView.DataError
         ' Handling this event stops the grid showing its default error dialog for bad cell input.
         e.Cancel = True
+        MsgBox(e.Exception.Message, MsgBoxStyle.Exclamation)
     End Sub
 
     Private Sub CNGteeCustTypeSetupForm_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown

@@ -14,7 +14,7 @@ Public Class CNGuaranteesSetupForm
             c = Lanlafen_cn_guaranteesDataGridView.CurrentCell.ColumnIndex
         End If
         ' Validate and EndEdit push an unfinished cell edit into the row so UpdateAll sends it.
-        Me.Validate()
+        If Not Me.Validate() Then Exit Sub
         Try
             Me.Lanlafen_cn_guaranteesDataGridView.EndEdit()
             Me.Lanlafen_cn_guaranteesBindingSource.EndEdit()

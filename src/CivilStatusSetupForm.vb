@@ -16,7 +16,7 @@ Public Class CivilStatusSetupForm
         End If
         ' Validate and EndEdit push the cell still being edited into the DataSet; without them
         ' UpdateAll would miss the last edit.
-        Me.Validate()
+        If Not Me.Validate() Then Exit Sub
         Try
             Me.Lanlafen_id_civilstatusDataGridView.EndEdit()
             Me.Lanlafen_id_civilstatusBindingSource.EndEdit()
@@ -69,5 +69,6 @@ Public Class CivilStatusSetupForm
         ' Handling this event suppresses the grid's default error dialog for a value that cannot
         ' be converted.
         e.Cancel = True
+        MsgBox(e.Exception.Message, MsgBoxStyle.Exclamation)
     End Sub
 End Class

@@ -10,7 +10,7 @@ Public Class CountryForm
             currColumnPosition = Me.Lanlafen_id_countryDataGridView.CurrentCell.ColumnIndex
         End If
 
-        Me.Validate()
+        If Not Me.Validate() Then Exit Sub
         Try
             Me.Lanlafen_id_countryDataGridView.EndEdit()
             Me.Lanlafen_id_countryBindingSource.EndEdit()
@@ -63,6 +63,7 @@ Public Class CountryForm
     Private Sub Lanlafen_id_countryDataGridView_DataError(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles Lanlafen_id_countryDataGridView.DataError
         ' Handling this event stops the grid from showing its default error dialog.
         e.Cancel = True
+        MsgBox(e.Exception.Message, MsgBoxStyle.Exclamation)
     End Sub
 
     Private Sub CountryForm_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Shown

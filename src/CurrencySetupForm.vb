@@ -9,7 +9,7 @@ Public Class CurrencySetupForm
         End If
         ' Validate and EndEdit push the cell still being edited into the DataSet; without them
         ' UpdateAll misses the last edit.
-        Me.Validate()
+        If Not Me.Validate() Then Exit Sub
         Try
             Me.Lanlafen_id_currencyDataGridView.EndEdit()
             Me.Lanlafen_id_currencyBindingSource.EndEdit()
@@ -55,6 +55,7 @@ Public Class CurrencySetupForm
         ' Handling this replaces the grid's default error dialog; cancelling keeps the bad value
         ' out of the row.
         e.Cancel = True
+        MsgBox(e.Exception.Message, MsgBoxStyle.Exclamation)
     End Sub
 
     Private Sub CurrencySetupForm_Shown(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Shown

@@ -14,7 +14,7 @@ Public Class GenderSetupForm
             index_col = Me.Lanlafen_id_genderDataGridView.CurrentCell.ColumnIndex
         End If
         ' Commits the cell being edited into the DataSet; otherwise UpdateAll would miss it.
-        Me.Validate()
+        If Not Me.Validate() Then Exit Sub
         Try
             Me.Lanlafen_id_genderDataGridView.EndEdit()
             Me.Lanlafen_id_genderBindingSource.EndEdit()
@@ -48,6 +48,7 @@ Public Class GenderSetupForm
     Private Sub Lanlafen_id_genderDataGridView_DataError(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles Lanlafen_id_genderDataGridView.DataError
         ' Handling this event replaces the default error dialog.
         e.Cancel = True
+        MsgBox(e.Exception.Message, MsgBoxStyle.Exclamation)
     End Sub
 
     Private Sub GenderSetupForm_Shown(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Shown

@@ -14,7 +14,7 @@ Public Class HOLTypeSetupForm
         End If
         ' Commit the cell still being edited into the dataset, or that edit would not reach
         ' UpdateAll.
-        Me.Validate()
+        If Not Me.Validate() Then Exit Sub
         Try
             Me.Lanlafen_id_holtypeDataGridView.EndEdit()
             Me.Lanlafen_id_holtypeBindingSource.EndEdit()
@@ -51,6 +51,7 @@ Public Class HOLTypeSetupForm
         ' Handling this event keeps the grid from showing its default error dialog for a value it
         ' cannot store.
         e.Cancel = True
+        MsgBox(e.Exception.Message, MsgBoxStyle.Exclamation)
     End Sub
 
 

@@ -9,7 +9,7 @@ Public Class IDCardTypeSetupForm
         End If
         ' Validate and EndEdit commit the cell still being edited; without them UpdateAll would
         ' miss that edit.
-        Me.Validate()
+        If Not Me.Validate() Then Exit Sub
         Try
             Me.Lanlafen_id_idtypeDataGridView.EndEdit()
             Me.Lanlafen_id_idtypeBindingSource.EndEdit()
@@ -51,6 +51,7 @@ Public Class IDCardTypeSetupForm
     Private Sub Lanlafen_id_idtypeDataGridView_DataError(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles Lanlafen_id_idtypeDataGridView.DataError
         ' Having this handler stops the grid's default error dialog.
         e.Cancel = True
+        MsgBox(e.Exception.Message, MsgBoxStyle.Exclamation)
     End Sub
 
     Private Sub IDCardTypeSetupForm_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown

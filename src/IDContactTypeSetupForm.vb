@@ -12,7 +12,7 @@ Public Class IDContactTypeSetupForm
         End If
         ' Validate and EndEdit push the cell being edited into the DataSet; without them that edit
         ' is left out of the save.
-        Me.Validate()
+        If Not Me.Validate() Then Exit Sub
         Try
             Me.Lanlafen_id_contacttypeDataGridView.EndEdit()
             Me.Lanlafen_id_contacttypeBindingSource.EndEdit()
@@ -63,6 +63,7 @@ Public Class IDContactTypeSetupForm
     Private Sub Lanlafen_id_contacttypeDataGridView_DataError(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles Lanlafen_id_contacttypeDataGridView.DataError
         ' Rejects a bad cell value without the grid's default error dialog.
         e.Cancel = True
+        MsgBox(e.Exception.Message, MsgBoxStyle.Exclamation)
     End Sub
 
     Private Sub IDContactTypeSetupForm_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Shown

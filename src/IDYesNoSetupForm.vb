@@ -12,7 +12,7 @@ Public Class IDYesNoSetupForm
             c = Lanlafen_id_yesnoDataGridView.CurrentCell.ColumnIndex
         End If
         'commit to database
-        Me.Validate()
+        If Not Me.Validate() Then Exit Sub
         Try
             Me.Lanlafen_id_yesnoDataGridView.EndEdit()
             ' Pushes the pending row edit into the DataSet so UpdateAll includes it.

@@ -12,7 +12,7 @@ Public Class IdenTypeSetupForm
 
         ' Validate commits the cell still being edited, and EndEdit pushes the pending row into
         ' the DataSet. Without both, UpdateAll would not send the last edit to the database.
-        Me.Validate()
+        If Not Me.Validate() Then Exit Sub
         Try
             Me.Lanlafen_id_identtypeDataGridView.EndEdit()
             Me.Lanlafen_id_identtypeBindingSource.EndEdit()
@@ -58,6 +58,7 @@ Public Class IdenTypeSetupForm
     Private Sub Lanlafen_id_identtypeDataGridView_DataError(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles Lanlafen_id_identtypeDataGridView.DataError
         ' Cancelling stops the grid's default error dialog for values that cannot be converted.
         e.Cancel = True
+        MsgBox(e.Exception.Message, MsgBoxStyle.Exclamation)
     End Sub
 
     Private Sub IdenTypeSetupForm_Shown(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Shown

@@ -10,7 +10,7 @@ Public Class NEEventStatusSetupForm
             colIdx = Lanlafen_ne_eventstatusDataGridView.CurrentCell.ColumnIndex
         End If
         ' Validate and EndEdit commit any cell still being edited, so UpdateAll sends it too.
-        Me.Validate()
+        If Not Me.Validate() Then Exit Sub
         Try
             Me.Lanlafen_ne_eventstatusDataGridView.EndEdit()
             Me.Lanlafen_ne_eventstatusBindingSource.EndEdit()
@@ -46,6 +46,7 @@ Public Class NEEventStatusSetupForm
     Private Sub Lanlafen_ne_eventstatusDataGridView_DataError(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles Lanlafen_ne_eventstatusDataGridView.DataError
         ' Cancelling here stops the grid's default error dialog for bad cell values.
         e.Cancel = True
+        MsgBox(e.Exception.Message, MsgBoxStyle.Exclamation)
     End Sub
 
     Private Sub NEEventStatusSetupForm_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Shown

@@ -13,7 +13,7 @@ Public Class NESubInfoTypeSetupForm
 
         ' Validate commits the grid's pending cell edit and EndEdit pushes it into the DataSet, so
         ' UpdateAll must come after both or the last typed value is not saved.
-        Me.Validate()
+        If Not Me.Validate() Then Exit Sub
         Try
             Me.Lanlafen_ne_subjectinfotypeDataGridView.EndEdit()
             Me.Lanlafen_ne_subjectinfotypeBindingSource.EndEdit()
@@ -72,5 +72,6 @@ Public Class NESubInfoTypeSetupForm
         ' Handling this event replaces the grid's default error dialog, and Cancel keeps the user
         ' on the invalid cell.
         e.Cancel = True
+        MsgBox(e.Exception.Message, MsgBoxStyle.Exclamation)
     End Sub
 End Class

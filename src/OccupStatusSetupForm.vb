@@ -15,7 +15,7 @@ Public Class OccupStatusSetupForm
         End If
 
         ' Update record & refresh data grid view
-        Me.Validate()
+        If Not Me.Validate() Then Exit Sub
         Try
             Me.Lanlafen_id_occupstatusDataGridView.EndEdit()
             ' EndEdit pushes the row still being edited into the DataSet, so UpdateAll includes it.
@@ -55,6 +55,7 @@ Public Class OccupStatusSetupForm
         ' Handling this event stops the grid from showing its default error dialog for a bad cell
         ' value.
         e.Cancel = True
+        MsgBox(e.Exception.Message, MsgBoxStyle.Exclamation)
         Exit Sub
 
     End Sub

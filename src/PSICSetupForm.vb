@@ -13,7 +13,7 @@ Public Class PSICSetupForm
         End If
 
         ' Commits any cell still being edited, otherwise UpdateAll would not see it.
-        Me.Validate()
+        If Not Me.Validate() Then Exit Sub
         Try
             Me.Lanlafen_id_psicDataGridView.EndEdit()
             Me.Lanlafen_id_psicBindingSource.EndEdit()
@@ -57,6 +57,7 @@ Public Class PSICSetupForm
     Private Sub Lanlafen_id_psicDataGridView_DataError(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles Lanlafen_id_psicDataGridView.DataError
         ' Handling this event stops the grid's default error dialog.
         e.Cancel = True
+        MsgBox(e.Exception.Message, MsgBoxStyle.Exclamation)
     End Sub
 
     Private Sub PSICSetupForm_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown

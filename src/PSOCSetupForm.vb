@@ -10,7 +10,7 @@ Public Class PSOCSetupForm
         End If
 
         ' Refresh DataGrid
-        Me.Validate()
+        If Not Me.Validate() Then Exit Sub
         Try
             Me.Lanlafen_id_psocDataGridView.EndEdit()
             ' Validate pushes the cell being edited into its row and EndEdit commits that row, so both
@@ -62,6 +62,7 @@ Public Class PSOCSetupForm
         ' Handling this event stops the grid from showing its own error dialog for bad cell
         ' values.
         e.Cancel = True
+        MsgBox(e.Exception.Message, MsgBoxStyle.Exclamation)
     End Sub
 
   

@@ -12,7 +12,7 @@ Public Class SLCompanyRoleSetupForm
         End If
         ' Validate commits the cell being edited, and EndEdit commits the pending row; without
         ' both, the last edit is not saved.
-        Me.Validate()
+        If Not Me.Validate() Then Exit Sub
         Try
             Me.Lanlafen_sl_companyroleDataGridView.EndEdit()
             Me.Lanlafen_sl_companyroleBindingSource.EndEdit()
@@ -63,6 +63,7 @@ Public Class SLCompanyRoleSetupForm
         ' Handling this event stops the grid from showing its default error dialog for a bad cell
         ' value.
         e.Cancel = True
+        MsgBox(e.Exception.Message, MsgBoxStyle.Exclamation)
     End Sub
 
 End Class

@@ -10,7 +10,7 @@ Public Class IDTitleForm
         End If
         ' Validate and EndEdit push a cell still being edited into its row first, so UpdateAll
         ' writes it too.
-        Me.Validate()
+        If Not Me.Validate() Then Exit Sub
         Try
             Me.Lanlafen_id_titleDataGridView.EndEdit()
             Me.Lanlafen_id_titleBindingSource.EndEdit()
@@ -47,6 +47,7 @@ Public Class IDTitleForm
         ' Handling this event stops the grid's default error dialog; cancelling keeps a value that
         ' fails conversion from being committed.
         e.Cancel = True
+        MsgBox(e.Exception.Message, MsgBoxStyle.Exclamation)
     End Sub
 
     Private Sub BindingNavigatorAddNewItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BindingNavigatorAddNewItem.Click
