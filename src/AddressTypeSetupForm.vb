@@ -63,6 +63,7 @@ Public Class AddressTypeSetupForm
         Lanlafen_id_addresstypeDataGridView.Focus()
         Application.DoEvents()
         If Me.IDAddressTypeDataSet.lanlafen_id_addresstype.Rows.Count = 0 Then
+            Me.Lanlafen_id_addresstypeBindingSource.AddNew()
             BindingNavigatorAddNewItem_Click(sender, e)
         End If
     End Sub

@@ -55,6 +55,7 @@ Public Class AnnualMonthlySetupForm
         Lanlafen_id_annualmonthlyDataGridView.Focus()
         Application.DoEvents()
         If IDAnnualMonthlyDataSet.lanlafen_id_annualmonthly.Rows.Count = 0 Then
+            Me.Lanlafen_id_annualmonthlyBindingSource.AddNew()
             BindingNavigatorAddNewItem_Click(sender, e)
         End If
     End Sub

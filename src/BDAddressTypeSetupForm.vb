@@ -62,6 +62,7 @@ Public Class BDAddressTypeSetupForm
         Lanlafen_bd_addresstypeDataGridView.Focus()
         Application.DoEvents()
         If Me.BDAddressTypeDataSet.lanlafen_bd_addresstype.Rows.Count = 0 Then
+            Me.Lanlafen_bd_addresstypeBindingSource.AddNew()
             BindingNavigatorAddNewItem_Click(sender, e)
         End If
     End Sub

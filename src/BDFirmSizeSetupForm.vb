@@ -65,6 +65,7 @@ Public Class BDFirmSizeSetupForm
         Lanlafen_bd_firmsizeDataGridView.Focus()
         Application.DoEvents()
         If Me.BDFirmSizeDataSet.lanlafen_bd_firmsize.Rows.Count = 0 Then
+            Me.Lanlafen_bd_firmsizeBindingSource.AddNew()
             BindingNavigatorAddNewItem_Click(sender, e)
         End If
     End Sub

@@ -52,6 +52,7 @@ Public Class BDLegalSetupForm
         Lanlafen_bd_legalformDataGridView.Focus()
         Application.DoEvents()
         If BDLegalFormDataSet.lanlafen_bd_legalform.Rows.Count = 0 Then
+            Me.Lanlafen_bd_legalformBindingSource.AddNew()
             BindingNavigatorAddNewItem_Click(sender, e)
         End If
     End Sub

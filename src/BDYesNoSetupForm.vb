@@ -86,6 +86,7 @@ Public Class BDYesNoSetupForm
 
         'For empty tables
         If BDYesNoDataSet.lanlafen_bd_yesno.Rows.Count = 0 Then
+            Me.Lanlafen_bd_yesnoBindingSource.AddNew()
             BindingNavigatorAddNewItem_Click(sender, e)
         End If
     End Sub

@@ -41,6 +41,7 @@ Public Class BranchCodesForm
         Lanlafen_branch_codesDataGridView.Focus()
         Application.DoEvents()
         If Me.Lanlafen_branchcodesDataSet.lanlafen_branch_codes.Rows.Count = 0 Then
+            Me.Lanlafen_branch_codesBindingSource.AddNew()
             BindingNavigatorAddNewItem_Click(sender, e)
         End If
     End Sub

@@ -47,6 +47,7 @@ Public Class CCCardPremiumSetupForm
         Me.Lanlafen_cc_cardpremiumDataGridView.Focus()
         Application.DoEvents()
         If (Me.CCCardPremiumDataSet.lanlafen_cc_cardpremium.Rows.Count = 0) Then
+            Me.Lanlafen_cc_cardpremiumBindingSource.AddNew()
             BindingNavigatorAddNewItem_Click(sender, e)
         End If
 

@@ -49,6 +49,7 @@ Public Class CCContractStatusSetupForm
         Lanlafen_cc_contractstatusDataGridView.Focus()
         Application.DoEvents()
         If CCContractStatusDataSet.lanlafen_cc_contractstatus.Rows.Count = 0 Then
+            Me.Lanlafen_cc_contractstatusBindingSource.AddNew()
             BindingNavigatorAddNewItem_Click(sender, e)
         End If
     End Sub

@@ -54,7 +54,10 @@ Public Class CCServiceConStatusSetupForm
     Private Sub CCServiceConStatusSetupForm_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
         Me.Lanlafen_cc_svc_contractstatusDataGridView.Focus()
         Application.DoEvents()
-        If (Me.CCServicesConStatusDataSet.lanlafen_cc_svc_contractstatus.Rows.Count = 0) Then BindingNavigatorAddNewItem_Click(sender, e)
+        If (Me.CCServicesConStatusDataSet.lanlafen_cc_svc_contractstatus.Rows.Count = 0) Then
+            Me.Lanlafen_cc_svc_contractstatusBindingSource.AddNew()
+            BindingNavigatorAddNewItem_Click(sender, e)
+        End If
     End Sub
 
     Private Sub CloseToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloseToolStripButton.Click

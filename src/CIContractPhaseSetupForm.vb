@@ -49,6 +49,7 @@ Public Class CIContractPhaseSetupForm
         Me.Lanlafen_ci_contractphaseDataGridView.Focus()
         Application.DoEvents()
         If Me.CIContractPhaseDataSet.lanlafen_ci_contractphase.Rows.Count = 0 Then
+            Me.Lanlafen_ci_contractphaseBindingSource.AddNew()
             BindingNavigatorAddNewItem_Click(sender, e)
         End If
     End Sub

@@ -58,6 +58,7 @@ Public Class CIContractStatusSetupForm
 
         ' If no records, add one
         If Me.CIContractStatusDataSet.lanlafen_ci_contractstatus.Rows.Count = 0 Then
+            Me.Lanlafen_ci_contractstatusBindingSource.AddNew()
             Call BindingNavigatorAddNewItem_Click(sender, e)
         End If
     End Sub

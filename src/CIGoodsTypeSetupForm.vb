@@ -52,6 +52,7 @@ Public Class CIGoodsTypeSetupForm
         Lanlafen_ci_goodtypeDataGridView.Focus()
         Application.DoEvents()
         If Me.CIGoodsTypeDataSet.lanlafen_ci_goodtype.Rows.Count = 0 Then
+            Me.Lanlafen_ci_goodtypeBindingSource.AddNew()
             BindingNavigatorAddNewItem_Click(sender, e)
         End If
 

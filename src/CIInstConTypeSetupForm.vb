@@ -49,6 +49,7 @@ Public Class CIInstConTypeSetupForm
         Lanlafen_ci_installmentcontracttypeDataGridView.Focus()
         Application.DoEvents()
         If CIInstConTypeDataSet.lanlafen_ci_installmentcontracttype.Rows.Count = 0 Then
+            Me.Lanlafen_ci_installmentcontracttypeBindingSource.AddNew()
             BindingNavigatorAddNewItem_Click(sender, e)
         End If
 

@@ -55,6 +55,7 @@ Public Class CIInstallmentTypeSetupForm
         Me.Lanlafen_ci_installmenttypeDataGridView.Focus()
         Application.DoEvents()
         If Me.CIInstallmentTypeDataSet.lanlafen_ci_installmenttype.Rows.Count = 0 Then
+            Me.Lanlafen_ci_installmenttypeBindingSource.AddNew()
             Me.BindingNavigatorAddNewItem_Click(sender, e)
         End If
     End Sub

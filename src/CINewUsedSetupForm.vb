@@ -52,6 +52,7 @@ Public Class CINewUsedSetupForm
         Lanlafen_ci_newusedDataGridView.Focus()
         System.Windows.Forms.Application.DoEvents()
         If Me.CINewUsedDataSet.lanlafen_ci_newused.Rows.Count = 0 Then
+            Me.Lanlafen_ci_newusedBindingSource.AddNew()
             BindingNavigatorAddNewItem_Click(sender, e)
         End If
     End Sub

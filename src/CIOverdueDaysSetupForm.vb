@@ -50,6 +50,7 @@ Public Class CIOverdueDaysSetupForm
         Lanlafen_ci_overduedaysDataGridView.Focus()
         Application.DoEvents()
         If Me.CIOverdueDaysDataSet.lanlafen_ci_overduedays.Rows.Count = 0 Then
+            Me.Lanlafen_ci_overduedaysBindingSource.AddNew()
             BindingNavigatorAddNewItem_Click(sender, e)
         End If
     End Sub

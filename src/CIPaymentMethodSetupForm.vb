@@ -46,6 +46,7 @@ Public Class CIPaymentMethodSetupForm
         Me.Lanlafen_ci_paymentmethodDataGridView.Focus()
         Application.DoEvents()
         If Me.CIPaymentMethodDataSet.lanlafen_ci_paymentmethod.Rows.Count = 0 Then
+            Me.Lanlafen_ci_paymentmethodBindingSource.AddNew()
             Me.BindingNavigatorAddNewItem_Click(sender, e)
         End If
     End Sub

@@ -65,6 +65,7 @@ Public Class CIPaymentPeriodSetupForm
 
         If Me.CIPaymentPeriodDataSet.lanlafen_ci_paymentperiodicity.Rows.Count = 0 Then
 
+            Me.Lanlafen_ci_paymentperiodicityBindingSource.AddNew()
             BindingNavigatorAddNewItem_Click(sender, e)
 
         End If

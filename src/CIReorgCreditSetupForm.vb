@@ -49,6 +49,7 @@ Public Class CIReorgCreditSetupForm
         Application.DoEvents()
 
         If (CIReorgCreditDataSet.lanlafen_ci_reorgcredit.Rows.Count = 0) Then
+            Me.Lanlafen_ci_reorgcreditBindingSource.AddNew()
             BindingNavigatorAddNewItem_Click(sender, e)
         End If
 

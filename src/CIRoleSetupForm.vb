@@ -69,6 +69,7 @@ Public Class CIRoleSetupForm
         Application.DoEvents()
 
         If CIRoleDataSet.lanlafen_ci_role.Rows.Count = 0 Then
+            Me.Lanlafen_ci_roleBindingSource.AddNew()
             BindingNavigatorAddNewItem_Click(sender, e)
 
         End If

@@ -44,8 +44,10 @@ Public Class CITransTypeSetupForm
     Private Sub CITransTypeSetupForm_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
         Lanlafen_ci_transactiontypeDataGridView.Focus()
         Application.DoEvents()
-        If Me.CITransTypeDataSet.lanlafen_ci_transactiontype.Rows.Count = 0 _
-            Then BindingNavigatorAddNewItem_Click(sender, e)
+        If Me.CITransTypeDataSet.lanlafen_ci_transactiontype.Rows.Count = 0 Then
+            Me.Lanlafen_ci_transactiontypeBindingSource.AddNew()
+            BindingNavigatorAddNewItem_Click(sender, e)
+        End If
     End Sub
 
     Private Sub BindingNavigatorAddNewItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BindingNavigatorAddNewItem.Click

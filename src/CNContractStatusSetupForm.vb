@@ -49,6 +49,7 @@ Public Class CNContractStatusSetupForm
         Me.Lanlafen_cn_contractstatusDataGridView.Focus()
         Application.DoEvents()
         If (Me.CNContractStatusDataSet.lanlafen_cn_contractstatus.Rows.Count = 0) Then
+            Me.Lanlafen_cn_contractstatusBindingSource.AddNew()
             Me.BindingNavigatorAddNewItem_Click(sender, e)
         End If
     End Sub

@@ -50,6 +50,7 @@ Public Class CNContractTypeSetupForm
         Me.Lanlafen_cn_contracttypeDataGridView.Focus()
         Application.DoEvents()
         If CNContractTypeDataSet.lanlafen_cn_contracttype.Rows.Count = 0 Then
+            Me.Lanlafen_cn_contracttypeBindingSource.AddNew()
             Me.BindingNavigatorAddNewItem_Click(sender, e)
         End If
     End Sub

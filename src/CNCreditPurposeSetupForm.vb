@@ -46,6 +46,7 @@ Public Class CNCreditPurposeSetupForm
         Me.Lanlafen_cn_creditpurposeDataGridView.Focus()
         System.Windows.Forms.Application.DoEvents()
         If Me.CNCreditPurposeDataSet.lanlafen_cn_creditpurpose.Rows.Count = 0 Then
+            Me.Lanlafen_cn_creditpurposeBindingSource.AddNew()
             BindingNavigatorAddNewItem_Click(sender, e)
         End If
     End Sub

@@ -70,6 +70,7 @@ Public Class CNGteeCustTypeSetupForm
         Application.DoEvents()
 
         If CNGuaranteeCustTypeDataSet.lanlafen_cn_guaranteecustomertype.Rows.Count = 0 Then
+            Me.Lanlafen_cn_guaranteecustomertypeBindingSource.AddNew()
             BindingNavigatorAddNewItem_Click(sender, e)
         End If
     End Sub

@@ -64,6 +64,7 @@ Public Class CNGuaranteesSetupForm
         Application.DoEvents()
         ' Shown runs after Load, so the table is already filled here.
         If CNGuaranteesDataSet.lanlafen_cn_guarantees.Rows.Count = 0 Then
+            Me.Lanlafen_cn_guaranteesBindingSource.AddNew()
             BindingNavigatorAddNewItem_Click(sender, e)
         End If
     End Sub

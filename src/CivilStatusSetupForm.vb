@@ -57,6 +57,7 @@ Public Class CivilStatusSetupForm
         Me.Lanlafen_id_civilstatusDataGridView.Focus()
         Application.DoEvents()
         If Me.CivilStatusDataSet.lanlafen_id_civilstatus.Rows.Count = 0 Then
+            Me.Lanlafen_id_civilstatusBindingSource.AddNew()
             Me.BindingNavigatorAddNewItem_Click(sender, e)
         End If
     End Sub

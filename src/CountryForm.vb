@@ -71,6 +71,7 @@ Public Class CountryForm
         Application.DoEvents()
         'if no rows then add new
         If Me.CountryDataSet.lanlafen_id_country.Rows.Count = 0 Then
+            Me.Lanlafen_id_countryBindingSource.AddNew()
             BindingNavigatorAddNewItem_Click(sender, e)
         End If
     End Sub

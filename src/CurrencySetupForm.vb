@@ -62,6 +62,7 @@ Public Class CurrencySetupForm
         Lanlafen_id_currencyDataGridView.Focus()
         Application.DoEvents()
         If Me.CurrencyDataSet.lanlafen_id_currency.Rows.Count = 0 Then
+            Me.Lanlafen_id_currencyBindingSource.AddNew()
             BindingNavigatorAddNewItem_Click(sender, e)
         End If
     End Sub

@@ -55,6 +55,7 @@ Public Class GenderSetupForm
         Me.Lanlafen_id_genderDataGridView.Focus()
         Application.DoEvents()
         If Me.GenderDataSet.lanlafen_id_gender.Rows.Count = 0 Then
+            Me.Lanlafen_id_genderBindingSource.AddNew()
             Me.BindingNavigatorAddNewItem_Click(sender, e)
         End If
     End Sub

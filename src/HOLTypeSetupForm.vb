@@ -63,6 +63,7 @@ Public Class HOLTypeSetupForm
         Me.Lanlafen_id_holtypeDataGridView.Focus()
         Application.DoEvents()
         If HOLTypeDataSet.lanlafen_id_holtype.Rows.Count = 0 Then
+            Me.Lanlafen_id_holtypeBindingSource.AddNew()
             BindingNavigatorAddNewItem_Click(sender, e)
         End If
     End Sub

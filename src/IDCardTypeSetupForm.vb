@@ -58,6 +58,7 @@ Public Class IDCardTypeSetupForm
         Lanlafen_id_idtypeDataGridView.Focus()
         Application.DoEvents()
         If Me.IDCardTypeDataSet.lanlafen_id_idtype.Rows.Count = 0 Then
+            Me.Lanlafen_id_idtypeBindingSource.AddNew()
             BindingNavigatorAddNewItem_Click(sender, e)
         End If
     End Sub

@@ -71,6 +71,7 @@ Public Class IDContactTypeSetupForm
         Application.DoEvents()
         ' if table is empty - add a new row
         If IDContactTypeDataSet.lanlafen_id_contacttype.Rows.Count = 0 Then
+            Me.Lanlafen_id_contacttypeBindingSource.AddNew()
             BindingNavigatorAddNewItem_Click(sender, e)
         End If
     End Sub

@@ -65,6 +65,7 @@ Public Class IDYesNoSetupForm
         Me.Lanlafen_id_yesnoDataGridView.Focus()
         Application.DoEvents()
         If Me.IDYesNoDataSet.lanlafen_id_yesno.Rows.Count = 0 Then
+            Me.Lanlafen_id_yesnoBindingSource.AddNew()
             BindingNavigatorAddNewItem_Click(sender, e)
         End If
     End Sub

@@ -53,6 +53,7 @@ Public Class NEEventStatusSetupForm
         Lanlafen_ne_eventstatusDataGridView.Focus()
         Application.DoEvents()
         If NEEventStatusDataSet.lanlafen_ne_eventstatus.Rows.Count = 0 Then
+            Me.Lanlafen_ne_eventstatusBindingSource.AddNew()
             BindingNavigatorAddNewItem_Click(sender, e)
         End If
     End Sub

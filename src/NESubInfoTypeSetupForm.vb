@@ -54,6 +54,7 @@ Public Class NESubInfoTypeSetupForm
         System.Windows.Forms.Application.DoEvents()
 
         If Me.NESubInfoTypeDataSet.lanlafen_ne_subjectinfotype.Rows.Count = 0 Then
+            Me.Lanlafen_ne_subjectinfotypeBindingSource.AddNew()
             Call Me.BindingNavigatorAddNewItem_Click(sender, e)
         End If
 

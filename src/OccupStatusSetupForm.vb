@@ -73,6 +73,9 @@ Public Class OccupStatusSetupForm
         System.Windows.Forms.Application.DoEvents()
 
         ' If no rows in dataset, add a new record
-        If OccupStatusDataSet.lanlafen_id_occupstatus.Rows.Count = 0 Then Me.BindingNavigatorAddNewItem_Click(sender, e)
+        If OccupStatusDataSet.lanlafen_id_occupstatus.Rows.Count = 0 Then
+            Me.Lanlafen_id_occupstatusBindingSource.AddNew()
+            Me.BindingNavigatorAddNewItem_Click(sender, e)
+        End If
     End Sub
 End Class

@@ -64,6 +64,7 @@ Public Class PSICSetupForm
         Me.Lanlafen_id_psicDataGridView.Focus()
         Application.DoEvents()
         If Me.PSICDataSet.lanlafen_id_psic.Rows.Count = 0 Then
+            Me.Lanlafen_id_psicBindingSource.AddNew()
             Me.BindingNavigatorAddNewItem_Click(sender, e)
         End If
     End Sub

@@ -71,6 +71,7 @@ Public Class PSOCSetupForm
         Application.DoEvents()
 
         If (Me.PSOCDataSet.lanlafen_id_psoc.Rows.Count = 0) Then
+            Me.Lanlafen_id_psocBindingSource.AddNew()
             BindingNavigatorAddNewItem_Click(sender, e)
         End If
     End Sub

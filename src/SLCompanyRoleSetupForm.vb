@@ -49,6 +49,7 @@ Public Class SLCompanyRoleSetupForm
         Me.Lanlafen_sl_companyroleDataGridView.Focus()
         Application.DoEvents()
         If Me.SLCompanyRoleDataSet.lanlafen_sl_companyrole.Rows.Count = 0 Then
+            Me.Lanlafen_sl_companyroleBindingSource.AddNew()
             Me.BindingNavigatorAddNewItem_Click(sender, e)
         End If
     End Sub
