@@ -37,8 +37,9 @@ Public Class LANLAFENHeaderForm
 
     Private Sub GetProviderCodeButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GetProviderCodeButton.Click
         Me.Lanlafen_settingsTableAdapter.Fill(Me.Lanlafen_settings_pcDataSet.lanlafen_settings)
-        ' With no settings rows, Current is Nothing and this line throws. Otherwise the code comes
-        ' from the row at the binding source's current position.
+        ' With no settings rows, Current is Nothing and the code is left as it is. Otherwise the
+        ' code comes from the row at the binding source's current position.
+        If Lanlafen_settingsBindingSource.Current Is Nothing Then Exit Sub
         Dim currentRow As SelroZo.lanlafen_settings_pcDataSet.lanlafen_settingsRow = CType(CType(Lanlafen_settingsBindingSource.Current, DataRowView).Row, SelroZo.lanlafen_settings_pcDataSet.lanlafen_settingsRow)
         ProviderCodeTextBox.Text = currentRow.lanlafen_set_value
     End Sub
