@@ -109,6 +109,7 @@ Partial Public Class ContractsForm
             'save selected values
             msSetBranchCode = SelBranchDlg.CurrentBranchCode.ToString
         End If
+        SelBranchDlg.Dispose()
         BranchCodeLabel.Text = "Branch Code:  " + msSetBranchCode
         Application.DoEvents()
     End Sub

@@ -19,6 +19,7 @@ Public Class ImportWelnetoLoansForm
         'Map Welneto loan accounts to installment contract types, then reload the mapping
         Dim LoanTypesDlg As New SetupLoanTypesNewDialog
         LoanTypesDlg.ShowDialog()
+        LoanTypesDlg.Dispose()
         Me.Lanlafen_loantypesTableAdapter.Fill(Me.SetupLoanTypesNewDataSet.lanlafen_loantypes)
     End Sub
 

@@ -77,6 +77,7 @@ Public Class IndividualForm
             'save selected values
             msSetBranchCode = SelBranchDlg.CurrentBranchCode.ToString
         End If
+        SelBranchDlg.Dispose()
         BranchCodeLabel.Text = "Branch Code:  " + msSetBranchCode
         Application.DoEvents()
     End Sub
