@@ -75,8 +75,11 @@ Public Class BackupLANLAFENDataDialog
         myProcess = New System.Diagnostics.Process
         myProcess.StartInfo = SQLinfo
         myProcess.Start()
-        ' This blocks the UI thread, which is why the buttons are disabled first.
-        myProcess.WaitForExit()
+        ' The window is kept painted while the dump runs; the buttons are disabled first so that
+        ' no second run starts meanwhile.
+        Do Until myProcess.WaitForExit(100)
+            Application.DoEvents()
+        Loop
         Dim DumpExitCode As Integer = myProcess.ExitCode
         myProcess.Dispose()
 

@@ -92,7 +92,9 @@ Public Class RestoreLANLAFENDataDialog
                 sourceStream.CopyTo(bProc.StandardInput.BaseStream)
             End Using
             bProc.StandardInput.Close()
-            bProc.WaitForExit()
+            Do Until bProc.WaitForExit(100)
+                Application.DoEvents()
+            Loop
             exitCode = bProc.ExitCode
         Finally
             bProc.Dispose()
