@@ -98,6 +98,48 @@ Public Class IDSetupTests
         End Using
     End Sub
 
+    ' A code longer than its column is told as not saved and the form stays open; once put
+    ' right it is saved. A row that another user removes before the next Save leaves the
+    ' reloaded grid with its cell on the last row that is left.
+    <Fact>
+    Public Sub SaveThatTheTableRefusesIsToldAndRowsRemovedElsewhereLeaveTheGridWhole()
+        TestDatabase.Execute("DELETE FROM lanlafen_branch_codes WHERE branchname LIKE 'zth22%'")
+        TestDatabase.Execute("INSERT INTO lanlafen_branch_codes (branchcode, branchname) VALUES ('ZT21', 'zth22 kept')")
+        TestDatabase.SignIn()
+        Using f As New SelroZo.BranchCodesForm()
+            Try
+                f.Show()
+                Application.DoEvents()
+                f.BindingNavigatorAddNewItem.PerformClick()
+                Dim grid = f.Lanlafen_branch_codesDataGridView
+                Dim added = grid.RowCount - 1
+                Dim typeInto = Sub(col As Integer, text As String)
+                                   grid.CurrentCell = grid(col, added)
+                                   grid.BeginEdit(True)
+                                   grid.EditingControl.Text = text
+                               End Sub
+                typeInto(1, "ZTH22X")
+                typeInto(2, "zth22 branch")
+                For Each r As DataRowView In f.Lanlafen_branch_codesBindingSource.List
+                    Next
+                Assert.Equal(1, TestDatabase.Answering(AddressOf f.Lanlafen_branch_codesBindingNavigatorSaveItem.PerformClick))
+                Assert.Equal(0L, Count("lanlafen_branch_codes", "branchname", "zth22 branch"))
+                Assert.False(f.IsDisposed)
+
+                typeInto(1, "ZT22")
+                Assert.Equal(1, TestDatabase.Answering(AddressOf f.Lanlafen_branch_codesBindingNavigatorSaveItem.PerformClick))
+                Assert.Equal(1L, Count("lanlafen_branch_codes", "branchcode", "ZT22"))
+
+                grid.CurrentCell = grid(1, grid.RowCount - 1)
+                TestDatabase.Execute("DELETE FROM lanlafen_branch_codes WHERE branchname = 'zth22 branch'")
+                Assert.Equal(1, TestDatabase.Answering(AddressOf f.Lanlafen_branch_codesBindingNavigatorSaveItem.PerformClick))
+                Assert.Equal(f.Lanlafen_branch_codesBindingSource.Count, grid.Rows.Count)
+            Finally
+                TestDatabase.Execute("DELETE FROM lanlafen_branch_codes WHERE branchname LIKE 'zth22%'")
+            End Try
+        End Using
+    End Sub
+
     <Fact>
     Public Sub ProviderCodeIsSavedOnlyWithEightCharacters()
         Dim before = TestDatabase.Scalar("SELECT lanlafen_set_value FROM lanlafen_settings WHERE lanlafen_set_key = 'PROVIDERCODE'")

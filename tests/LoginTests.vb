@@ -20,6 +20,21 @@ Public Class LoginTests
         Assert.True(users(0).admin)
     End Sub
 
+    ' A login ID typed over the default, with its password, stays when the user clicks back into
+    ' the login ID box (its GotFocus, as the click raises it).
+    <Fact>
+    Public Sub TypedLoginIdStaysWhenItsBoxIsFocusedAgain()
+        Using dlg As New SelroZo.LoginDialog()
+            dlg.Show()
+            Application.DoEvents()
+            dlg.LoginIDTextBox.Text = "ztclerk"
+            dlg.PasswordTextBox.Text = "secret"
+            GetType(Control).GetMethod("OnGotFocus", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(dlg.LoginIDTextBox, {EventArgs.Empty})
+            Assert.Equal("ztclerk", dlg.LoginIDTextBox.Text)
+            Assert.Equal("secret", dlg.PasswordTextBox.Text)
+        End Using
+    End Sub
+
     <Fact>
     Public Sub ClosedBlockedNotAdminAndAbsentUsersAreTold()
         TestDatabase.Execute("DELETE FROM users WHERE user_login LIKE 'zt%'")

@@ -71,6 +71,32 @@ Public Class ToolsDialogsTests
         End Try
     End Sub
 
+    ' A dump from a server that can't be reached, or a restore of a file that is no backup, is
+    ' told as failed.
+    <Fact>
+    Public Sub BackupAndRestoreThatFailAreToldSo()
+        Dim kept = IO.Directory.GetFiles("C:/LANLAFEN_BACKUP")
+        Dim notABackup = IO.Path.GetFullPath("C:/LANLAFEN_BACKUP/zt22.bak")
+        Try
+            Using f = Shown(New SelroZo.BackupLANLAFENDataDialog())
+                SelroZo.My.MySettings.Default.ServerName = "zt22.invalid"
+                Assert.Contains(Answered(Sub() f.BackupLANLAFENButton.PerformClick()), Function(said) said.StartsWith("Backup LANLAFEN Data failed!"))
+            End Using
+
+            IO.File.WriteAllText(notABackup, "This is not a backup;")
+            Using f = Shown(New SelroZo.RestoreLANLAFENDataDialog())
+                f.BackupFileTextBox.Text = notABackup
+                f.AdminPwdTextBox.Text = TestDatabase.AdminPassword
+                Assert.Equal({"Restore LANLAFEN Data failed!"}, Answered(Sub() f.RestoreLANLAFENButton.PerformClick()))
+            End Using
+        Finally
+            SelroZo.My.MySettings.Default.ServerName = "Localhost"
+            For Each made In IO.Directory.GetFiles("C:/LANLAFEN_BACKUP").Except(kept)
+                IO.File.Delete(made)
+            Next
+        End Try
+    End Sub
+
     <Fact>
     Public Sub SetupDatabaseFeedsTheScriptToTheServer()
         Dim created = Function() CLng(TestDatabase.Scalar("SELECT VARIABLE_VALUE FROM information_schema.GLOBAL_STATUS WHERE VARIABLE_NAME = 'COM_CREATE_DB'"))
