@@ -58,7 +58,7 @@ Public Class LoginDialog
 
     End Sub
 
-    Private Sub OK_Button_Click_1(sender As Object, e As EventArgs) Handles OK_Button.Click
+    Private Sub OK_Button_Click(sender As Object, e As EventArgs) Handles OK_Button.Click
 
         ' Checks run in field order. The first empty field takes focus and the dialog stays open.
         If ServerTextBox.Text = "" Then
@@ -95,7 +95,7 @@ Public Class LoginDialog
 
     End Sub
 
-    Private Sub Cancel_Button_Click_1(sender As Object, e As EventArgs) Handles Cancel_Button.Click
+    Private Sub Cancel_Button_Click(sender As Object, e As EventArgs) Handles Cancel_Button.Click
 
         Me.DialogResult = DialogResult.Cancel
         Me.Close()

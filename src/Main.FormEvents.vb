@@ -7,7 +7,7 @@ Partial Public Class Main
 
 #Region "Menu and Toolbar and other miscellaneous Main Form click events"
 
-    Private Sub ExitToolsStripMenuItem_Click( _
+    Private Sub ExitToolStripMenuItem_Click( _
         ByVal sender As System.Object, _
         ByVal e As System.EventArgs) _
         Handles ExitToolStripMenuItem.Click
