@@ -23,7 +23,7 @@ Public Class BackupLANLAFENDataDialog
     Private Sub BackupLANLAFENButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BackupLANLAFENButton.Click
         Dim BackupFolder As String
         Dim MysqlDumpFile As String
-        Dim ReturnDateTime As String, BackupFile As String
+        Dim TimeStamp As String, BackupFile As String
         Dim CommandSQL As String, myProcess As System.Diagnostics.Process
         Dim SQLinfo As ProcessStartInfo
 
@@ -51,11 +51,11 @@ Public Class BackupLANLAFENDataDialog
         Me.CloseButton.Enabled = False
         Me.StatusLabel.Visible = True
 
-        ReturnDateTime = Now.ToString("yyyyMMddHHmmss")
-        ReturnDateTime = Trim(ReturnDateTime)
+        TimeStamp = Now.ToString("yyyyMMddHHmmss")
+        TimeStamp = Trim(TimeStamp)
         ' The 14-digit stamp has one-second resolution, so a second backup in the same second
         ' overwrites the first.
-        BackupFile = "lanlafen_data_backup_" & ReturnDateTime & ".bak"
+        BackupFile = "lanlafen_data_backup_" & TimeStamp & ".bak"
 
         ' Quotes are stripped from the server name so it cannot close the quoted -h argument. The
         ' > redirect is cmd's, writing into the working directory.

@@ -23,7 +23,7 @@ Public Class SetupCISADBDialog
     Private Sub SetupCISADBButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SetupCISADBButton.Click
 
         Dim setupfile, mysqlfile As String
-        Dim PrevDir As String
+        Dim CurrentDir As String
         Dim command As String
         Dim proc As Process
         Dim startinfo As New ProcessStartInfo()
@@ -39,7 +39,7 @@ Public Class SetupCISADBDialog
             Exit Sub
         End If
 
-        PrevDir = Environment.CurrentDirectory
+        CurrentDir = Environment.CurrentDirectory
         setupfile = "cisadbupdate1.sql"
 
         'check existence of cisadbupdate1.sql
@@ -81,7 +81,7 @@ Public Class SetupCISADBDialog
             .WindowStyle = ProcessWindowStyle.Hidden
             ' The script name is relative, so cmd must start in the folder where both files were
             ' found.
-            .WorkingDirectory = PrevDir
+            .WorkingDirectory = CurrentDir
 
         End With
 

@@ -81,7 +81,7 @@ Public Class SetupLoanTypesDialog
         Else
             'might be different, need to compare row by row
             Dim loops As Integer = 0
-            Dim flag As Boolean = False
+            Dim listsDiffer As Boolean = False
 
             'make sure that current is at lowest element
             Me.LoanTypesLookupBindingSource.MoveLast()
@@ -106,7 +106,7 @@ Public Class SetupLoanTypesDialog
 
                 ' The first differing row stops the scan. Any difference rebuilds the whole table.
                 If welnetoRow.short_name <> lanlafenRow.glshortname Or welnetoRow.idgl4 <> lanlafenRow.idgl4 Then
-                    flag = True
+                    listsDiffer = True
                     Exit For
                 End If
 
@@ -114,7 +114,7 @@ Public Class SetupLoanTypesDialog
                 Me.LoanTypesLookupBindingSource.MoveNext()
             Next
 
-            If flag Then
+            If listsDiffer Then
                 Dim myConnection As MySqlConnection
                 myConnection = New MySqlConnection
 

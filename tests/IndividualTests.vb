@@ -11,7 +11,7 @@ Public Class IndividualTests
     End Sub
 
     ''' <summary>Calls an adapter method of many arguments by name; the others stay Nothing.</summary>
-    Private Function CallByName(ByVal adapter As Object, ByVal name As String, ByVal argCount As Integer, ByVal values As Func(Of String, Object)) As Integer
+    Private Function CallAdapterMethod(ByVal adapter As Object, ByVal name As String, ByVal argCount As Integer, ByVal values As Func(Of String, Object)) As Integer
         Dim m = adapter.GetType().GetMethods().First(Function(x) x.Name = name AndAlso x.GetParameters().Length = argCount)
         Return CInt(m.Invoke(adapter, m.GetParameters().Select(Function(p) values(p.Name)).ToArray()))
     End Function
@@ -48,7 +48,7 @@ Public Class IndividualTests
         Try
             TestDatabase.SignIn()
             Dim adapter As New SelroZo.IndividualDataSetTableAdapters.lanlafen_individualTableAdapter()
-            Assert.Equal(1, CallByName(adapter, "Insert", 124, Function(n) If(n = "LastName", Marker & "A", If(n = "idgender", CObj(CType(2UI, UInteger?)), Nothing))))
+            Assert.Equal(1, CallAdapterMethod(adapter, "Insert", 124, Function(n) If(n = "LastName", Marker & "A", If(n = "idgender", CObj(CType(2UI, UInteger?)), Nothing))))
             Dim ds As New SelroZo.IndividualDataSet()
             adapter.Fill(ds.lanlafen_individual)
             Dim row = ds.lanlafen_individual.Single(Function(r) Not r.IsLastNameNull AndAlso r.LastName = Marker & "A")
@@ -63,7 +63,7 @@ Public Class IndividualTests
                     Dim col = table.Columns(n.Replace("Original_", ""))
                     Return If(row.IsNull(col), Nothing, row(col))
                 End Function
-            Assert.Equal(1, CallByName(adapter, "Update", 249, Function(n) If(n = "FirstName", "Juan", If(n = "Original_idindividual", CUInt(row.idindividual), value(n)))))
+            Assert.Equal(1, CallAdapterMethod(adapter, "Update", 249, Function(n) If(n = "FirstName", "Juan", If(n = "Original_idindividual", CUInt(row.idindividual), value(n)))))
             Assert.Equal("Juan", TestDatabase.Scalar("SELECT FirstName FROM lanlafen_individual WHERE idindividual = @id", "@id", row.idindividual))
         Finally
             CleanUp()
