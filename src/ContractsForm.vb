@@ -63,7 +63,7 @@ Partial Public Class ContractsForm
         Try
             ' A null setting value on the typed row throws, and the Catch leaves the provider code
             ' empty.
-            msSetProviderCode = SelProviderCodeRow.lanlafen_set_value.ToString
+            msSetProviderCode = SelProviderCodeRow.lanlafen_set_value
         Catch ex As Exception
             msSetProviderCode = ""
         End Try
@@ -107,7 +107,7 @@ Partial Public Class ContractsForm
         ' unchanged.
         If Response = Windows.Forms.DialogResult.OK Then
             'save selected values
-            msSetBranchCode = SelBranchDlg.CurrentBranchCode.ToString
+            msSetBranchCode = SelBranchDlg.CurrentBranchCode
         End If
         SelBranchDlg.Dispose()
         BranchCodeLabel.Text = "Branch Code:  " + msSetBranchCode
@@ -291,7 +291,7 @@ Partial Public Class ContractsForm
 
         'Get Header Report Date
         oHeaderRow = CType((Lanlafen_headerBindingSource.Current), DataRowView).Row
-        dLoanBalDate = oHeaderRow.FileReferenceDate.ToString
+        dLoanBalDate = oHeaderRow.FileReferenceDate
 
         'Does Export Table Loan Plus
         oMysqlconn = New MySql.Data.MySqlClient.MySqlConnection

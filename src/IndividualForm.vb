@@ -44,7 +44,7 @@ Public Class IndividualForm
         Dim SelProviderCodeRow As lanlafen_settings_pcDataSet.lanlafen_settingsRow = CType((SelProviderCodeBindingSource.Current), DataRowView).Row
         msSetProviderCode = ""
         Try
-            msSetProviderCode = SelProviderCodeRow.lanlafen_set_value.ToString
+            msSetProviderCode = SelProviderCodeRow.lanlafen_set_value
         Catch ex As Exception
             msSetProviderCode = ""
         End Try
@@ -75,7 +75,7 @@ Public Class IndividualForm
         Dim Response As DialogResult = SelBranchDlg.ShowDialog(Me)
         If Response = Windows.Forms.DialogResult.OK Then
             'save selected values
-            msSetBranchCode = SelBranchDlg.CurrentBranchCode.ToString
+            msSetBranchCode = SelBranchDlg.CurrentBranchCode
         End If
         SelBranchDlg.Dispose()
         BranchCodeLabel.Text = "Branch Code:  " + msSetBranchCode

@@ -58,7 +58,7 @@ Public Class NegativeEventsForm
 
         Try
             ' A DBNull value makes the typed property throw, so an empty code is used instead.
-            msSetProviderCode = dr.lanlafen_set_value.ToString
+            msSetProviderCode = dr.lanlafen_set_value
         Catch ex As Exception
             msSetProviderCode = ""
         End Try
@@ -103,7 +103,7 @@ Public Class NegativeEventsForm
 
         ' Cancelling the dialog keeps the previously chosen branch code.
         If result = Windows.Forms.DialogResult.OK Then
-            msSetBranchCode = dlg.CurrentBranchCode.ToString
+            msSetBranchCode = dlg.CurrentBranchCode
         End If
         dlg.Dispose()
 
