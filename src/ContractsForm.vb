@@ -266,7 +266,6 @@ Partial Public Class ContractsForm
         Dim sSQLcmd As String
         Dim dLoanBalDate As Date
         Dim iRecCount As Integer = 0
-        Dim iCountStep As Integer
         Dim iProgCnt As Integer
         Dim iAmortCount As Integer
         Dim dLoanBalance As Double
@@ -365,7 +364,6 @@ Partial Public Class ContractsForm
         Lanlafen_inscontractBindingSource.MoveFirst()
 
         iRecCount = Lanlafen_inscontractBindingSource.Count
-        iCountStep = 0
         iProgCnt = 0
         Main.AppStatusLabel.Text = ""
         Main.AppProgressBar.Value = 0
@@ -379,10 +377,9 @@ Partial Public Class ContractsForm
         ' pass. Skipping MoveNext would process the same contract every time.
         Try
         For iRec As Integer = 1 To iRecCount
-            iCountStep = iCountStep + 1
             ' Progress is a whole percentage of rows processed. With 200 rows, the 50th row gives
             ' Int(50 / 200 * 100) = 25, and the last row always gives 100.
-            iProgCnt = CInt(Int(iCountStep / iRecCount * 100))
+            iProgCnt = CInt(Int(iRec / iRecCount * 100))
             Main.AppStatusLabel.Text = "Updating Loans...  " & iProgCnt & "%"
             ' The step is set to the gap between the bar's value and the new percentage, so
             ' PerformStep lands exactly on it. Several rows with the same percentage give a step
