@@ -69,7 +69,7 @@ Public Class CNCCNESLHeaderFooterTests
     End Sub
 
     ''' <summary>Adds a row to the grid's table, clicks into the grid's new-row line (under Mono the
-    ''' grid lists no rows that Fill loads, see the report), saves with the form's Save button and
+    ''' grid lists no rows that Fill loads), saves with the form's Save button and
     ''' returns the row as the form's reload read it back. Every row saved here is removed.</summary>
     Private Function SaveRow(ByVal f As Form, ByVal grid As DataGridView, ByVal save As ToolStripItem, ByVal value As String) As DataRow()
         Dim bs = CType(grid.DataSource, BindingSource)
