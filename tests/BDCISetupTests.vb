@@ -16,11 +16,11 @@ Public Class BDCISetupTests
         Using f = Open(New SelroZo.BDFirmSizeSetupForm())
             Try
                 Dim table = f.BDFirmSizeDataSet.lanlafen_bd_firmsize
-                table.Addlanlafen_bd_firmsizeRow(MakeRow(table.Newlanlafen_bd_firmsizeRow(), "Z", "h4test firm"))
+                table.Addlanlafen_bd_firmsizeRow(MakeRow(table.Newlanlafen_bd_firmsizeRow(), "Z", "zttest firm"))
                 f.TableAdapterManager.UpdateAll(f.BDFirmSizeDataSet)
-                Assert.Equal("Z", TestDatabase.Scalar("SELECT val_firmsize FROM lanlafen_bd_firmsize WHERE desc_firmsize = 'h4test firm'"))
+                Assert.Equal("Z", TestDatabase.Scalar("SELECT val_firmsize FROM lanlafen_bd_firmsize WHERE desc_firmsize = 'zttest firm'"))
             Finally
-                TestDatabase.Execute("DELETE FROM lanlafen_bd_firmsize WHERE desc_firmsize LIKE 'h4test%'")
+                TestDatabase.Execute("DELETE FROM lanlafen_bd_firmsize WHERE desc_firmsize LIKE 'zttest%'")
             End Try
         End Using
     End Sub
@@ -31,11 +31,11 @@ Public Class BDCISetupTests
         Using f = Open(New SelroZo.CITransTypeSetupForm())
             Try
                 Dim table = f.CITransTypeDataSet.lanlafen_ci_transactiontype
-                table.Addlanlafen_ci_transactiontypeRow(MakeRow(table.Newlanlafen_ci_transactiontypeRow(), "ZZZ", "h4test txn"))
+                table.Addlanlafen_ci_transactiontypeRow(MakeRow(table.Newlanlafen_ci_transactiontypeRow(), "ZZZ", "zttest txn"))
                 f.TableAdapterManager.UpdateAll(f.CITransTypeDataSet)
-                Assert.Equal("ZZZ", TestDatabase.Scalar("SELECT val_txntype FROM lanlafen_ci_transactiontype WHERE desc_txntype = 'h4test txn'"))
+                Assert.Equal("ZZZ", TestDatabase.Scalar("SELECT val_txntype FROM lanlafen_ci_transactiontype WHERE desc_txntype = 'zttest txn'"))
             Finally
-                TestDatabase.Execute("DELETE FROM lanlafen_ci_transactiontype WHERE desc_txntype LIKE 'h4test%'")
+                TestDatabase.Execute("DELETE FROM lanlafen_ci_transactiontype WHERE desc_txntype LIKE 'zttest%'")
             End Try
         End Using
     End Sub
@@ -46,21 +46,21 @@ Public Class BDCISetupTests
     ''' <summary>The generated adapters write by key: an edit and a delete saved reach the table.</summary>
     <Fact>
     Public Sub BDYesNoEditAndDeleteReachTheDatabase()
-        TestDatabase.Execute("INSERT INTO lanlafen_bd_yesno (val_bdyesno, desc_bdyesno) VALUES ('Z', 'h4test yn')")
+        TestDatabase.Execute("INSERT INTO lanlafen_bd_yesno (val_bdyesno, desc_bdyesno) VALUES ('Z', 'zttest yn')")
         Try
             Dim ds As New SelroZo.BDYesNoDataSet()
             Dim adapter As New SelroZo.BDYesNoDataSetTableAdapters.lanlafen_bd_yesnoTableAdapter()
             Dim manager As New SelroZo.BDYesNoDataSetTableAdapters.TableAdapterManager() With {.lanlafen_bd_yesnoTableAdapter = adapter}
             adapter.Fill(ds.lanlafen_bd_yesno)
-            Dim row = ds.lanlafen_bd_yesno.Select("desc_bdyesno = 'h4test yn'")(0)
-            row("desc_bdyesno") = "h4test yn2"
+            Dim row = ds.lanlafen_bd_yesno.Select("desc_bdyesno = 'zttest yn'")(0)
+            row("desc_bdyesno") = "zttest yn2"
             manager.UpdateAll(ds)
-            Assert.Equal(1L, CLng(TestDatabase.Scalar("SELECT COUNT(*) FROM lanlafen_bd_yesno WHERE desc_bdyesno = 'h4test yn2'")))
+            Assert.Equal(1L, CLng(TestDatabase.Scalar("SELECT COUNT(*) FROM lanlafen_bd_yesno WHERE desc_bdyesno = 'zttest yn2'")))
             row.Delete()
             manager.UpdateAll(ds)
-            Assert.Equal(0L, CLng(TestDatabase.Scalar("SELECT COUNT(*) FROM lanlafen_bd_yesno WHERE desc_bdyesno LIKE 'h4test%'")))
+            Assert.Equal(0L, CLng(TestDatabase.Scalar("SELECT COUNT(*) FROM lanlafen_bd_yesno WHERE desc_bdyesno LIKE 'zttest%'")))
         Finally
-            TestDatabase.Execute("DELETE FROM lanlafen_bd_yesno WHERE desc_bdyesno LIKE 'h4test%'")
+            TestDatabase.Execute("DELETE FROM lanlafen_bd_yesno WHERE desc_bdyesno LIKE 'zttest%'")
         End Try
     End Sub
 
@@ -70,21 +70,21 @@ Public Class BDCISetupTests
     ''' </summary>
     <Fact>
     Public Sub CIInstConTypeFillsFromItsTableAndEditAndDeleteReachIt()
-        TestDatabase.Execute("INSERT INTO lanlafen_ci_installmentcontracttype (val_instcontype, desc_instcontype) VALUES ('ZZ', 'h4test ict')")
+        TestDatabase.Execute("INSERT INTO lanlafen_ci_installmentcontracttype (val_instcontype, desc_instcontype) VALUES ('ZZ', 'zttest ict')")
         Try
             Dim ds As New SelroZo.CIInstConTypeDataSet()
             Dim adapter As New SelroZo.CIInstConTypeDataSetTableAdapters.lanlafen_ci_installmentcontracttypeTableAdapter()
             Dim manager As New SelroZo.CIInstConTypeDataSetTableAdapters.TableAdapterManager() With {.lanlafen_ci_installmentcontracttypeTableAdapter = adapter}
             adapter.Fill(ds.lanlafen_ci_installmentcontracttype)
-            Dim row = Assert.Single(ds.lanlafen_ci_installmentcontracttype.Select("desc_instcontype = 'h4test ict'"))
+            Dim row = Assert.Single(ds.lanlafen_ci_installmentcontracttype.Select("desc_instcontype = 'zttest ict'"))
             row("val_instcontype") = "ZY"
             manager.UpdateAll(ds)
-            Assert.Equal("ZY", TestDatabase.Scalar("SELECT val_instcontype FROM lanlafen_ci_installmentcontracttype WHERE desc_instcontype = 'h4test ict'"))
+            Assert.Equal("ZY", TestDatabase.Scalar("SELECT val_instcontype FROM lanlafen_ci_installmentcontracttype WHERE desc_instcontype = 'zttest ict'"))
             row.Delete()
             manager.UpdateAll(ds)
-            Assert.Equal(0L, CLng(TestDatabase.Scalar("SELECT COUNT(*) FROM lanlafen_ci_installmentcontracttype WHERE desc_instcontype LIKE 'h4test%'")))
+            Assert.Equal(0L, CLng(TestDatabase.Scalar("SELECT COUNT(*) FROM lanlafen_ci_installmentcontracttype WHERE desc_instcontype LIKE 'zttest%'")))
         Finally
-            TestDatabase.Execute("DELETE FROM lanlafen_ci_installmentcontracttype WHERE desc_instcontype LIKE 'h4test%'")
+            TestDatabase.Execute("DELETE FROM lanlafen_ci_installmentcontracttype WHERE desc_instcontype LIKE 'zttest%'")
         End Try
     End Sub
 

@@ -4,7 +4,7 @@
 ''' </summary>
 Public Class CNCCNESLHeaderFooterTests
 
-    Private Const TestCode As String = "H5PC0001"
+    Private Const TestCode As String = "ZTPC0001"
 
     Private Function Open(Of T As {Form, New})() As T
         TestDatabase.SignIn()
@@ -77,10 +77,10 @@ Public Class CNCCNESLHeaderFooterTests
         Dim id = table.Columns(0).ColumnName
         Dim lastId = TestDatabase.Scalar("SELECT COALESCE(MAX(" & id & "), 0) FROM " & table.TableName)
         Try
-            table.Rows.Add(Nothing, value, "h5 test row")
+            table.Rows.Add(Nothing, value, "zt test row")
             grid.CurrentCell = grid(1, grid.Rows.Count - 1)
             TestDatabase.Answering(AddressOf save.PerformClick)
-            Return table.Select(table.Columns(2).ColumnName & " = 'h5 test row'")
+            Return table.Select(table.Columns(2).ColumnName & " = 'zt test row'")
         Finally
             TestDatabase.Execute("DELETE FROM " & table.TableName & " WHERE " & id & " > @last", "@last", lastId)
             f.Close()

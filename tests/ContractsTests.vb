@@ -4,7 +4,7 @@
 ''' </summary>
 Public Class ContractsTests
 
-    Private Const ContractNo As String = "ZT7-CONTRACT"
+    Private Const ContractNo As String = "ZTC-CONTRACT"
     Private Const LoanId As Integer = 970701
     Private Const Gl4Id As Integer = 9707
 
@@ -62,12 +62,12 @@ Public Class ContractsTests
             f.BindingNavigatorAddNewItem.PerformClick()
             Dim row = CType(CType(f.Lanlafen_inscontractBindingSource.Current, DataRowView).Row, SelroZo.InsContractsDataSet.lanlafen_inscontractRow)
             row.ProvContractNo = ContractNo
-            row.ProvSubjectNo = "ZT7-SUBJECT"
+            row.ProvSubjectNo = "ZTC-SUBJECT"
             row.ContractStartDate = New Date(2024, 3, 1)
             Dim t = Answer(DialogResult.OK)
             f.Lanlafen_inscontractBindingNavigatorSaveItem.PerformClick()
             t.Stop()
-            Assert.Equal("ZT7-SUBJECT", TestDatabase.Scalar("SELECT ProvSubjectNo FROM lanlafen_inscontract WHERE ProvContractNo = @no AND ContractStartDate = '2024-03-01'", "@no", ContractNo))
+            Assert.Equal("ZTC-SUBJECT", TestDatabase.Scalar("SELECT ProvSubjectNo FROM lanlafen_inscontract WHERE ProvContractNo = @no AND ContractStartDate = '2024-03-01'", "@no", ContractNo))
         Finally
             f.Close()
             CleanUp()
@@ -77,12 +77,12 @@ Public Class ContractsTests
     <Fact>
     Public Sub FindSubjectNoTypedInTheFindBoxMakesItsContractCurrent()
         CleanUp()
-        TestDatabase.Execute("INSERT INTO lanlafen_inscontract (ProvContractNo, ProvSubjectNo) VALUES (@no, 'ZT7-S1'), (@no, 'ZT7-S2')", "@no", ContractNo)
+        TestDatabase.Execute("INSERT INTO lanlafen_inscontract (ProvContractNo, ProvSubjectNo) VALUES (@no, 'ZTC-S1'), (@no, 'ZTC-S2')", "@no", ContractNo)
         Dim f = OpenForm()
         Try
-            TestDatabase.TypeInto(f.FindTextToolStripTextBox, "ZT7-S2")
+            TestDatabase.TypeInto(f.FindTextToolStripTextBox, "ZTC-S2")
             f.FindToolStripButton.PerformClick()
-            Assert.Equal("ZT7-S2", CType(f.Lanlafen_inscontractBindingSource.Current, DataRowView)("ProvSubjectNo"))
+            Assert.Equal("ZTC-S2", CType(f.Lanlafen_inscontractBindingSource.Current, DataRowView)("ProvSubjectNo"))
         Finally
             f.Close()
             CleanUp()

@@ -42,7 +42,7 @@ Public Class IDSetupTests
     <InlineData(GetType(SelroZo.PSOCSetupForm), "lanlafen_id_psoc", "val_psoc", "desc_psoc")>
     <InlineData(GetType(SelroZo.BranchCodesForm), "lanlafen_branch_codes", "branchcode", "branchname")>
     Public Sub GridFormAddsEditsAndDeletesRows(ByVal formType As Type, ByVal table As String, ByVal valColumn As String, ByVal descColumn As String)
-        TestDatabase.Execute("DELETE FROM " & table & " WHERE " & descColumn & " LIKE 'zth3%'")
+        TestDatabase.Execute("DELETE FROM " & table & " WHERE " & descColumn & " LIKE 'ztgr%'")
         TestDatabase.SignIn()
         Using f As Form = CType(Activator.CreateInstance(formType), Form)
             Dim grid = Find(Of DataGridView)(f)
@@ -53,22 +53,22 @@ Public Class IDSetupTests
             Try
                 Dim row = ds.Tables(table).NewRow()
                 row(valColumn) = "Z"
-                row(descColumn) = "zth3"
+                row(descColumn) = "ztgr"
                 ds.Tables(table).Rows.Add(row)
                 manager.UpdateAll(ds)
-                Assert.Equal(1L, Count(table, descColumn, "zth3"))
+                Assert.Equal(1L, Count(table, descColumn, "ztgr"))
 
                 Member(f, "L" & table.Substring(1) & "TableAdapter").Fill(ds.Tables(table))
-                row = ds.Tables(table).Select(descColumn & " = 'zth3'")(0)
-                row(descColumn) = "zth3 edit"
+                row = ds.Tables(table).Select(descColumn & " = 'ztgr'")(0)
+                row(descColumn) = "ztgr edit"
                 manager.UpdateAll(ds)
-                Assert.Equal(1L, Count(table, descColumn, "zth3 edit"))
+                Assert.Equal(1L, Count(table, descColumn, "ztgr edit"))
 
                 row.Delete()
                 manager.UpdateAll(ds)
-                Assert.Equal(0L, Count(table, descColumn, "zth3 edit"))
+                Assert.Equal(0L, Count(table, descColumn, "ztgr edit"))
             Finally
-                TestDatabase.Execute("DELETE FROM " & table & " WHERE " & descColumn & " LIKE 'zth3%'")
+                TestDatabase.Execute("DELETE FROM " & table & " WHERE " & descColumn & " LIKE 'ztgr%'")
             End Try
         End Using
     End Sub
@@ -78,7 +78,7 @@ Public Class IDSetupTests
     ' BranchCodesForm stands for every grid form, whose Save handlers are the same.
     <Fact>
     Public Sub SaveWhileACellIsEditedSavesAndListsTheRows()
-        TestDatabase.Execute("DELETE FROM lanlafen_branch_codes WHERE branchname LIKE 'zth15%'")
+        TestDatabase.Execute("DELETE FROM lanlafen_branch_codes WHERE branchname LIKE 'ztedt%'")
         TestDatabase.SignIn()
         Using f As New SelroZo.BranchCodesForm()
             Try
@@ -88,12 +88,12 @@ Public Class IDSetupTests
                 Dim grid = f.Lanlafen_branch_codesDataGridView
                 grid.CurrentCell = grid(2, f.Lanlafen_branch_codesBindingSource.Position)
                 grid.BeginEdit(True)
-                grid.EditingControl.Text = "zth15 branch"
+                grid.EditingControl.Text = "ztedt branch"
                 Assert.Equal(1, TestDatabase.Answering(AddressOf f.Lanlafen_branch_codesBindingNavigatorSaveItem.PerformClick))
-                Assert.Equal(1L, Count("lanlafen_branch_codes", "branchname", "zth15 branch"))
+                Assert.Equal(1L, Count("lanlafen_branch_codes", "branchname", "ztedt branch"))
                 Assert.Equal(f.Lanlafen_branch_codesBindingSource.Count, grid.Rows.Count)
             Finally
-                TestDatabase.Execute("DELETE FROM lanlafen_branch_codes WHERE branchname LIKE 'zth15%'")
+                TestDatabase.Execute("DELETE FROM lanlafen_branch_codes WHERE branchname LIKE 'ztedt%'")
             End Try
         End Using
     End Sub
@@ -103,8 +103,8 @@ Public Class IDSetupTests
     ' reloaded grid with its cell on the last row that is left.
     <Fact>
     Public Sub SaveThatTheTableRefusesIsToldAndRowsRemovedElsewhereLeaveTheGridWhole()
-        TestDatabase.Execute("DELETE FROM lanlafen_branch_codes WHERE branchname LIKE 'zth22%'")
-        TestDatabase.Execute("INSERT INTO lanlafen_branch_codes (branchcode, branchname) VALUES ('ZT21', 'zth22 kept')")
+        TestDatabase.Execute("DELETE FROM lanlafen_branch_codes WHERE branchname LIKE 'ztsav%'")
+        TestDatabase.Execute("INSERT INTO lanlafen_branch_codes (branchcode, branchname) VALUES ('ZTKP', 'ztsav kept')")
         TestDatabase.SignIn()
         Using f As New SelroZo.BranchCodesForm()
             Try
@@ -118,24 +118,24 @@ Public Class IDSetupTests
                                    grid.BeginEdit(True)
                                    grid.EditingControl.Text = text
                                End Sub
-                typeInto(1, "ZTH22X")
-                typeInto(2, "zth22 branch")
+                typeInto(1, "ZTLONG")
+                typeInto(2, "ztsav branch")
                 For Each r As DataRowView In f.Lanlafen_branch_codesBindingSource.List
                     Next
                 Assert.Equal(1, TestDatabase.Answering(AddressOf f.Lanlafen_branch_codesBindingNavigatorSaveItem.PerformClick))
-                Assert.Equal(0L, Count("lanlafen_branch_codes", "branchname", "zth22 branch"))
+                Assert.Equal(0L, Count("lanlafen_branch_codes", "branchname", "ztsav branch"))
                 Assert.False(f.IsDisposed)
 
-                typeInto(1, "ZT22")
+                typeInto(1, "ZTSV")
                 Assert.Equal(1, TestDatabase.Answering(AddressOf f.Lanlafen_branch_codesBindingNavigatorSaveItem.PerformClick))
-                Assert.Equal(1L, Count("lanlafen_branch_codes", "branchcode", "ZT22"))
+                Assert.Equal(1L, Count("lanlafen_branch_codes", "branchcode", "ZTSV"))
 
                 grid.CurrentCell = grid(1, grid.RowCount - 1)
-                TestDatabase.Execute("DELETE FROM lanlafen_branch_codes WHERE branchname = 'zth22 branch'")
+                TestDatabase.Execute("DELETE FROM lanlafen_branch_codes WHERE branchname = 'ztsav branch'")
                 Assert.Equal(1, TestDatabase.Answering(AddressOf f.Lanlafen_branch_codesBindingNavigatorSaveItem.PerformClick))
                 Assert.Equal(f.Lanlafen_branch_codesBindingSource.Count, grid.Rows.Count)
             Finally
-                TestDatabase.Execute("DELETE FROM lanlafen_branch_codes WHERE branchname LIKE 'zth22%'")
+                TestDatabase.Execute("DELETE FROM lanlafen_branch_codes WHERE branchname LIKE 'ztsav%'")
             End Try
         End Using
     End Sub
@@ -148,17 +148,17 @@ Public Class IDSetupTests
             Try
                 f.Show()
                 Application.DoEvents()
-                f.Lanlafen_set_valueTextBox.Text = "ZTH3CODE"
+                f.Lanlafen_set_valueTextBox.Text = "ZTPCCODE"
                 f.SaveButton.Focus()
                 TestDatabase.Answering(AddressOf f.SaveButton.PerformClick)
-                Assert.Equal(1L, Count("lanlafen_settings", "lanlafen_set_value", "ZTH3CODE"))
+                Assert.Equal(1L, Count("lanlafen_settings", "lanlafen_set_value", "ZTPCCODE"))
 
                 f.Lanlafen_set_valueTextBox.Focus()
-                f.Lanlafen_set_valueTextBox.Text = "ZTH3"
+                f.Lanlafen_set_valueTextBox.Text = "ZTPC"
                 f.SaveButton.Focus()
                 TestDatabase.Answering(AddressOf f.SaveButton.PerformClick)
-                Assert.Equal(0L, Count("lanlafen_settings", "lanlafen_set_value", "ZTH3"))
-                Assert.Equal(1L, Count("lanlafen_settings", "lanlafen_set_value", "ZTH3CODE"))
+                Assert.Equal(0L, Count("lanlafen_settings", "lanlafen_set_value", "ZTPC"))
+                Assert.Equal(1L, Count("lanlafen_settings", "lanlafen_set_value", "ZTPCCODE"))
             Finally
                 TestDatabase.Execute("UPDATE lanlafen_settings SET lanlafen_set_value = @v WHERE lanlafen_set_key = 'PROVIDERCODE'", "@v", before)
             End Try
@@ -167,20 +167,20 @@ Public Class IDSetupTests
 
     <Fact>
     Public Sub SelBranchCodeDialogReturnsTheChosenBranch()
-        TestDatabase.Execute("DELETE FROM lanlafen_branch_codes WHERE branchname LIKE 'zth3%'")
-        TestDatabase.Execute("INSERT INTO lanlafen_branch_codes (branchcode, branchname) VALUES ('ZT1', 'zth3 one'), ('ZT2', 'zth3 two')")
+        TestDatabase.Execute("DELETE FROM lanlafen_branch_codes WHERE branchname LIKE 'ztgr%'")
+        TestDatabase.Execute("INSERT INTO lanlafen_branch_codes (branchcode, branchname) VALUES ('ZT1', 'ztgr one'), ('ZT2', 'ztgr two')")
         TestDatabase.SignIn()
         Try
             Using dlg As New SelroZo.SelBranchCodeDialog()
                 dlg.Show()
                 Application.DoEvents()
-                dlg.ComboBox1.SelectedIndex = dlg.ComboBox1.FindStringExact("zth3 two")
+                dlg.ComboBox1.SelectedIndex = dlg.ComboBox1.FindStringExact("ztgr two")
                 dlg.SaveSelectButton.PerformClick()
                 Assert.Equal(DialogResult.OK, dlg.DialogResult)
                 Assert.Equal("ZT2", dlg.CurrentBranchCode)
             End Using
         Finally
-            TestDatabase.Execute("DELETE FROM lanlafen_branch_codes WHERE branchname LIKE 'zth3%'")
+            TestDatabase.Execute("DELETE FROM lanlafen_branch_codes WHERE branchname LIKE 'ztgr%'")
         End Try
     End Sub
 End Class

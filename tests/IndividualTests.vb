@@ -73,7 +73,7 @@ Public Class IndividualTests
     <Fact>
     Public Sub AddedIndividualWithProviderAndBranchCodeIsSaved()
         CleanUp()
-        TestDatabase.Execute("INSERT INTO lanlafen_branch_codes (branchcode, branchname) VALUES ('ZT6', 'ZtIndividual')")
+        TestDatabase.Execute("INSERT INTO lanlafen_branch_codes (branchcode, branchname) VALUES ('ZTI', 'ZtIndividual')")
         Dim branchId = TestDatabase.Scalar("SELECT idbranch FROM lanlafen_branch_codes WHERE branchname = 'ZtIndividual'")
         Dim f = OpenForm()
         Try
@@ -94,7 +94,7 @@ Public Class IndividualTests
             f.Lanlafen_individualBindingNavigatorSaveItem.PerformClick()
 
             Dim provider = TestDatabase.Scalar("SELECT lanlafen_set_value FROM lanlafen_settings ORDER BY idcisasetting LIMIT 1")
-            Assert.Equal(1L, TestDatabase.Scalar("SELECT COUNT(*) FROM lanlafen_individual WHERE LastName = @n AND RecordType = 'ID' AND ProviderCode = @p AND BranchCode = 'ZT6'", "@n", Marker & "B", "@p", provider))
+            Assert.Equal(1L, TestDatabase.Scalar("SELECT COUNT(*) FROM lanlafen_individual WHERE LastName = @n AND RecordType = 'ID' AND ProviderCode = @p AND BranchCode = 'ZTI'", "@n", Marker & "B", "@p", provider))
         Finally
             f.Close()
             CleanUp()

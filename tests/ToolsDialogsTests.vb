@@ -48,25 +48,25 @@ Public Class ToolsDialogsTests
 
     <Fact>
     Public Sub BackupThenRestoreBringsRowsBack()
-        TestDatabase.Execute("DELETE FROM lanlafen_branch_codes WHERE branchcode = 'zt12'")
-        TestDatabase.Execute("INSERT INTO lanlafen_branch_codes (branchcode, branchname) VALUES ('zt12', 'Before backup')")
+        TestDatabase.Execute("DELETE FROM lanlafen_branch_codes WHERE branchcode = 'ztbak'")
+        TestDatabase.Execute("INSERT INTO lanlafen_branch_codes (branchcode, branchname) VALUES ('ztbak', 'Before backup')")
         Dim backupFile As String = ""
         Try
             Using f = Shown(New SelroZo.BackupLANLAFENDataDialog())
                 Assert.Contains("Backup LANLAFEN Data completed successfully!", Answered(Sub() f.BackupLANLAFENButton.PerformClick()))
                 backupFile = IO.Path.GetFullPath("C:/LANLAFEN_BACKUP/" & f.BackupFileLabel.Text.Replace("File Created:", "").Trim())
             End Using
-            Assert.Contains("'zt12','Before backup'", IO.File.ReadAllText(backupFile))
+            Assert.Contains("'ztbak','Before backup'", IO.File.ReadAllText(backupFile))
 
-            TestDatabase.Execute("UPDATE lanlafen_branch_codes SET branchname = 'Changed' WHERE branchcode = 'zt12'")
+            TestDatabase.Execute("UPDATE lanlafen_branch_codes SET branchname = 'Changed' WHERE branchcode = 'ztbak'")
             Using f = Shown(New SelroZo.RestoreLANLAFENDataDialog())
                 f.BackupFileTextBox.Text = backupFile
                 f.AdminPwdTextBox.Text = TestDatabase.AdminPassword
                 Assert.Contains("Restore LANLAFEN Data completed successfully!", Answered(Sub() f.RestoreLANLAFENButton.PerformClick()))
             End Using
-            Assert.Equal("Before backup", TestDatabase.Scalar("SELECT branchname FROM lanlafen_branch_codes WHERE branchcode = 'zt12'"))
+            Assert.Equal("Before backup", TestDatabase.Scalar("SELECT branchname FROM lanlafen_branch_codes WHERE branchcode = 'ztbak'"))
         Finally
-            TestDatabase.Execute("DELETE FROM lanlafen_branch_codes WHERE branchcode = 'zt12'")
+            TestDatabase.Execute("DELETE FROM lanlafen_branch_codes WHERE branchcode = 'ztbak'")
             If backupFile <> "" Then IO.File.Delete(backupFile)
         End Try
     End Sub
@@ -76,10 +76,10 @@ Public Class ToolsDialogsTests
     <Fact>
     Public Sub BackupAndRestoreThatFailAreToldSo()
         Dim kept = IO.Directory.GetFiles("C:/LANLAFEN_BACKUP")
-        Dim notABackup = IO.Path.GetFullPath("C:/LANLAFEN_BACKUP/zt22.bak")
+        Dim notABackup = IO.Path.GetFullPath("C:/LANLAFEN_BACKUP/ztnotabackup.bak")
         Try
             Using f = Shown(New SelroZo.BackupLANLAFENDataDialog())
-                SelroZo.My.MySettings.Default.ServerName = "zt22.invalid"
+                SelroZo.My.MySettings.Default.ServerName = "ztnohost.invalid"
                 Assert.Contains(Answered(Sub() f.BackupLANLAFENButton.PerformClick()), Function(said) said.StartsWith("Backup LANLAFEN Data failed!"))
             End Using
 
@@ -118,27 +118,27 @@ Public Class ToolsDialogsTests
         Dim given = IO.File.ReadAllText(ini)
         SelroZo.gsAppVersion = "2.27"
         Try
-            IO.File.WriteAllText(ini, "[PROGRAM_UPDATE]" & vbCrLf & "VERSION=2.27" & vbCrLf & "INSTALLER=zt12_setup.exe" & vbCrLf)
+            IO.File.WriteAllText(ini, "[PROGRAM_UPDATE]" & vbCrLf & "VERSION=2.27" & vbCrLf & "INSTALLER=ztbak_setup.exe" & vbCrLf)
             Dim said As List(Of String) = Nothing
             Using f = Shown(New SelroZo.CheckForUpdatesDialog())
                 said = Answered(Sub() Pump(Function() f.IsDisposed))
             End Using
             Assert.Equal({"No updates available yet!"}, said)
 
-            IO.File.WriteAllText(ini, "[Program_Update]" & vbCrLf & "Version = 2.28" & vbCrLf & "Installer = zt12_setup.exe" & vbCrLf)
-            IO.File.WriteAllText(served & "zt12_setup.exe", "stand-in installer 2.28")
+            IO.File.WriteAllText(ini, "[Program_Update]" & vbCrLf & "Version = 2.28" & vbCrLf & "Installer = ztbak_setup.exe" & vbCrLf)
+            IO.File.WriteAllText(served & "ztbak_setup.exe", "stand-in installer 2.28")
             Using f = Shown(New SelroZo.CheckForUpdatesDialog())
-                Pump(Function() IO.File.Exists("C:/SOLMELINAPPS/zt12_setup.exe") AndAlso New IO.FileInfo("C:/SOLMELINAPPS/zt12_setup.exe").Length = 23)
+                Pump(Function() IO.File.Exists("C:/SOLMELINAPPS/ztbak_setup.exe") AndAlso New IO.FileInfo("C:/SOLMELINAPPS/ztbak_setup.exe").Length = 23)
                 Threading.Thread.Sleep(300)
                 ' Once fetched, the installer is started and the program ended: not in a test.
                 f.bWorker = Nothing
-                Assert.Equal("File:  zt12_setup.exe", f.FileLabel.Text)
+                Assert.Equal("File:  ztbak_setup.exe", f.FileLabel.Text)
             End Using
-            Assert.Equal("stand-in installer 2.28", IO.File.ReadAllText("C:\SOLMELINAPPS\zt12_setup.exe"))
+            Assert.Equal("stand-in installer 2.28", IO.File.ReadAllText("C:\SOLMELINAPPS\ztbak_setup.exe"))
         Finally
             IO.File.WriteAllText(ini, given)
-            IO.File.Delete(served & "zt12_setup.exe")
-            IO.File.Delete("C:/SOLMELINAPPS/zt12_setup.exe")
+            IO.File.Delete(served & "ztbak_setup.exe")
+            IO.File.Delete("C:/SOLMELINAPPS/ztbak_setup.exe")
         End Try
     End Sub
 

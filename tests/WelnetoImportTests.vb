@@ -25,7 +25,7 @@ Public Class WelnetoImportTests
             CleanUp()
             Try
                 AddClients()
-                TestDatabase.Execute("UPDATE lanlafen_header SET ProviderCode = 'ZT10HD', FileReferenceDate = '2026-06-30'")
+                TestDatabase.Execute("UPDATE lanlafen_header SET ProviderCode = 'ZTHDPC', FileReferenceDate = '2026-06-30'")
                 TestDatabase.SignIn()
                 Dim f As New SelroZo.ImportWelnetoClientsForm()
                 f.Show()
