@@ -52,7 +52,6 @@ Public Class BackupLANLAFENDataDialog
         Me.StatusLabel.Visible = True
 
         TimeStamp = Now.ToString("yyyyMMddHHmmss")
-        TimeStamp = Trim(TimeStamp)
         ' The 14-digit stamp has one-second resolution, so a second backup in the same second
         ' overwrites the first.
         BackupFile = "lanlafen_data_backup_" & TimeStamp & ".bak"
