@@ -25,6 +25,7 @@ Public Class BackupLANLAFENDataDialog
         Dim MysqlDumpFile As String
         Dim TimeStamp As String, BackupFile As String
         Dim CommandSQL As String, myProcess As System.Diagnostics.Process
+        Dim OptionFile As String
         Dim SQLinfo As ProcessStartInfo
 
         If My.Computer.FileSystem.DirectoryExists(Me.BackupFolderTextBox.Text.Trim) = False Then
@@ -56,9 +57,14 @@ Public Class BackupLANLAFENDataDialog
         ' overwrites the first.
         BackupFile = "lanlafen_data_backup_" & TimeStamp & ".bak"
 
+        ' The password reaches mysqldump in an option file in this user's temp folder, so it is on
+        ' no command line that other processes can read.
+        OptionFile = IO.Path.GetTempFileName()
+        IO.File.WriteAllText(OptionFile, "[client]" & vbCrLf & "password=YOUR_DB_PASSWORD" & vbCrLf)
+
         ' Quotes are stripped from the server name so it cannot close the quoted -h argument. The
         ' > redirect is cmd's, writing into the working directory.
-        CommandSQL = "mysqldump -h""" & Replace(My.Settings.ServerName, """", "") & """ -uroot -pYOUR_DB_PASSWORD citrussldb lanlafen_settings lanlafen_branch_codes lanlafen_header lanlafen_individual lanlafen_inscontract lanlafen_negaevents lanlafen_footer lanlafen_loantypes lanlafen_loanplus > " & BackupFile
+        CommandSQL = "mysqldump --defaults-extra-file=""" & OptionFile & """ -h""" & Replace(My.Settings.ServerName, """", "") & """ -uroot citrussldb lanlafen_settings lanlafen_branch_codes lanlafen_header lanlafen_individual lanlafen_inscontract lanlafen_negaevents lanlafen_footer lanlafen_loantypes lanlafen_loanplus > " & BackupFile
 
         SQLinfo = New ProcessStartInfo
         With SQLinfo
@@ -81,6 +87,7 @@ Public Class BackupLANLAFENDataDialog
         Loop
         Dim DumpExitCode As Integer = myProcess.ExitCode
         myProcess.Dispose()
+        IO.File.Delete(OptionFile)
 
         Application.DoEvents()
         If DumpExitCode <> 0 Then

@@ -29,7 +29,7 @@ Public Class RestoreLANLAFENDataDialog
 
     Private Sub RestoreLANLAFENButton_Click(sender As System.Object, e As System.EventArgs) Handles RestoreLANLAFENButton.Click
 
-        Dim sourceFilePath, mySqlFolder, mySqlFileName, cmdStr As String
+        Dim sourceFilePath, mySqlFolder, mySqlFileName, cmdStr, optionFilePath As String
         Dim drSelected As UserLookupDataSet.usersRow
         Dim bProc As Process
         Dim bProcStartInfo As ProcessStartInfo
@@ -70,7 +70,11 @@ Public Class RestoreLANLAFENDataDialog
         StatusLabel.Visible = True
 
         sourceFilePath = BackupFileTextBox.Text.Trim
-        cmdStr = "-h" & My.Settings.ServerName & " -uroot -pYOUR_DB_PASSWORD citrussldb"
+        ' The password reaches mysql in an option file in this user's temp folder, so it is on no
+        ' command line that other processes can read.
+        optionFilePath = IO.Path.GetTempFileName()
+        IO.File.WriteAllText(optionFilePath, "[client]" & vbCrLf & "password=YOUR_DB_PASSWORD" & vbCrLf)
+        cmdStr = "--defaults-extra-file=""" & optionFilePath & """ -h" & My.Settings.ServerName & " -uroot citrussldb"
 
         bProcStartInfo = New ProcessStartInfo
         With bProcStartInfo
@@ -98,6 +102,7 @@ Public Class RestoreLANLAFENDataDialog
             exitCode = bProc.ExitCode
         Finally
             bProc.Dispose()
+            IO.File.Delete(optionFilePath)
             RestoreLANLAFENButton.Enabled = True
             CloseButton.Enabled = True
         End Try

@@ -24,7 +24,7 @@ Public Class SetupCISADBDialog
 
         Dim setupfile, mysqlfile As String
         Dim CurrentDir As String
-        Dim command As String
+        Dim command, optionfile As String
         Dim proc As Process
         Dim startinfo As New ProcessStartInfo()
 
@@ -69,7 +69,11 @@ Public Class SetupCISADBDialog
 
         StatusLabel.Visible = True
 
-        command = "mysql -h" & My.Settings.ServerName & " -uroot -pDB_PASSWORD < " & setupfile
+        ' The password reaches mysql in an option file in this user's temp folder, so it is on no
+        ' command line that other processes can read.
+        optionfile = IO.Path.GetTempFileName()
+        IO.File.WriteAllText(optionfile, "[client]" & vbCrLf & "password=DB_PASSWORD" & vbCrLf)
+        command = "mysql --defaults-extra-file=""" & optionfile & """ -h" & My.Settings.ServerName & " -uroot < " & setupfile
 
         With startinfo
             .FileName = "cmd"
@@ -98,6 +102,7 @@ Public Class SetupCISADBDialog
         Dim exitcode As Integer = proc.ExitCode
 
         proc.Dispose()
+        IO.File.Delete(optionfile)
 
         Application.DoEvents()
 

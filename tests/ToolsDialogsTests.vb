@@ -46,24 +46,58 @@ Public Class ToolsDialogsTests
         Return f
     End Function
 
+    ''' <summary>Runs action with mysql and mysqldump (and mysql.exe in the folder it is given)
+    ''' logging their command lines before they hand on to the real tools; gives the log.</summary>
+    Private Function CommandLinesOf(ByVal action As Action(Of String)) As String
+        Dim folder = IO.Path.Combine(IO.Path.GetTempPath(), "ztcmdlines")
+        Dim log = IO.Path.Combine(folder, "cmdlines.log")
+        Dim path = Environment.GetEnvironmentVariable("PATH")
+        IO.Directory.CreateDirectory(folder)
+        For Each tool In {"mysql", "mysqldump", "mysql.exe"}
+            IO.File.WriteAllText(IO.Path.Combine(folder, tool), "#!/bin/sh" & vbLf & "echo ""$*"" >> '" & log & "'" & vbLf & "exec /usr/bin/" & tool.Replace(".exe", "") & " ""$@""" & vbLf)
+            Diagnostics.Process.Start("chmod", "+x " & IO.Path.Combine(folder, tool)).WaitForExit()
+        Next
+        IO.File.WriteAllText(log, "")
+        Environment.SetEnvironmentVariable("PATH", folder & ":" & path)
+        Try
+            action(folder)
+            Return IO.File.ReadAllText(log)
+        Finally
+            Environment.SetEnvironmentVariable("PATH", path)
+            IO.Directory.Delete(folder, True)
+        End Try
+    End Function
+
+    ' The database password reaches the tools on no command line.
     <Fact>
     Public Sub BackupThenRestoreBringsRowsBack()
         TestDatabase.Execute("DELETE FROM lanlafen_branch_codes WHERE branchcode = 'ztbak'")
         TestDatabase.Execute("INSERT INTO lanlafen_branch_codes (branchcode, branchname) VALUES ('ztbak', 'Before backup')")
         Dim backupFile As String = ""
         Try
-            Using f = Shown(New SelroZo.BackupLANLAFENDataDialog())
-                Assert.Contains("Backup LANLAFEN Data completed successfully!", Answered(Sub() f.BackupLANLAFENButton.PerformClick()))
-                backupFile = IO.Path.GetFullPath("C:/LANLAFEN_BACKUP/" & f.BackupFileLabel.Text.Replace("File Created:", "").Trim())
-            End Using
+            Dim lines = CommandLinesOf(
+                Sub(folder)
+                    Using f = Shown(New SelroZo.BackupLANLAFENDataDialog())
+                        Assert.Contains("Backup LANLAFEN Data completed successfully!", Answered(Sub() f.BackupLANLAFENButton.PerformClick()))
+                        backupFile = IO.Path.GetFullPath("C:/LANLAFEN_BACKUP/" & f.BackupFileLabel.Text.Replace("File Created:", "").Trim())
+                    End Using
+                End Sub)
             Assert.Contains("'ztbak','Before backup'", IO.File.ReadAllText(backupFile))
+            Assert.Contains("citrussldb lanlafen_settings", lines)
+            Assert.DoesNotContain("PASSWORD", lines)
 
             TestDatabase.Execute("UPDATE lanlafen_branch_codes SET branchname = 'Changed' WHERE branchcode = 'ztbak'")
-            Using f = Shown(New SelroZo.RestoreLANLAFENDataDialog())
-                f.BackupFileTextBox.Text = backupFile
-                f.AdminPwdTextBox.Text = TestDatabase.AdminPassword
-                Assert.Contains("Restore LANLAFEN Data completed successfully!", Answered(Sub() f.RestoreLANLAFENButton.PerformClick()))
-            End Using
+            lines = CommandLinesOf(
+                Sub(folder)
+                    Using f = Shown(New SelroZo.RestoreLANLAFENDataDialog())
+                        f.BackupFolderTextBox.Text = folder
+                        f.BackupFileTextBox.Text = backupFile
+                        f.AdminPwdTextBox.Text = TestDatabase.AdminPassword
+                        Assert.Contains("Restore LANLAFEN Data completed successfully!", Answered(Sub() f.RestoreLANLAFENButton.PerformClick()))
+                    End Using
+                End Sub)
+            Assert.Contains("-hLocalhost -uroot", lines)
+            Assert.DoesNotContain("PASSWORD", lines)
             Assert.Equal("Before backup", TestDatabase.Scalar("SELECT branchname FROM lanlafen_branch_codes WHERE branchcode = 'ztbak'"))
         Finally
             TestDatabase.Execute("DELETE FROM lanlafen_branch_codes WHERE branchcode = 'ztbak'")
@@ -101,11 +135,16 @@ Public Class ToolsDialogsTests
     Public Sub SetupDatabaseFeedsTheScriptToTheServer()
         Dim created = Function() CLng(TestDatabase.Scalar("SELECT VARIABLE_VALUE FROM information_schema.GLOBAL_STATUS WHERE VARIABLE_NAME = 'COM_CREATE_DB'"))
         Dim before = created()
-        Using f = Shown(New SelroZo.SetupCISADBDialog())
-            f.PwdTextBox.Text = "SETUP_PASSWORD"
-            Assert.Contains("LANLAFEN Database Setup completed successfully!", Answered(Sub() f.SetupCISADBButton.PerformClick()))
-        End Using
+        Dim lines = CommandLinesOf(
+            Sub(folder)
+                Using f = Shown(New SelroZo.SetupCISADBDialog())
+                    f.PwdTextBox.Text = "SETUP_PASSWORD"
+                    Assert.Contains("LANLAFEN Database Setup completed successfully!", Answered(Sub() f.SetupCISADBButton.PerformClick()))
+                End Using
+            End Sub)
         Assert.True(created() > before)
+        Assert.Contains("-uroot", lines)
+        Assert.DoesNotContain("PASSWORD", lines)
         For Each table As Text.RegularExpressions.Match In Text.RegularExpressions.Regex.Matches(IO.File.ReadAllText("cisadbupdate1.sql"), "CREATE TABLE IF NOT EXISTS (\w+)")
             Assert.Equal(1L, TestDatabase.Scalar("SELECT COUNT(*) FROM information_schema.TABLES WHERE TABLE_SCHEMA = 'citrussldb' AND TABLE_NAME = @t", "@t", table.Groups(1).Value))
         Next
