@@ -100,15 +100,17 @@ Partial Public Class Main
             ' The server password is the trimmed text the user typed with a fixed suffix appended,
             ' so the typed text alone is not the account password.
             vConnBuilder.Password = Trim(LoginDialog.PasswordTextBox.Text) & "PASSWORD_SUFFIX_PLACEHOLDER"
-            ' PersistSecurityInfo keeps the password inside ConnectionString. That way the string
-            ' stored in settings can open a connection later without asking again.
+            ' PersistSecurityInfo keeps the password inside ConnectionString. That way the run-time
+            ' string can open a connection later without asking again.
             vConnBuilder.PersistSecurityInfo = True
             vConnBuilder.Database = "citrussldb"
             vSQLString = vConnBuilder.ConnectionString
-            ' Both settings receive the full string, password included, and are overwritten on
-            ' every attempt, even one that then fails.
-            My.Settings.UserDBConnectionString = vSQLString
-            My.Settings.RunTimeConnectionString = My.Settings.UserDBConnectionString
+            ' Both settings are overwritten on every attempt, even one that then fails. Only the
+            ' run-time string, which is never saved, holds the password; the user setting, which
+            ' Save writes to the settings file, holds the string without it.
+            vConnBuilder.Remove("Password")
+            My.Settings.UserDBConnectionString = vConnBuilder.ConnectionString
+            My.Settings.RunTimeConnectionString = vSQLString
             DBConnection.ConnectionString = My.Settings.citrussldbConnectionString
 
             AppStatusLabel.Text = "Connecting to Database..."
