@@ -40,6 +40,29 @@ Public Class CNCCNESLHeaderFooterTests
                          End Sub)
     End Sub
 
+    ' With no settings row, Get Provider Code leaves the code as it is in both forms.
+    <Fact>
+    Public Sub GetProviderCodeWithNoSettingsRowLeavesTheCode()
+        TestDatabase.Execute("CREATE TABLE ztsettingskept AS SELECT * FROM lanlafen_settings")
+        TestDatabase.Execute("DELETE FROM lanlafen_settings")
+        Try
+            For Each f As Form In {New SelroZo.LANLAFENHeaderForm(), New SelroZo.LANLAFENFooterForm()}
+                Using f
+                    TestDatabase.SignIn()
+                    f.Show()
+                    Application.DoEvents()
+                    Dim code = CType(f.Controls.Find("ProviderCodeTextBox", True)(0), TextBox)
+                    code.Text = TestCode
+                    CType(f.Controls.Find("GetProviderCodeButton", True)(0), Button).PerformClick()
+                    Assert.Equal(TestCode, code.Text)
+                End Using
+            Next
+        Finally
+            TestDatabase.Execute("INSERT INTO lanlafen_settings SELECT * FROM ztsettingskept")
+            TestDatabase.Execute("DROP TABLE ztsettingskept")
+        End Try
+    End Sub
+
     <Fact>
     Public Sub FooterIsSavedWithTheProviderCodeFromSettings()
         WithProviderCode(Sub()
